@@ -77,10 +77,38 @@ Partial Public Class Startup
     Friend WithEvents TrigintaThreeButton As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents TrigintaFourButton As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents TrigintaFiveButton As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem6 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem7 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem8 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem9 As DevComponents.DotNetBar.ButtonItem
     ''' <summary>
     ''' This is a Windows Forms Button, unlike the DotNetBar ButtonItem fields above. Its events and
     ''' layout follow the standard Control model.
     ''' </summary>
     Friend WithEvents ExtraButton As System.Windows.Forms.Button
+
+    Friend Function GetFormFileBox() As System.Windows.Forms.ComboBox
+        Return FormFileBox
+    End Function
+
+    Friend Function GetUnitNameCombo() As System.Windows.Forms.ComboBox
+        Return UnitNameCombo
+    End Function
+
+    Friend Function GetUnitIdCombo() As System.Windows.Forms.ComboBox
+        Return UnitIdCombo
+    End Function
+
+    Friend Function GetPropertyNameCombo() As System.Windows.Forms.ComboBox
+        Return PropertyNameCombo
+    End Function
+
+    Friend Function GetPropertyIdCombo() As System.Windows.Forms.ComboBox
+        Return PropertyIdCombo
+    End Function
+
+    Friend Function GetDotNetBarManager1() As DevComponents.DotNetBar.DotNetBarManager
+        Return DotNetBarManager1
+    End Function
 
 End Class

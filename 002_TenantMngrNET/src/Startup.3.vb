@@ -80,7 +80,7 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
         Try
             Dim iReturnValue As Integer
             ' The template name is read first because activation is checked against it.
-            AppState.TemplateName = AppState.Config.ReadSetting(StringResolver.GetString(-780211757), False)
+            AppState.TemplateName = AppState.Config.ReadValue(StringResolver.GetString(-780211757), False)
             iReturnValue = LicenseChecker.ValidateActivation(AppState.TemplateName)
             ' Result 1 shows the activation dialog and then acts on AppState.Step: 0 shows a
             ' message and carries on, 1 carries on, 2 ends the program. Result 2 carries on, and
@@ -134,17 +134,17 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
         Try
 
             'set the default database at the command prompt to use a different database
-            If (AppState.Config.ReadSetting(StringResolver.GetString(-780209847), False) = StringResolver.GetString(-780209828)) Then
+            If (AppState.Config.ReadValue(StringResolver.GetString(-780209847), False) = StringResolver.GetString(-780209828)) Then
                 Dim strMesg As String
                 Dim strTemp As String
-                strTemp = AppState.Config.ReadSetting(StringResolver.GetString(-780214687), True)
+                strTemp = AppState.Config.ReadValue(StringResolver.GetString(-780214687), True)
                 strMesg = SelectDatabaseFile(strTemp, False)
                 If strMesg <> String.Empty Then
                     MsgBox(strMesg)
                     Me.Close()
                     End
                 End If
-            ElseIf (AppState.Config.ReadSetting(StringResolver.GetString(-780209847), False) = StringResolver.GetString(-780214660)) Then
+            ElseIf (AppState.Config.ReadValue(StringResolver.GetString(-780209847), False) = StringResolver.GetString(-780214660)) Then
                 Dim strMesg As String
                 strMesg = UseLastDatabaseFile()
                 If strMesg <> String.Empty Then
@@ -155,8 +155,8 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
             End If
 
             ' Tested for empty first because CBool throws on an empty string.
-            If (AppState.Config.ReadSetting(StringResolver.GetString(-780214782), False) <> String.Empty) Then
-                AppState.IsEnabled = CBool(AppState.Config.ReadSetting(StringResolver.GetString(-780214782), False))
+            If (AppState.Config.ReadValue(StringResolver.GetString(-780214782), False) <> String.Empty) Then
+                AppState.IsEnabled = CBool(AppState.Config.ReadValue(StringResolver.GetString(-780214782), False))
                 OctonaryButton.Checked = AppState.IsEnabled
             End If
 
@@ -199,8 +199,8 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
                     _selectedFilePath = SQLStr
                     _dataFolder = StringResolver.GetString(-780209828)
                     'set the defaults
-                    AppState.Config.WriteSetting(StringResolver.GetString(-780214277), _dataFolder, True)
-                    AppState.Config.WriteSetting(StringResolver.GetString(-780214687), _selectedFilePath, True)
+                    AppState.Config.SetStoredValue(StringResolver.GetString(-780214277), _dataFolder, True)
+                    AppState.Config.SetStoredValue(StringResolver.GetString(-780214687), _selectedFilePath, True)
                 End If
             ElseIf reopen Then
                 SaveDialog.Filter = StringResolver.GetString(-780214378)
@@ -219,8 +219,8 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
                     _selectedFilePath = SQLStr
                     _dataFolder = StringResolver.GetString(-780209828)
                     'set the defaults
-                    AppState.Config.WriteSetting(StringResolver.GetString(-780214277), _dataFolder, True)
-                    AppState.Config.WriteSetting(StringResolver.GetString(-780214687), _selectedFilePath, True)
+                    AppState.Config.SetStoredValue(StringResolver.GetString(-780214277), _dataFolder, True)
+                    AppState.Config.SetStoredValue(StringResolver.GetString(-780214687), _selectedFilePath, True)
                 End If
             End If
 
@@ -246,9 +246,9 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
 
         Try
             Dim SQLStr As String
-            SQLStr = AppState.Config.ReadSetting(StringResolver.GetString(-780214687), True)
+            SQLStr = AppState.Config.ReadValue(StringResolver.GetString(-780214687), True)
             If SQLStr = String.Empty Then
-                SQLStr = AppState.Config.ReadSetting(StringResolver.GetString(-780214687), True)
+                SQLStr = AppState.Config.ReadValue(StringResolver.GetString(-780214687), True)
                 If SQLStr = String.Empty Then
                     DefaultDBRetVal = StringResolver.GetString(-780214325)
                     Return DefaultDBRetVal
@@ -305,7 +305,7 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
                     AppState.IsLoggingEnabled = False
 
                     'now reset the tile as it would be if nothing had ever changed
-                    DefInst.Text = StringResolver.GetString(-780214520) & AppState.Config.ReadSetting(StringResolver.GetString(-780214687), True) & StringResolver.GetString(-780214489)
+                    DefInst.Text = StringResolver.GetString(-780214520) & AppState.Config.ReadValue(StringResolver.GetString(-780214687), True) & StringResolver.GetString(-780214489)
 
                 End While
                 'close the file now
@@ -332,7 +332,7 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
                         'now we are finished
                         AppState.IsLoggingEnabled = False
                         'now reset the tile as it would be if nothing had ever changed
-                        DefInst.Text = StringResolver.GetString(-780214520) & AppState.Config.ReadSetting(StringResolver.GetString(-780214687), True) & StringResolver.GetString(-780214489)
+                        DefInst.Text = StringResolver.GetString(-780214520) & AppState.Config.ReadValue(StringResolver.GetString(-780214687), True) & StringResolver.GetString(-780214489)
                     End While
                     'close the file now
                     AppState.PrimaryReader.Close()
@@ -383,7 +383,7 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
             Me.SaveDialog.DefaultExt = StringResolver.GetString(-780215152)
             Me.SaveDialog.OverwritePrompt = True
             Me.SaveDialog.Filter = StringResolver.GetString(-780215130)
-            Dim strInitDir As String = AppState.Config.ReadSetting(StringResolver.GetString(-780215212), True)
+            Dim strInitDir As String = AppState.Config.ReadValue(StringResolver.GetString(-780215212), True)
             If strInitDir = String.Empty Then
                 strInitDir = Application.StartupPath & StringResolver.GetString(-780215195)
             End If
@@ -401,7 +401,7 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
                 Dim strTemp As String = String.Empty
                 strTemp = SaveDialog.FileName
 
-                AppState.Config.WriteSetting(StringResolver.GetString(-780215212), SaveDialog.FileName, True)
+                AppState.Config.SetStoredValue(StringResolver.GetString(-780215212), SaveDialog.FileName, True)
                 FileCopy(AppState.BackupFolder, strTemp)
 
             End If

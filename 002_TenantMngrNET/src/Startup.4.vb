@@ -221,7 +221,7 @@ Partial Public Class Startup
 
             'set main variable to currentvalue & save to db
             AppState.IsEnabled = OctonaryButton.Checked
-            AppState.Config.SaveSetting(StringResolver.GetString(-780214782), AppState.IsEnabled.ToString(), False)
+            AppState.Config.SetStoredValue(StringResolver.GetString(-780214782), AppState.IsEnabled.ToString(), False)
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)
         End Try

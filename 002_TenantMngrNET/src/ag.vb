@@ -20,8 +20,8 @@ Module LicenseChecker
 
             AppState.PageSize = 1
 
-            Dim activationMode As Integer = CInt(AppState.Config.GetSetting(StringResolver.GetString(-780211741), False))
-            Dim licenseType As String = AppState.Config.GetSetting(StringResolver.GetString(-780209847), False)
+            Dim activationMode As Integer = CInt(AppState.Config.ReadValue(StringResolver.GetString(-780211741), False))
+            Dim licenseType As String = AppState.Config.ReadValue(StringResolver.GetString(-780209847), False)
 
             If activationMode = 1 Then
                 Dim today As String = Format(Now, StringResolver.GetString(-780212497))
@@ -29,7 +29,7 @@ Module LicenseChecker
                 Dim firstPart As String = Hex(GenerateRandomMultiple(35111, 19, 5)).PadLeft(5, "0"c).ToString
                 Dim secondPart As String = Hex(GenerateRandomMultiple(35111, 11, 5)).PadLeft(5, "0"c).ToString
                 activationKey = StringResolver.GetString(-780144324) & GenerateRandomMultiple(9999, 7, 4) & StringResolver.GetString(-780223739) & firstPart & secondPart & StringResolver.GetString(-780223739) & GenerateDateCode()
-                AppState.Config.SaveSetting(StringResolver.GetString(-780211757), activationKey, False)
+                AppState.Config.SetStoredValue(StringResolver.GetString(-780211757), activationKey, False)
             End If
 
             'Check format

@@ -27,6 +27,15 @@ Namespace FunctionalityClass
             SSN = 7
             ZipCode = 8
             ZipPlus4 = 9
+            ' Names the program's designers use: each shares the mask of the member it names.
+            Numeric = Number
+            [Integer] = Digit
+            Telephone = Phone
+            doubleNbs = Currency
+            ' No built-in mask: no Case below matches, so the text is kept as typed.
+            None = 10
+            Normal = 11
+            Custom = 12
         End Enum
 
         Private licenseCheck As License = Nothing
@@ -323,6 +332,8 @@ Namespace FunctionalityClass
                 Case 2 'ein
                     Me.Text = Replace(Me.Text, "-", "")
                 Case 6 'phone
+                    ' The space of a "(000) 000-0000" format goes too.
+                    Me.Text = Replace(Me.Text, " ", "")
                     Me.Text = Replace(Me.Text, "-", "")
                     Me.Text = Replace(Me.Text, "(", "")
                     Me.Text = Replace(Me.Text, ")", "")
