@@ -40,6 +40,41 @@ Partial Public NotInheritable Class DetailReport
     Private Label12 As DataDynamics.ActiveReports.Label = Nothing
     Private TextBox12 As DataDynamics.ActiveReports.TextBox = Nothing
     Private Line2 As DataDynamics.ActiveReports.Line = Nothing
+
+    ' Written from the field list: sections by name, then each section's controls in field order.
+    Private Sub InitializeReport()
+        Me.LoadLayout(Me.GetType(), "TenantMngr.NET.DetailReport.rpx")
+        Me.DetailXmlSource = CType(Me.DataSource, DataDynamics.ActiveReports.DataSources.XMLDataSource)
+        Me.PageHeader = CType(Me.Sections("PageHeader"), DataDynamics.ActiveReports.PageHeader)
+        Me.Detail = CType(Me.Sections("Detail"), DataDynamics.ActiveReports.Detail)
+        Me.PageFooter = CType(Me.Sections("PageFooter"), DataDynamics.ActiveReports.PageFooter)
+        Me.Label1 = CType(Me.PageHeader.Controls(0), DataDynamics.ActiveReports.Label)
+        Me.Label2 = CType(Me.PageHeader.Controls(1), DataDynamics.ActiveReports.Label)
+        Me.Label3 = CType(Me.PageHeader.Controls(2), DataDynamics.ActiveReports.Label)
+        Me.Label4 = CType(Me.PageHeader.Controls(3), DataDynamics.ActiveReports.Label)
+        Me.TextBox1 = CType(Me.PageHeader.Controls(4), DataDynamics.ActiveReports.TextBox)
+        Me.Label5 = CType(Me.PageHeader.Controls(5), DataDynamics.ActiveReports.Label)
+        Me.Label6 = CType(Me.PageHeader.Controls(6), DataDynamics.ActiveReports.Label)
+        Me.Label7 = CType(Me.PageHeader.Controls(7), DataDynamics.ActiveReports.Label)
+        Me.Label8 = CType(Me.PageHeader.Controls(8), DataDynamics.ActiveReports.Label)
+        Me.TextBox2 = CType(Me.PageHeader.Controls(9), DataDynamics.ActiveReports.TextBox)
+        Me.Label9 = CType(Me.PageHeader.Controls(10), DataDynamics.ActiveReports.Label)
+        Me.TextBox3 = CType(Me.PageHeader.Controls(11), DataDynamics.ActiveReports.TextBox)
+        Me.Label10 = CType(Me.PageHeader.Controls(12), DataDynamics.ActiveReports.Label)
+        Me.Line1 = CType(Me.PageHeader.Controls(13), DataDynamics.ActiveReports.Line)
+        Me.TextBox4 = CType(Me.Detail.Controls(0), DataDynamics.ActiveReports.TextBox)
+        Me.TextBox5 = CType(Me.Detail.Controls(1), DataDynamics.ActiveReports.TextBox)
+        Me.TextBox6 = CType(Me.Detail.Controls(2), DataDynamics.ActiveReports.TextBox)
+        Me.TextBox7 = CType(Me.Detail.Controls(3), DataDynamics.ActiveReports.TextBox)
+        Me.TextBox8 = CType(Me.Detail.Controls(4), DataDynamics.ActiveReports.TextBox)
+        Me.TextBox9 = CType(Me.Detail.Controls(5), DataDynamics.ActiveReports.TextBox)
+        Me.TextBox10 = CType(Me.Detail.Controls(6), DataDynamics.ActiveReports.TextBox)
+        Me.TextBox11 = CType(Me.Detail.Controls(7), DataDynamics.ActiveReports.TextBox)
+        Me.Label11 = CType(Me.PageFooter.Controls(0), DataDynamics.ActiveReports.Label)
+        Me.Label12 = CType(Me.PageFooter.Controls(1), DataDynamics.ActiveReports.Label)
+        Me.TextBox12 = CType(Me.PageFooter.Controls(2), DataDynamics.ActiveReports.TextBox)
+        Me.Line2 = CType(Me.PageFooter.Controls(3), DataDynamics.ActiveReports.Line)
+    End Sub
 #End Region
 
     Public Sub New()

@@ -19,23 +19,23 @@ Partial Public Class PreviewFile
 
 #Region " Declarations "
 
-    Private Shared defaultInstance As PreviewReport
+    Private Shared defaultInstance As PreviewFile
     Private Shared instantiatedFormBase As Boolean
 
 #End Region
 
 #Region " Properties "
 
-    Public Shared Property DefInstance() As PreviewReport
+    Public Shared Property DefInstance() As PreviewFile
         Get
             If defaultInstance Is Nothing OrElse defaultInstance.IsDisposed Then
                 instantiatedFormBase = True
-                defaultInstance = New PreviewReport
+                defaultInstance = New PreviewFile
                 instantiatedFormBase = False
             End If
             Return defaultInstance
         End Get
-        Set(ByVal value As PreviewReport)
+        Set(ByVal value As PreviewFile)
             defaultInstance = value
         End Set
     End Property
