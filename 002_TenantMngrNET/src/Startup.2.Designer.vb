@@ -178,7 +178,7 @@ Partial Public Class Startup
         Me.SecondListBox.ItemHeight = 14
         Me.SecondListBox.Location = New System.Drawing.Point(12, 47)
         Me.SecondListBox.Name = StringResolver.GetString(-780208586)
-        Me.SecondListBox.SelectionMode = System.Windows.Forms.SelectionMode.None
+        Me.SecondListBox.SelectionMode = System.Windows.Forms.SelectionMode.MultiExtended
         Me.SecondListBox.Size = New System.Drawing.Size(180, 116)
         Me.SecondListBox.TabIndex = 1
         '

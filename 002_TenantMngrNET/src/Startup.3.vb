@@ -17,7 +17,7 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
         End Set
     End Property
 
-    Private Sub HandleMenuItemClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleMenuItemClick(ByVal sender As Object, ByVal e As EventArgs) Handles DotNetBarManager1.ItemClick
         Try
             ' A sender that is not a BaseItem throws here and is logged by the Catch.
             Dim item As BaseItem = DirectCast(sender, BaseItem)
@@ -421,7 +421,7 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
         End Try
     End Sub
 
-    Private Sub OpenWebsite(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub OpenWebsite(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles VisitSite.LinkClicked
         Try
             Process.Start(StringResolver.GetString(-780212206), StringResolver.GetString(-780214806))
         Catch ex As Exception
@@ -636,7 +636,7 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
 
 #Region "To Do List Treeview"
 
-    Private Sub OnRemoveAllItemsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnRemoveAllItemsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondConfirmButton.Click
         Try
             ' The access check runs before the confirmation prompt, so a refused user is never
             ' asked.
@@ -647,7 +647,8 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
                 'Start DataGrid Loop
                 For Index = 0 To SixthListBox.Items.Count - 1
                     'the record number
-                    work = StringResolver.GetString(-780217869)
+                    work = StringResolver.GetString(-780217869) & StringResolver.GetString(-780217949) & SixthListBox.Items(Index).ToString
+                    If OleDbHelper.ExecuteNonQuery(work) = -1 Then Exit Sub
                     work = StringResolver.GetString(-780217963)
                     work = work & StringResolver.GetString(-780217949) & SixthListBox.Items(Index).ToString
 
@@ -665,7 +666,7 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
 #End Region
 
 
-    Private Sub OnExpiryLinkClick(ByVal sender As System.Object, ByVal e As LinkLabelLinkClickedEventArgs)
+    Private Sub OnExpiryLinkClick(ByVal sender As System.Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles DateLink1.LinkClicked, DateLink2.LinkClicked, DateLink3.LinkClicked
         Try
             Dim linkctrl As LinkLabel = CType(sender, LinkLabel)
             Select Case CStr(linkctrl.Tag)
@@ -680,7 +681,7 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
         End Try
     End Sub
 
-    Private Sub OnDeleteSelectedDatesClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnDeleteSelectedDatesClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfirmButton.Click
         Try
             If Not LicenseChecker.CheckHostAccess(StringResolver.GetString(-780207376), True) Then Exit Sub
             If (MsgBox(StringResolver.GetString(-780217926), MsgBoxStyle.YesNo Or MsgBoxStyle.Question, StringResolver.GetString(-780217885)) = MsgBoxResult.Yes) Then
@@ -691,7 +692,7 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
                 'Start DataGrid Loop
                 For Index = 0 To SecondListBox.SelectedItems.Count - 1
                     'Get Record to be Inserted
-                    intvar = SecondListBox.Items.IndexOf(SecondListBox.SelectedItems.Item(Index))
+                    intvar = SecondListBox.SelectedIndices.Item(Index)
                     OleDbHelper.ExecuteReader(StringResolver.GetString(-780218105) & FirstListBox.Items(intvar).ToString)
                     If Not AppState.PrimaryReader.IsClosed Then
                         While AppState.PrimaryReader.Read()

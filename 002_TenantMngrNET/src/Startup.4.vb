@@ -3,7 +3,7 @@ Imports DordeTia.Components
 Partial Public Class Startup
     Inherits DevComponents.DotNetBar.Office2007RibbonForm
 
-    Private Sub OpenFloorplan(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenFloorplan(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrigintaFourButton.Click
         'CATEGORY: Property Menu
         Try
             ' When access is denied the form is not shown. Every handler here logs exceptions
@@ -17,7 +17,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub ExitApplication(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ExitApplication(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem15.Click
         'CATEGORY: File Menu
         Try
             Me.Close()
@@ -31,7 +31,7 @@ Partial Public Class Startup
         'open Form to select value choices for system procedures activation and other operational variables
         Try
             If LicenseChecker.CheckHostAccess(StringResolver.GetString(-780207431), True) Then
-                MyProjectHelpers.Forms.ChoicesForm.Show()
+                My.Forms.ChoicesForm.Show()
             End If
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)
@@ -42,13 +42,13 @@ Partial Public Class Startup
         'CATEGORY: File Menu
         'open Form to set up operating procedures
         Try
-            MyProjectHelpers.Forms.SetupProceduresForm.Show()
+            My.Forms.SetupProceduresForm.Show()
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)
         End Try
     End Sub
 
-    Private Sub ProcessMenuCommand(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ProcessMenuCommand(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem1.Click
         'CATEGORY: Tables that set options, category codes and related variables
         Try
             ' Matches on the sender's string form, so each case string must equal that text
@@ -78,7 +78,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub OpenLedgerForm(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenLedgerForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondaryButton.Click
         Try
             If LicenseChecker.CheckHostAccess(StringResolver.GetString(-780207571), True) Then
                 ' The payment form comes from GetInstance, while most other forms use DefInstance.
@@ -89,7 +89,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub OpenAdjustments(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenAdjustments(ByVal sender As Object, ByVal e As System.EventArgs) Handles TertiaryButton.Click
         'CATEGORY: Lease Menu
         'Adjustments form.
         Try
@@ -101,7 +101,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub OpenApplyCharges(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenApplyCharges(ByVal sender As Object, ByVal e As System.EventArgs) Handles QuinaryButton.Click
         'CATEGORY: Lease Menu
         'Apply charges form
         Try
@@ -113,7 +113,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub OpenMonthlyCredit(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenMonthlyCredit(ByVal sender As Object, ByVal e As System.EventArgs) Handles SenaryButton.Click
         'CATEGORY: Lease Menu
         'Monthly credits form
         Try
@@ -125,7 +125,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub ShowSplash(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowSplash(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem4.Click
         'CATEGORY: Help/About
         'About Information
         Try
@@ -138,7 +138,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub OpenViewPayment(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenViewPayment(ByVal sender As Object, ByVal e As System.EventArgs) Handles QuaternaryButton.Click
         'View Check
         Try
             If LicenseChecker.CheckHostAccess(StringResolver.GetString(-780216748), True) Then
@@ -166,7 +166,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub OpenSecurity(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenSecurity(ByVal sender As Object, ByVal e As System.EventArgs) Handles NonaryButton.Click
         'CATEGORY: DB Setup
         'form to define secured users and their security permissions
         Try
@@ -191,7 +191,7 @@ Partial Public Class Startup
         'runs a form: the first of a series of related forms to manage bank account settings
         Try
             If LicenseChecker.CheckHostAccess(StringResolver.GetString(-780207145), True) Then
-                MyProjectHelpers.Forms.BankAccountsForm.Show()
+                My.Forms.BankAccountsForm.Show()
             End If
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)
@@ -212,7 +212,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub ToggleSettingOption(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToggleSettingOption(ByVal sender As Object, ByVal e As System.EventArgs) Handles OctonaryButton.Click
         'CATEGORY: Reports
         Try
             ' The button state is flipped first and then taken as the source of truth. The setting
@@ -227,7 +227,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub OpenMainWindow(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenMainWindow(ByVal sender As Object, ByVal e As System.EventArgs) Handles DenaryButton.Click
         Try
             ' An empty string means the database file was selected without error. The main window
             ' is shown even after an error message.
@@ -241,7 +241,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub RunSyncCheck(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RunSyncCheck(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem9.Click
         Try
             If LicenseChecker.CheckHostAccess(StringResolver.GetString(-780207133), True) Then
                 ' The same selection as OpenMainWindow, but with the second argument True and only
@@ -256,7 +256,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub RunProcessing(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RunProcessing(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackupProperty.Click
         Try
             If LicenseChecker.CheckHostAccess(StringResolver.GetString(-780207119), True) Then
                 BackupDatabase()
@@ -266,7 +266,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub DispatchReport(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DispatchReport(ByVal sender As Object, ByVal e As System.EventArgs) Handles UndenaryButton.Click, DuodenaryButton.Click, TredenaryButton.Click, ButtonItem7.Click, QuindenaryButton.Click, SexdenaryButton.Click, SeptendenaryButton.Click, OctodenaryButton.Click, VigenaryButton.Click, ButtonItem8.Click
         Try
             ' The property is read by late binding, so any sender that has it can use this
             ' handler. A sender without it raises an exception, which is logged below.
@@ -309,13 +309,13 @@ Partial Public Class Startup
 
     Private Sub OpenSummaryForm(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            MyProjectHelpers.Forms.SummaryForm.Show()
+            My.Forms.SummaryForm.Show()
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)
         End Try
     End Sub
 
-    Private Sub OpenRentChange(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenRentChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrigintaOneButton.Click
         'CATEGORY: Tenants Menu
         Try
             RentChange.DefInstance.Show()
@@ -324,7 +324,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub OpenLeaseRenewal(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenLeaseRenewal(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrigintaTwoButton.Click
         'CATEGORY: Menu tenants
         Try
             LeaseRenewal.DefInstance.Show()
@@ -333,7 +333,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub OpenCommentCard(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenCommentCard(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrigintaFiveButton.Click
         Try
             CommentCard.DefInstance.Show()
         Catch ex As Exception
@@ -341,7 +341,32 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub CloseWindow(ByVal sender As Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' Opens the child forms that no other handler opens, one for each of these items.
+    ''' </summary>
+    Private Sub OpenChildForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem5.Click, ButtonItem6.Click, RentRollButton.Click, AddVendorButton.Click, ManageInventoryButton.Click, ManagePOButton.Click, ExportButton.Click
+        Try
+            If sender Is ButtonItem5 Then
+                My.Forms.ManageProperty.Show()
+            ElseIf sender Is ButtonItem6 Then
+                My.Forms.ManageUnits.Show()
+            ElseIf sender Is RentRollButton Then
+                My.Forms.RentRoll.Show()
+            ElseIf sender Is AddVendorButton Then
+                My.Forms.ManageVendor.Show()
+            ElseIf sender Is ManageInventoryButton Then
+                My.Forms.ManageInventory.Show()
+            ElseIf sender Is ManagePOButton Then
+                My.Forms.ManagePurchaseOrder.Show()
+            ElseIf sender Is ExportButton Then
+                My.Forms.Export.Show()
+            End If
+        Catch ex As Exception
+            ErrorLogger.LogException(ex, True)
+        End Try
+    End Sub
+
+    Private Sub CloseWindow(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         'CATEGORY: File Menu
         Try
             Me.Close()
@@ -351,7 +376,7 @@ Partial Public Class Startup
     End Sub
 
 
-    Private Sub RestoreWindow(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RestoreWindow(ByVal sender As Object, ByVal e As System.EventArgs) Handles NotifyIcon1.DoubleClick, DisplayWorkToolsToolStripMenuItem.Click
         'Category: Form Buttons & Context menu
         Try
             ' Visible is set before WindowState so a window hidden to the tray comes back at
@@ -363,13 +388,13 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub RestoreAndOpenForm(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RestoreAndOpenForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles ViewRemindersToolStripMenuItem.Click
         Try
             ' The main window is made visible and normal before the lease form is shown, so that
             ' form does not open over a hidden or minimized window.
             Me.Visible = True
             Me.WindowState = FormWindowState.Normal
-            MyProjectHelpers.Forms.LeaseForm.Show()
+            My.Forms.ReminderForm.Show()
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)
         End Try

@@ -21,8 +21,8 @@ Partial Public Class Startup
             OleDbHelper.ExecuteReader(StringResolver.GetString(-780216555))
             If Not AppState.PrimaryReader.IsClosed Then
                 Do While AppState.PrimaryReader.Read
-                    Days = CInt(DateDiff(DateInterval.Day, CDate(AppState.PrimaryReader.Item("StartDate").ToString), Now))
-                    If Days > 0 Then
+                    If CInt(DateDiff(DateInterval.Day, CDate(AppState.PrimaryReader.Item("StartDate").ToString), Now)) > Days Then
+                        Days = CInt(DateDiff(DateInterval.Day, CDate(AppState.PrimaryReader.Item("StartDate").ToString), Now))
                         Lateit = True
                         NextDate = AppState.PrimaryReader.Item("StartDate").ToString
                     End If
@@ -36,6 +36,7 @@ Partial Public Class Startup
                     OleDbHelper.ExecuteReader(StringResolver.GetString(-780216526) + Format(DateAdd(DateInterval.Day, DateCount, CDate(NextDate)), "yyyy/M/d") + StringResolver.GetString(-780217111))
                     If Not AppState.PrimaryReader.IsClosed Then
                         Do While AppState.PrimaryReader.Read
+                            conditionlate = False
                             OleDbHelper.ExecuteSecondaryReader(StringResolver.GetString(-780217103) + AppState.PrimaryReader.Item("TenantID").ToString + StringResolver.GetString(-780217229) + Format(DateAdd(DateInterval.Day, DateCount, CDate(NextDate)), "yyyy/M/d") + StringResolver.GetString(-780217321) + Format(DateAdd(DateInterval.Day, DateCount, CDate(NextDate)), "yyyy/M/d") + StringResolver.GetString(-780217111))
                             If Not AppState.SecondaryReader.IsClosed Then
 
@@ -78,7 +79,7 @@ Partial Public Class Startup
                                 Case StringResolver.GetString(-780227646)
                                     DueDate = DateAdd(DateInterval.Year, 1, CDate(AppState.PrimaryReader.Item(StringResolver.GetString(-780227998)).ToString))
                             End Select
-                            If DateDiff(DateInterval.Day, DueDate, CDate(AppState.PrimaryReader.Item(StringResolver.GetString(-780227998)).ToString)) < 0 Then
+                            If DateDiff(DateInterval.Day, DueDate, CDate(AppState.PrimaryReader.Item(StringResolver.GetString(-780227998)).ToString)) > 0 Then
                                 DueDate = New Date(1970, 1, 1)
                             End If
                             ChecklateStart = StringResolver.GetString(-780227625) + Format(DueDate, "yyyy/M/d") + StringResolver.GetString(-780227707) + AppState.PrimaryReader.Item(StringResolver.GetString(-780227688)).ToString
@@ -128,7 +129,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub OpenHelpFile(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OpenHelpFile(ByVal sender As Object, ByVal e As EventArgs) Handles HelpButton1.Click
         Try
             Process.Start(Application.StartupPath & StringResolver.GetString(-780228259))
         Catch ex As Exception
@@ -153,7 +154,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub OpenSelectedReport(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OpenSelectedReport(ByVal sender As Object, ByVal e As EventArgs) Handles PrintForm.Click
         Try
             My.Forms.ShowReports.LoadReports(Application.StartupPath & "\Docs\" & GetFormFileBox().SelectedItem.ToString & ".mdb", GetUnitIdCombo().Items(GetUnitNameCombo().SelectedIndex).ToString, GetPropertyIdCombo().Items(GetPropertyNameCombo().SelectedIndex).ToString)
             My.Forms.ShowReports.Show()
@@ -162,7 +163,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub LoadTenantList(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub LoadTenantList(ByVal sender As Object, ByVal e As EventArgs) Handles PropertyNameCombo.SelectedIndexChanged
         Try
             GetUnitNameCombo().Items.Clear()
             GetUnitIdCombo().Items.Clear()
@@ -186,7 +187,7 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub OpenUserGuide(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OpenUserGuide(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem3.Click
         Try
             Process.Start(Application.StartupPath & StringResolver.GetString(-780226840))
         Catch ex As Exception
@@ -196,7 +197,7 @@ Partial Public Class Startup
 
     Private Sub ShowAboutForm(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            My.Forms.AboutForm.Show()
+            Splash.DefInst.Show()
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)
         End Try
@@ -217,11 +218,11 @@ Partial Public Class Startup
         End Try
     End Sub
 
-    Private Sub ShowSpecialForm(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ShowSpecialForm(ByVal sender As Object, ByVal e As EventArgs) Handles ManageCorrectiveButton.Click
         Try
             Select Case sender.Name.ToString
                 Case StringResolver.GetString(-780218949)
-                    My.Forms.SpecialForm.Show()
+                    My.Forms.ManageWorkOrder.Show()
             End Select
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)
