@@ -205,6 +205,16 @@ Partial Friend Class PopupForm
         Timer3.Enabled = False
     End Sub
 
+    ''' <summary>
+    ''' Wired in New. Dragging by the top strip starts only when the popup is movable.
+    ''' </summary>
+    Private Sub Picturebox2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        If blnMovable Then
+            myFormDragging = True
+            myPointClicked = New Point(e.X, e.Y)
+        End If
+    End Sub
+
     Private Sub Picturebox2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox2.MouseUp
         myFormDragging = False
     End Sub

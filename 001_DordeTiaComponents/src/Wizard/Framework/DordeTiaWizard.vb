@@ -163,10 +163,10 @@ Partial Public Class DordeTiaWizard
     End Sub
 
     ''' <summary>
-    ''' Negative indexes are ignored and leave the selection unchanged.
+    ''' Indexes outside the pages are ignored and leave the selection unchanged.
     ''' </summary>
     Friend Sub SelectWizardPage(ByVal index As Integer)
-        If index >= 0 AndAlso index <= _pages.Count Then
+        If index >= 0 AndAlso index < _pages.Count Then
             Me._selectedPage = index
             Dim page As WizardPage = Me._pages.Item(index)
             page.BringToFront()
@@ -918,7 +918,7 @@ Partial Public Class DordeTiaWizard
 
     <System.ComponentModel.Category("WizardAction"), _
     System.ComponentModel.Description("Fires when the Back button is clicked.")> _
-    Public Event Back As EventHandler
+    Public Event Back As WizardEventHandler
 
     <System.ComponentModel.Category("WizardAction"), _
     System.ComponentModel.Description("Fires when the Finish button is clicked.")> _
