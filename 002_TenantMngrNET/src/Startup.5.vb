@@ -145,7 +145,7 @@ Partial Public Class Startup
             GetFormFileBox().SelectedIndex = -1
             Dim Fajlok() As String = Directory.GetFiles(Application.StartupPath & "\Docs\", "*.mdb")
             For Each item As String In Fajlok
-                Dim mappanev() As String = item.Replace(".mdb", String.Empty).Split("\"c)
+                Dim mappanev() As String = item.Replace(".mdb", String.Empty).Split("\"c, "/"c)
                 Dim legutobbimap As Integer = mappanev.GetUpperBound(0)
                 GetFormFileBox().Items.Add(mappanev(legutobbimap))
             Next

@@ -1,0 +1,69 @@
+Imports System.Reflection
+
+Public Class MainWindowTests
+
+    <Fact>
+    Public Sub LicenceCheckRefusesWhenNoKeyIsStored()
+        Ui(Sub()
+               Dim storedKey As String = AppState.Config.ReadValue(StringResolver.GetString(-780211757), False)
+               Assert.Equal(String.Empty, storedKey)
+               AnswerDialog(DialogResult.OK)
+               Assert.Equal(0, LicenseChecker.ValidateActivation(storedKey))
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EncryptorRoundTripsAndRefusesForeignText()
+        Dim secret As String = StringEncryptor.EncryptTripleDes("tenant 42")
+        Assert.NotEqual("tenant 42", secret)
+        Assert.Equal("tenant 42", StringEncryptor.DecryptTripleDes(secret))
+        Assert.Equal(String.Empty, StringEncryptor.DecryptTripleDes("not encrypted"))
+    End Sub
+
+    <Fact>
+    Public Sub RibbonTabsSwitchAndTaskBoxesShow()
+        Ui(Sub()
+               Dim main As Startup = StartMain()
+               main.SecondaryRibbonTab.Checked = True
+               Assert.True(main.SecondaryRibbonTab.Panel.Visible)
+               Assert.False(main.HomeRibbonTab.Panel.Visible)
+               Assert.True(main.FirstTaskBox.Visible)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RibbonButtonOpensItsForm()
+        Ui(Sub()
+               Dim main As Startup = StartMain()
+               main.ButtonItem5.RaiseClick()
+               Dim opened As Form = Array.Find(main.MdiChildren, Function(f) TypeOf f Is ManageProperty)
+               Assert.NotNull(opened)
+               opened.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BalloonToggleFlipsSetting()
+        Ui(Sub()
+               Dim main As Startup = StartMain()
+               Dim before As Boolean = main.OctonaryButton.Checked
+               main.OctonaryButton.RaiseClick()
+               Assert.Equal(Not before, main.OctonaryButton.Checked)
+               Assert.Equal(main.OctonaryButton.Checked, AppState.IsEnabled)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FileListShowsTheDocsFolder()
+        Ui(Sub()
+               Dim docs As String = IO.Path.Combine(Application.StartupPath, "Docs")
+               IO.Directory.CreateDirectory(docs)
+               IO.File.WriteAllText(IO.Path.Combine(docs, "Lease form.mdb"), "")
+               IO.File.WriteAllText(IO.Path.Combine(docs, "notes.txt"), "")
+               Dim main As Startup = StartMain()
+               GetType(Startup).GetMethod("LoadFileList", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(main, Nothing)
+               Assert.Equal(New Object() {"Lease form"}, main.GetFormFileBox().Items.Cast(Of Object)().ToArray())
+           End Sub)
+    End Sub
+
+End Class
