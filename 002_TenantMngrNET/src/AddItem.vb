@@ -22,7 +22,7 @@ Public Class AddItem
             End If
             InventoryName.SelectedIndex = 0
 
-            ' Tag is read as a row index into lstCharges. Zero or more edits that row; a negative
+            ' Tag is read as a row index into ListView1. Zero or more edits that row; a negative
             ' value adds a new line.
             If CInt(Me.Tag) > -1 Then
                 ' Selecting the matching name fires SelectedIndexChanged, which reloads
@@ -30,15 +30,15 @@ Public Class AddItem
                 ' after this loop so they win.
                 For ij1 As Integer = 0 To InventoryName.Items.Count - 1
                     If InventoryName.Items.Item(ij1).ToString = _
-                        PurchaseOrderForm.GetInstance.lstCharges.Items(Me.Tag).Text.ToString Then
+                        PurchaseOrderForm.GetInstance.ListView1.Items(Me.Tag).Text.ToString Then
                         InventoryName.SelectedIndex = ij1
                         Exit For
                     End If
                 Next
-                DescriptionBox.Text = PurchaseOrderForm.GetInstance.lstCharges.Items(Me.Tag).SubItems(1).Text.ToString
-                UnitPriceBox.Text = PurchaseOrderForm.GetInstance.lstCharges.Items(Me.Tag).SubItems(2).Text.ToString
-                QuantityBox.Text = PurchaseOrderForm.GetInstance.lstCharges.Items(Me.Tag).SubItems(3).Text.ToString
-                TotalPriceBox.Text = PurchaseOrderForm.GetInstance.lstCharges.Items(Me.Tag).SubItems(4).Text.ToString
+                DescriptionBox.Text = PurchaseOrderForm.GetInstance.ListView1.Items(Me.Tag).SubItems(1).Text.ToString
+                UnitPriceBox.Text = PurchaseOrderForm.GetInstance.ListView1.Items(Me.Tag).SubItems(2).Text.ToString
+                QuantityBox.Text = PurchaseOrderForm.GetInstance.ListView1.Items(Me.Tag).SubItems(3).Text.ToString
+                TotalPriceBox.Text = PurchaseOrderForm.GetInstance.ListView1.Items(Me.Tag).SubItems(4).Text.ToString
             End If
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)
@@ -56,7 +56,7 @@ Public Class AddItem
         Try
 
             ' The id is taken from InventoryId at the same index as the chosen name.
-            OleDbHelper.ExecuteReader("Select * from Inventory where ItemId = " & _
+            OleDbHelper.ExecuteReader("Select * from Inventory where InventoryId = " & _
                 InventoryId.Items.Item(InventoryName.SelectedIndex).ToString)
             If Not AppState.PrimaryReader.IsClosed Then
                 ' If several rows match, the last one read sets the description and price.
@@ -99,11 +99,11 @@ Public Class AddItem
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         Try
             If CInt(Me.Tag.ToString) > -1 Then
-                PurchaseOrderForm.GetInstance.lstCharges.Items(Me.Tag).Text = InventoryName.SelectedItem.ToString
-                PurchaseOrderForm.GetInstance.lstCharges.Items(Me.Tag).SubItems(1).Text = Me.DescriptionBox.Text
-                PurchaseOrderForm.GetInstance.lstCharges.Items(Me.Tag).SubItems(2).Text = Me.UnitPriceBox.Text
-                PurchaseOrderForm.GetInstance.lstCharges.Items(Me.Tag).SubItems(3).Text = Me.QuantityBox.Text
-                PurchaseOrderForm.GetInstance.lstCharges.Items(Me.Tag).SubItems(4).Text = Me.TotalPriceBox.Text
+                PurchaseOrderForm.GetInstance.ListView1.Items(Me.Tag).Text = InventoryName.SelectedItem.ToString
+                PurchaseOrderForm.GetInstance.ListView1.Items(Me.Tag).SubItems(1).Text = Me.DescriptionBox.Text
+                PurchaseOrderForm.GetInstance.ListView1.Items(Me.Tag).SubItems(2).Text = Me.UnitPriceBox.Text
+                PurchaseOrderForm.GetInstance.ListView1.Items(Me.Tag).SubItems(3).Text = Me.QuantityBox.Text
+                PurchaseOrderForm.GetInstance.ListView1.Items(Me.Tag).SubItems(4).Text = Me.TotalPriceBox.Text
                 Exit Sub
             Else
                 Dim alvItem As New ListViewItem
@@ -112,16 +112,16 @@ Public Class AddItem
                 alvItem.SubItems.Add(UnitPriceBox.Text)
                 alvItem.SubItems.Add(QuantityBox.Text)
                 alvItem.SubItems.Add(TotalPriceBox.Text)
-                PurchaseOrderForm.GetInstance.lstCharges.Items.Add(alvItem)
+                PurchaseOrderForm.GetInstance.ListView1.Items.Add(alvItem)
                 alvItem = Nothing
                 Dim dblTotalInvoice As Decimal = 0
                 ' The sum includes the row just added above.
-                For ij1 As Integer = 0 To PurchaseOrderForm.GetInstance.lstCharges.Items.Count - 1
-                    dblTotalInvoice = dblTotalInvoice + CDec(PurchaseOrderForm.GetInstance.lstCharges.Items(ij1).SubItems(4).Text.ToString)
+                For ij1 As Integer = 0 To PurchaseOrderForm.GetInstance.ListView1.Items.Count - 1
+                    dblTotalInvoice = dblTotalInvoice + CDec(PurchaseOrderForm.GetInstance.ListView1.Items(ij1).SubItems(4).Text.ToString)
                 Next
-                PurchaseOrderForm.GetInstance.txtExpectedBackRent.Text = Format((dblTotalInvoice + _
-                    Val(PurchaseOrderForm.GetInstance.txtFireRent.Text) + Val(PurchaseOrderForm.GetInstance.txtTax.Text) / 100 * _
-                            dblTotalInvoice + Val(PurchaseOrderForm.GetInstance.txtAdditionals.Text)), "#,##0.00")
+                PurchaseOrderForm.GetInstance._AddText_16.Text = Format((dblTotalInvoice + _
+                    Val(PurchaseOrderForm.GetInstance.ShippingText.Text) + Val(PurchaseOrderForm.GetInstance.SalesTaxText.Text) / 100 * _
+                            dblTotalInvoice + Val(PurchaseOrderForm.GetInstance.OtherText.Text)), "#,##0.00")
             End If
             Me.Close()
         Catch ex As Exception

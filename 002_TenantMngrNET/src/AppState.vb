@@ -18,6 +18,12 @@ Module AppState
     'Crea el objeto DataReader para almacenar los datos leídos de la BD
     Public PrimaryReader As OleDbDataReader
     Public SecondaryReader As OleDbDataReader
+    'El DataReader que llena ExecuteReader, con otro nombre
+    Public ReadOnly Property Reader() As OleDbDataReader
+        Get
+            Return PrimaryReader
+        End Get
+    End Property
 
     Public RetryCount As Integer
     Public DatabasePath As String

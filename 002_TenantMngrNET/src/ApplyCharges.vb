@@ -83,7 +83,7 @@ Public Class ApplyCharges
             Dim index As Integer
             For index = 0 To ListView1.Items.Count - 1
                 If ListView1.Items.Item(index).SubItems(2).Text > 0 Then
-                    ListView1.Items.Item(index).SubItems(3).Text = Format(AppState.Balance, "MM/dd/yyyy")
+                    ListView1.Items.Item(index).SubItems(3).Text = Format(AppState.Balance, "#,##0.00")
                 End If
             Next index
             verified = True
@@ -105,7 +105,7 @@ Public Class ApplyCharges
                 If ListView1.Items.Item(index).Checked Then
                     sql = "Update Charges"
                     sql = sql & " SET Amount=" & CDbl(ListView1.Items.Item(index).SubItems(4).Text) & ""
-                    sql = sql & ",ChargeDate= #" & ListView1.Items.Item(index).SubItems(3).Text
+                    sql = sql & ",ChargeDate= #" & ListView1.Items.Item(index).SubItems(3).Text & "#"
                     sql = sql & " WHERE ChargeID=" & ListView1.Items.Item(index).Tag.ToString
                     If OleDbHelper.ExecuteNonQuery(sql) = -1 Then
                         Exit Sub
@@ -115,7 +115,7 @@ Public Class ApplyCharges
                     If IsDate(ListView1.Items.Item(index).SubItems(6).Text) Then
                         sql = sql & ", StepStarted= #" & ListView1.Items.Item(index).SubItems(6).Text & "#"
                     End If
-                    sql = sql & " WHERE FeeID=" & ListView1.Items.Item(index).Tag.ToString
+                    sql = sql & " WHERE FeeID=(SELECT FeeID FROM Charges WHERE ChargeID=" & ListView1.Items.Item(index).Tag.ToString & ")"
                     If OleDbHelper.ExecuteNonQuery(sql) = -1 Then
                         Exit Sub
                     End If
@@ -124,7 +124,7 @@ Public Class ApplyCharges
             If verified Then
                 sql = "Insert into UserActivtyLogs"
                 sql = sql & " Values (#" & Now & "#,'"
-                sql = sql & "','Batch Changed Fees to the following Tenants:" & AppState.MaxRows
+                sql = sql & "','Batch Changed Fees to the following Tenants:" & AppState.MaxRows & "')"
                 If OleDbHelper.ExecuteNonQuery(sql) = -1 Then
                     Exit Sub
                 End If
@@ -149,8 +149,8 @@ Public Class ApplyCharges
                     Dim llvFee As String = AppState.PrimaryReader.Item("FeeName").ToString
                     aItem = New ListViewItem()
                     aItem.Text = llvFee
-                    aItem.SubItems.Add(Format(AppState.PrimaryReader.Item("Amount1"), "MM/dd/yyyy"))
-                    aItem.SubItems.Add(Format(AppState.PrimaryReader.Item("CurrentBalance1"), "MM/dd/yyyy"))
+                    aItem.SubItems.Add(Format(AppState.PrimaryReader.Item("Amount1"), "#,##0.00"))
+                    aItem.SubItems.Add(Format(AppState.PrimaryReader.Item("CurrentBalance1"), "#,##0.00"))
                     aItem.SubItems.Add("0.00")
                     aItem.SubItems.Add("0.00")
                     If Not IsDBNull(AppState.PrimaryReader.Item("Name")) Then

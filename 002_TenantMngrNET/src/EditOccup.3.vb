@@ -23,7 +23,7 @@ Partial Public Class EditOccup
         Try
             Me.Top = 0
             Me.Left = 0
-            If AppState.CanEdit Then
+            If AppState.AllowEdits Then
                 Me.GetCloseButton().Enabled = True
             Else
                 Me.GetCloseButton().Enabled = False

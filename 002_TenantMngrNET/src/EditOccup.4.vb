@@ -22,8 +22,9 @@ Partial Public Class EditOccup
                 Return False
             End If
 
-            'add the occupant record
-            sql = "Insert Into Occupants (TenName, OccupFirstName, OccupLastName, OccupDateAdded) Values ('" & _
+            'add the occupant record, under the tenant picked in the tenant lists
+            sql = "Insert Into Occupants (TenRowNum, TenName, OccupFirstName, OccupLastName, OccupDateAdded) Values (" & _
+            GetOccupantIdComboBox().Items(GetOccupantComboBox().SelectedIndex).ToString & ", '" & _
             GetSsn().Text.Replace("'", "''") & "', '" & FirstName.Text.Replace("'", "''") & "', '" & _
             LastName.Text.Replace("'", "''") & "', '" & _
             now_date & "')"
@@ -112,7 +113,7 @@ Partial Public Class EditOccup
             If OleDbHelper.ExecuteNonQuery(sql) = -1 Then
                 'note problem and exit
                 sql = "Error updating adult, occup row#: " & OccupRowNum
-                OleDbHelper.ExecuteNonQuery(sql)
+                ErrorLogger.LogException(New Exception(sql), True)
                 Return False
             End If
 
@@ -176,7 +177,7 @@ Partial Public Class EditOccup
             ' method still writes the xref lines and returns True.
             If OleDbHelper.ExecuteNonQuery(sql) = -1 Then
                 sql = "Error updating adult, occup row#: " & OccupRowNum
-                OleDbHelper.ExecuteNonQuery(sql)
+                ErrorLogger.LogException(New Exception(sql), True)
             End If
 
             'write xref lines
@@ -205,7 +206,7 @@ Partial Public Class EditOccup
             sql = "Update Tenants Set DataComplete = 0 Where RowNum = " & OccupRowNum
             OleDbHelper.ExecuteNonQuery(sql)
             sql = "Error updating adult, occup row#: " & OccupRowNum
-            OleDbHelper.ExecuteNonQuery(sql)
+            ErrorLogger.LogException(New Exception(sql), True)
             sql = "Delete From Xref Where tablenum = 110 And keyid = " & OccupRowNum
             OleDbHelper.ExecuteNonQuery(sql)
             ErrorLogger.LogException(ex, True)
@@ -383,7 +384,7 @@ Partial Public Class EditOccup
         End Try
     End Function
 
-    Private Sub ConfirmClose(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ConfirmClose(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
         Try
             ' The form closes only on Yes. Any other answer keeps it open, unsaved.
             If MsgBox("Exit without saving?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.Yes Then
@@ -394,15 +395,15 @@ Partial Public Class EditOccup
         End Try
     End Sub
 
-    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         Dim savedRecord As Boolean
         Try
             savedRecord = True
             Dim temp As String = CStr(Me.Tag)
-            ' A Tag of "1m" selects adding a new occupant. Any other Tag, including none, edits
-            ' the row in RecordId.
+            ' No Tag or a Tag of 0 selects adding a new occupant, as Load treats it. Any other Tag
+            ' edits the row in RecordId.
             Select Case temp
-                Case "1m"
+                Case "", "0"
                     savedRecord = SaveNewOccupant()
                 Case Else
                     savedRecord = SaveExistingOccupant()
@@ -410,7 +411,7 @@ Partial Public Class EditOccup
             ' The main list is refreshed and the form closed only on success. On failure the form
             ' stays open with its input intact.
             If savedRecord = True Then
-                MainForm.RefreshTenants()
+                Startup.DefInst.LoadComboBoxes()
                 Me.Close()
             End If
         Catch ex As System.Exception
@@ -522,7 +523,7 @@ Partial Public Class EditOccup
     End Sub
 
     'add date
-    Private Sub AppendTimestampToNotes(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AppendTimestampToNotes(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             ' The stamp goes in front of the existing text, so the newest entry sits at the top,
             ' followed by " - ".

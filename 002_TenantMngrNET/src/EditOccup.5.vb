@@ -4,7 +4,7 @@ Partial Public Class EditOccup
     ''' <summary>
     ''' formats the changed date box so that it does not show a time
     ''' </summary>
-    Private Sub OnSelectedTypeChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSelectedTypeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged, DateTimePicker2.ValueChanged, MoveOut.ValueChanged, MoveIn.ValueChanged, LeaseSigned.ValueChanged
 
 
         Try
@@ -41,7 +41,7 @@ Partial Public Class EditOccup
     ''' <summary>
     ''' when a duration is selected update the end date
     ''' </summary>
-    Private Sub OnDurationTextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDurationTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LeaseTerm.TextChanged
 
         'if a duration and a start date are entered calculate the end date.
 
@@ -62,9 +62,9 @@ Partial Public Class EditOccup
     ''' <summary>
     ''' shows the manage form
     ''' </summary>
-    Private Sub OnManageLinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub OnManageLinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Try
-            MyProjectHelpers.GetForms().GetManageForm().ShowDialog()
+            My.Forms.AdditionalOccupant.ShowDialog()
         Catch errorname As Exception
             ErrorLogger.LogException(errorname, True)
             Exit Sub
@@ -74,7 +74,7 @@ Partial Public Class EditOccup
     ''' <summary>
     ''' shows or hides the ssn
     ''' </summary>
-    Private Sub OnShowPasswordChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnShowPasswordChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasswordChar.CheckedChanged
         Try
 
             If GetCheckBox1().Checked = True Then
@@ -92,7 +92,7 @@ Partial Public Class EditOccup
     ''' <summary>
     ''' reloads the occupant list
     ''' </summary>
-    Private Sub OnReloadClicked(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReloadClicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles PropertyBox.SelectedIndexChanged
         Try
 
             ReloadOccupants()
@@ -160,16 +160,16 @@ Partial Public Class EditOccup
     ''' <summary>
     ''' shows the occupant dialog and reselects the property and occupant
     ''' </summary>
-    Private Sub OnEditOccupantClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnEditOccupantClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
 
             ' Cancel leaves the form and the record unchanged.
             If MsgBox(StringResolver.GetString(-780252349), MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
                 DialogAccepted = False
                 ' The dialog receives this form's Tag, the same key passed later to LoadRecord.
-                MyProjectHelpers.GetForms().GetEditOccupantForm().Tag = Me.Tag
+                My.Forms.MoveTenantIn.Tag = Me.Tag
 
-                MyProjectHelpers.GetForms().GetEditOccupantForm().ShowDialog()
+                My.Forms.MoveTenantIn.ShowDialog()
                 If DialogAccepted = True Then
                     ' While this is set, ReloadOccupants leaves both occupant lists untouched
                     ' during the reselection below.
@@ -213,12 +213,12 @@ Partial Public Class EditOccup
     ''' <summary>
     ''' shows the add occupant dialog and reloads the record
     ''' </summary>
-    Private Sub OnAddOccupantClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnAddOccupantClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
 
             If MsgBox(StringResolver.GetString(-780253038), MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
                 DialogAccepted = False
-                MyProjectHelpers.GetForms().GetAddOccupantForm().ShowDialog()
+                My.Forms.MoveTenantOut.ShowDialog()
                 If DialogAccepted = True Then
                     LoadRecord(Me.Tag.ToString)
                 End If

@@ -71,6 +71,7 @@ Partial Class EditOccup
         Me.SetDateTimePicker2(New System.Windows.Forms.DateTimePicker())
         Me.SetDateTimePicker1(New System.Windows.Forms.DateTimePicker())
         Me.SetComboBox9(New System.Windows.Forms.ComboBox())
+        Me.Employ = New System.Windows.Forms.ComboBox()
         Me.SetTabItem1(New DevComponents.DotNetBar.TabItem(Me._components))
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.SetListView2(New System.Windows.Forms.ListView())

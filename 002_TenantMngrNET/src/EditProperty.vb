@@ -57,7 +57,7 @@ Public Class EditProperty
                 While AppState.PrimaryReader.Read
 
                     PropertyName.Text = AppState.PrimaryReader("PropertyName").ToString
-                    Manager.Text = AppState.PrimaryReader("ManagerPhone").ToString
+                    Manager.Text = AppState.PrimaryReader("Manager").ToString
                     Address.Text = AppState.PrimaryReader("Address").ToString
                     Address2.Text = AppState.PrimaryReader("Address2").ToString
                     City.Text = AppState.PrimaryReader("City").ToString
@@ -187,7 +187,7 @@ Public Class EditProperty
             If SaveRecord() = True Then
 
                 ' The property list is refreshed only after a successful save.
-                PropertyForm.FillPropertyList()
+                My.Forms.ManageProperty.LoadTenants()
 
                 Me.Close()
             End If

@@ -13,6 +13,12 @@ Partial Friend NotInheritable Class EntryEditForm
     Private Shared _isCreating As Boolean
     Private _isDirty As Boolean
 
+    Public Sub New()
+        InitializeComponent()
+        Me.MdiParent = TenantMngr.NET.Startup.DefInst
+        TenantMngr.NET.Startup.DefInst.Show()
+    End Sub
+
     Public Shared Function GetInstance() As EntryEditForm
         If _instance Is Nothing OrElse _instance.IsDisposed Then
             _isCreating = True
@@ -336,7 +342,7 @@ Partial Friend NotInheritable Class EntryEditForm
 
 #Region " Control Events "
 
-    Private Sub OnFilterChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnFilterChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PropertyBox.SelectedIndexChanged
         Try
             RefreshSubItems()
         Catch ex As Exception
@@ -376,7 +382,7 @@ Partial Friend NotInheritable Class EntryEditForm
         End Try
     End Sub
 
-    Private Sub OnCloseClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnCloseClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
         Try
             Me.Close()
         Catch ex As Exception
@@ -384,7 +390,7 @@ Partial Friend NotInheritable Class EntryEditForm
         End Try
     End Sub
 
-    Private Sub OnAppendDateNoteClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnAppendDateNoteClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
             ' Any non-blank text compares greater than the empty string. The separator is added
             ' only when there is earlier text, so the first stamp has no leading separator. Text
@@ -399,7 +405,7 @@ Partial Friend NotInheritable Class EntryEditForm
 
     End Sub
 
-    Private Sub OnAppendDateRemarkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnAppendDateRemarkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             ' Same rule as the work notes: the separator comes only after existing non-blank text.
             If DescIssue.Text.Trim() > String.Empty Then
@@ -412,7 +418,7 @@ Partial Friend NotInheritable Class EntryEditForm
 
     End Sub
 
-    Private Sub OnExportClicked(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnExportClicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintButton.Click
         Try
             ExportRecords()
         Catch ex As Exception
@@ -420,12 +426,12 @@ Partial Friend NotInheritable Class EntryEditForm
         End Try
     End Sub
 
-    Private Sub OnSaveAndCloseClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSaveAndCloseClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         Try
-            ' The form stays open when SaveRecord returns False. After a save, the main form
-            ' reloads around its current record before this form closes.
+            ' The form stays open when SaveRecord returns False. After a save, the work-order list
+            ' reloads with its current filter setting before this form closes.
             If SaveRecord() Then
-                MyProjectHelpers.GetForms().GetMainForm().RefreshRecords(MyProjectHelpers.GetForms().GetMainForm().CurrentRecordId)
+                My.Forms.ManageWorkOrder.LoadOrders(My.Forms.ManageWorkOrder._includeClosed)
                 Me.Close()
             End If
         Catch ex As Exception

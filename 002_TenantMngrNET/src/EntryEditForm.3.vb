@@ -258,7 +258,7 @@ Partial Friend NotInheritable Class EntryEditForm
 #End Region
 
 #Region "Event Procedures"
-    Private Sub OnGenerateIdClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnGenerateIdClick(ByVal sender As Object, ByVal e As EventArgs) Handles GenerateNumberButton.Click
         Dim rnd As Random
         Try
             ' A new Random per click is seeded from the clock, so two clicks in the same tick give
@@ -273,7 +273,7 @@ Partial Friend NotInheritable Class EntryEditForm
         End Try
     End Sub
 
-    Private Sub OnListSelectionChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnListSelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles InventoryNameBox.SelectedIndexChanged
         Try
             If GetInventoryNameBox().SelectedIndex = -1 Then
                 Exit Sub
@@ -302,7 +302,7 @@ Partial Friend NotInheritable Class EntryEditForm
         End Try
     End Sub
 
-    Private Sub OnListMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub OnListMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListView1.MouseDown
         Try
             ShowContextMenu()
         Catch Ex As Exception
@@ -310,7 +310,7 @@ Partial Friend NotInheritable Class EntryEditForm
         End Try
     End Sub
 
-    Private Sub OnSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Try
             If _editingIndex = -1 Then
                 Dim objItem As New ListViewItem
@@ -338,7 +338,7 @@ Partial Friend NotInheritable Class EntryEditForm
         End Try
     End Sub
 
-    Private Sub OnResetClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnResetClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
             ClearFields()
         Catch Ex As Exception

@@ -34,4 +34,128 @@ Partial Friend NotInheritable Class EntryEditForm
     Public WithEvents Label2 As System.Windows.Forms.Label
 #End Region
 
+    Friend Function GetWorkOrderNum() As System.Windows.Forms.TextBox
+        Return WorkOrderNum
+    End Function
+
+    Friend Function GetUnitBox() As System.Windows.Forms.ComboBox
+        Return UnitBox
+    End Function
+
+    Friend Function GetComboBox1() As System.Windows.Forms.ComboBox
+        Return ComboBox1
+    End Function
+
+    Friend Function GetAddText1() As System.Windows.Forms.TextBox
+        Return AddText1
+    End Function
+
+    Friend Function GetCallAssignedTo() As System.Windows.Forms.TextBox
+        Return CallAssignedTo
+    End Function
+
+    Friend Function GetWorkTypeCombo() As System.Windows.Forms.ComboBox
+        Return WorkTypeCombo
+    End Function
+
+    Friend Function GetAddCombo3() As System.Windows.Forms.ComboBox
+        Return AddCombo3
+    End Function
+
+    Friend Function GetAddCombo2() As System.Windows.Forms.ComboBox
+        Return AddCombo2
+    End Function
+
+    Friend Function GetDateCalled() As System.Windows.Forms.DateTimePicker
+        Return DateCalled
+    End Function
+
+    Friend Function GetDateScheduled() As System.Windows.Forms.DateTimePicker
+        Return DateScheduled
+    End Function
+
+    Friend Function GetDtStarted() As System.Windows.Forms.DateTimePicker
+        Return DtStarted
+    End Function
+
+    Friend Function GetDtEnded() As System.Windows.Forms.DateTimePicker
+        Return DtEnded
+    End Function
+
+    Friend Function GetAddText11() As System.Windows.Forms.TextBox
+        Return AddText11
+    End Function
+
+    Friend Function GetAddText12() As System.Windows.Forms.TextBox
+        Return AddText12
+    End Function
+
+    Friend Function GetPrintedCheck() As System.Windows.Forms.CheckBox
+        Return PrintedCheck
+    End Function
+
+    Friend Function GetBillableCheck() As System.Windows.Forms.CheckBox
+        Return BillableCheck
+    End Function
+
+    Friend Function GetWoAmountEdit() As DordeTia.Components.FunctionalityClass.MaskEdit
+        Return WoAmountEdit
+    End Function
+
+    Friend Function GetDescIssue() As System.Windows.Forms.TextBox
+        Return DescIssue
+    End Function
+
+    Friend Function GetCompletedNotes() As System.Windows.Forms.TextBox
+        Return CompletedNotes
+    End Function
+
+    Friend Function GetDtLastPerformed() As System.Windows.Forms.DateTimePicker
+        Return DtLastPerformed
+    End Function
+
+    Friend Function GetDoEveryCombo() As System.Windows.Forms.ComboBox
+        Return DoEveryCombo
+    End Function
+
+    Friend Function GetWorkDone() As System.Windows.Forms.TextBox
+        Return WorkDone
+    End Function
+
+    Friend Function GetListView1() As System.Windows.Forms.ListView
+        Return ListView1
+    End Function
+
+    Friend Function GetEstimatedQuantityEdit() As DordeTia.Components.FunctionalityClass.MaskEdit
+        Return EstimatedQuantityEdit
+    End Function
+
+    Friend Function GetActualQuantityEdit() As DordeTia.Components.FunctionalityClass.MaskEdit
+        Return ActualQuantityEdit
+    End Function
+
+    Friend Function GetUnitPriceEdit() As DordeTia.Components.FunctionalityClass.MaskEdit
+        Return UnitPriceEdit
+    End Function
+
+    Friend Function GetInventoryNameBox() As System.Windows.Forms.ComboBox
+        Return InventoryNameBox
+    End Function
+
+    Friend Function GetActualPriceEdit() As DordeTia.Components.FunctionalityClass.MaskEdit
+        Return ActualPriceEdit
+    End Function
+
+    Friend Function GetEstimatedPriceEdit() As DordeTia.Components.FunctionalityClass.MaskEdit
+        Return EstimatedPriceEdit
+    End Function
+
+    Friend Function GetInventoryIdBox() As System.Windows.Forms.ComboBox
+        Return InventoryIdBox
+    End Function
+
+    Friend Function GetItemDescBox() As System.Windows.Forms.TextBox
+        Return ItemDescBox
+    End Function
+
 End Class

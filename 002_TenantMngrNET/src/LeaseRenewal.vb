@@ -106,9 +106,9 @@ Public Class LeaseRenewal
             ' combobox1 holds Lessee_ID and PropertyIdBox holds Property_ID at the same index
             ' as the visible entries. With nothing selected the index is -1, the lookup
             ' throws, and the Catch logs it.
-            LeaseRenewalsheet.GetReport(Application.StartupPath & "\Leases\LeaseRenewal.rpx", combobox1.Items.Item(UnitNumberBox.SelectedIndex).ToString, PropertyIdBox.Items.Item(PropertyBox.SelectedIndex).ToString)
+            PreviewFile.DefInstance.LoadReportFile(Application.StartupPath & "\Leases\LeaseRenewal.rpx", PropertyIdBox.Items.Item(PropertyBox.SelectedIndex).ToString, combobox1.Items.Item(UnitNumberBox.SelectedIndex).ToString)
 
-            LeaseRenewalsheet.Show()
+            PreviewFile.DefInstance.Show()
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)
         End Try
@@ -328,13 +328,13 @@ Public Class LeaseRenewal
                     ' Dates are only filled when LeaseTerm is above zero. Otherwise the
                     ' pickers keep the values Clear_forms set.
                     If CInt(AppState.PrimaryReader.Item("LeaseTerm")) > 0 Then
-                        OldLeaseStartPicker.Value = IIf(IsDate(AppState.PrimaryReader.Item("ExpireDate")), Format(AppState.PrimaryReader.Item("ExpireDate"), "Short Date"), Format(Now, "Short Date"))
+                        OldLeaseStartPicker.Value = IIf(IsDate(AppState.PrimaryReader.Item("StartDate")), Format(AppState.PrimaryReader.Item("StartDate"), "Short Date"), Format(Now, "Short Date"))
 
                         ' The new start is one month after the stored StartDate. DateAdd
                         ' clamps to month end, so a start on the 31st lands on the last day of
                         ' a shorter month.
                         NewLeaseStartPicker.Value = IIf(IsDate(AppState.PrimaryReader.Item("StartDate")), Format(DateAdd(DateInterval.Month, 1, CDate(AppState.PrimaryReader.Item("StartDate"))), "Short Date"), Format(Now, "Short Date"))
-                        OldLeaseExpirePicker.Value = IIf(IsDate(AppState.PrimaryReader.Item("StartDate").ToString), Format(CDate(AppState.PrimaryReader.Item("StartDate")), "Short Date"), Format(Now, "Short Date"))
+                        OldLeaseExpirePicker.Value = IIf(IsDate(AppState.PrimaryReader.Item("ExpireDate").ToString), Format(CDate(AppState.PrimaryReader.Item("ExpireDate")), "Short Date"), Format(Now, "Short Date"))
                         ' The new expiry is StartDate plus LeaseTerm months. For example, a
                         ' term of 6 gives the same day six months after the start.
                         NewLeaseExpirePicker.Value = IIf(IsDate(AppState.PrimaryReader.Item("StartDate")), Format(DateAdd(DateInterval.Month, CInt(AppState.PrimaryReader.Item("LeaseTerm")), CDate(AppState.PrimaryReader.Item("StartDate"))), "Short Date"), Format(Now, "Short Date"))
@@ -394,7 +394,7 @@ Public Class LeaseRenewal
             SQLstr += " , RentAmt='" & NewRentEdit.Text.Replace("'", "''")
             SQLstr += "' , DepositAmt='" & NewDepositEdit.Text.Replace("'", "''")
             SQLstr += "' , PetDepositAmt='" & NewPetDepositEdit.Text.Replace("'", "''")
-            SQLstr += "' WHERE LeaseID = " & combobox1.Items.Item(UnitNumberBox.SelectedIndex).ToString
+            SQLstr += "' WHERE Lessee_ID = " & combobox1.Items.Item(UnitNumberBox.SelectedIndex).ToString
 
             If OleDbHelper.ExecuteNonQuery(SQLstr) = -1 Then
                 LeaseRenewal_check = False
@@ -405,7 +405,7 @@ Public Class LeaseRenewal
             SQLstr += " RentAmt='" & NewRentEdit.Text.Replace("'", "''")
             SQLstr += "' , DepositAmt='" & NewDepositEdit.Text.Replace("'", "''")
             SQLstr += "' , PetDepositAmt='" & NewPetDepositEdit.Text.Replace("'", "''")
-            SQLstr += "' WHERE LeaseID = " & combobox1.Items.Item(UnitNumberBox.SelectedIndex).ToString
+            SQLstr += "' WHERE Lessee_ID = " & combobox1.Items.Item(UnitNumberBox.SelectedIndex).ToString
 
             If OleDbHelper.ExecuteNonQuery(SQLstr) = -1 Then
                 LeaseRenewal_check = False
@@ -437,7 +437,7 @@ Public Class LeaseRenewal
             ' which is only visible while the box is ticked.
             SQLstr += "' , LeaseApproved = '" & Format(Now, "Short Date")
             SQLstr += "' , LeaseImplement = '" & Format(MonthApplyPicker.Text, "Short Date")
-            SQLstr += "' WHERE LeaseID = " & combobox1.Items.Item(UnitNumberBox.SelectedIndex).ToString
+            SQLstr += "' WHERE Lessee_ID = " & combobox1.Items.Item(UnitNumberBox.SelectedIndex).ToString
 
             If OleDbHelper.ExecuteNonQuery(SQLstr) = -1 Then
                 SaveLeaseRenewal2 = False

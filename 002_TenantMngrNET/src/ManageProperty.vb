@@ -58,9 +58,14 @@ Public Class ManageProperty
                     row = New DataGridViewRow
 
                     link = New DataGridViewLinkCell
-                    link.Value = AppState.PrimaryReader("BuildingType").ToString
+                    link.Value = AppState.PrimaryReader("BuildingName").ToString
                     row.Cells.Add(link)
                     link = Nothing
+
+                    textCol = New DataGridViewTextBoxCell
+                    textCol.Value = AppState.PrimaryReader("BuildingType").ToString
+                    row.Cells.Add(textCol)
+                    textCol = Nothing
 
                     textCol = New DataGridViewTextBoxCell
                     textCol.Value = AppState.PrimaryReader("Address").ToString
@@ -68,12 +73,7 @@ Public Class ManageProperty
                     textCol = Nothing
 
                     textCol = New DataGridViewTextBoxCell
-                    textCol.Value = AppState.PrimaryReader("Type").ToString
-                    row.Cells.Add(textCol)
-                    textCol = Nothing
-
-                    textCol = New DataGridViewTextBoxCell
-                    textCol.Value = AppState.PrimaryReader("BuildingName")
+                    textCol.Value = AppState.PrimaryReader("Type")
                     row.Cells.Add(textCol)
                     textCol = Nothing
 
@@ -130,15 +130,15 @@ Public Class ManageProperty
             ' If the editor is already open, it is brought forward instead of having its Tag
             ' changed.
             For Each frm In Startup.DefInst.MdiChildren
-                If frm Is My.Forms.m_frmCreateNewProperty Then
+                If frm Is My.Forms.m_EditProperty Then
                     MsgBox("Already Open. ", MsgBoxStyle.Information)
                     frm.Show()
                     frm.Focus()
                     Exit Sub
                 End If
             Next
-            frmCreateNewProperty.Tag = sender.CurrentRow.Tag.ToString
-            frmCreateNewProperty.Show()
+            My.Forms.EditProperty.Tag = sender.CurrentRow.Tag.ToString
+            My.Forms.EditProperty.Show()
 
 
         Catch ex As Exception
@@ -163,8 +163,8 @@ Public Class ManageProperty
 
         Try
             ' A Tag of 0 is used for a new property, while clicked rows pass their PropID string.
-            frmCreateNewProperty.Tag = 0
-            frmCreateNewProperty.Show()
+            My.Forms.EditProperty.Tag = 0
+            My.Forms.EditProperty.Show()
 
 
         Catch ex As Exception

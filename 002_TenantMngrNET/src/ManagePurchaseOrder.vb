@@ -42,10 +42,10 @@ Public Class ManagePurchaseOrder
                     custid = Nothing
 
                     custname = String.Empty
-                    OleDbHelper.ExecuteSecondaryReader("SELECT strCustName FROM tblCustomer WHERE strID = " & AppState.PrimaryReader("Amount").ToString)
+                    OleDbHelper.ExecuteSecondaryReader("SELECT strCustName FROM tblCustomer WHERE strID = " & AppState.PrimaryReader("Customer ID").ToString)
                     If Not AppState.SecondaryReader.IsClosed() Then
                         While AppState.SecondaryReader.Read
-                            custname = AppState.SecondaryReader("Customer").ToString()
+                            custname = AppState.SecondaryReader("strCustName").ToString()
                         End While
                         AppState.SecondaryReader.Close()
                     End If

@@ -140,7 +140,7 @@ Public Class ManageWorkOrder
 
                     'add a text cell (Called date)
                     _textCell = New DataGridViewTextBoxCell()
-                    _textCell.Value = Format(CDate(AppState.PrimaryReader("DateCalled").ToString()), "MM/dd/yyyy")
+                    _textCell.Value = Format(CDate(AppState.PrimaryReader("Called").ToString()), "MM/dd/yyyy")
                     dgl.Cells.Add(_textCell)
                     _textCell = Nothing
 

@@ -26,12 +26,12 @@ Public Class MoveTenantIn
             ' This keeps the six prefills below from recomputing a total after every single field.
             DoSelect = True
 
-            RentDue.Text = Format(EditOccup.DefInstance._rentAmount, "##,###.##")
-            RentPaid.Text = Format(EditOccup.DefInstance._balanceDue, "##,###.##")
-            DepositDue.Text = Format(EditOccup.DefInstance._depositAmount, "##,###.##")
-            DepositPaid.Text = Format(EditOccup.DefInstance._prepaidAmount, "##,###.##")
-            OtherDue.Text = Format(EditOccup.DefInstance._feeAmount, "##,###.##")
-            OtherPaid.Text = Format(EditOccup.DefInstance._lateFee, "##,###.##")
+            RentDue.Text = Format(EditOccup.DefInstance._rentAmount, "##,##0.00")
+            RentPaid.Text = Format(EditOccup.DefInstance._balanceDue, "##,##0.00")
+            DepositDue.Text = Format(EditOccup.DefInstance._depositAmount, "##,##0.00")
+            DepositPaid.Text = Format(EditOccup.DefInstance._prepaidAmount, "##,##0.00")
+            OtherDue.Text = Format(EditOccup.DefInstance._feeAmount, "##,##0.00")
+            OtherPaid.Text = Format(EditOccup.DefInstance._lateFee, "##,##0.00")
 
             DoSelect = False
 

@@ -55,7 +55,7 @@ Public Class MoveTenantOut
             Me.TotalPaid.Text = "0.00"
             ' Each row read overwrites Amount and TotalPaid. With the DESC order, the values left
             ' are from the earliest DoneDate row. With no rows, Amount keeps its current text.
-            Dim strSQL As String = "SELECT * FROM AdvPayment WHERE TenantID=" & MyOccupID.ToString & " AND OccupID=" & MyTenantID.ToString & _
+            Dim strSQL As String = "SELECT * FROM AdvPayment WHERE TenantID=" & MyTenantID.ToString & " AND OccupID=" & MyOccupID.ToString & _
                                   " ORDER BY DoneDate DESC"
             Call OleDbHelper.ExecuteReader(strSQL)
             ' All queries share AppState.PrimaryReader. Each block closes it before the next query
@@ -67,7 +67,7 @@ Public Class MoveTenantOut
                 Loop
                 AppState.PrimaryReader.Close()
             End If
-            strSQL = "SELECT * FROM Occupation WHERE TenantID=" & MyOccupID.ToString & " AND OccupID=" & MyTenantID.ToString
+            strSQL = "SELECT * FROM Occupation WHERE TenantID=" & MyTenantID.ToString & " AND OccupID=" & MyOccupID.ToString
             Call OleDbHelper.ExecuteReader(strSQL)
             If AppState.PrimaryReader.IsClosed = False Then
                 Do While AppState.PrimaryReader.Read
@@ -82,7 +82,7 @@ Public Class MoveTenantOut
 
             ' This query has no ORDER BY, so which row supplies RecentBal follows the database's
             ' row order.
-            strSQL = "SELECT * FROM AdvPayment WHERE TenantID=" & MyOccupID.ToString & " AND OccupID=" & MyTenantID.ToString
+            strSQL = "SELECT * FROM AdvPayment WHERE TenantID=" & MyTenantID.ToString & " AND OccupID=" & MyOccupID.ToString
             Call OleDbHelper.ExecuteReader(strSQL)
             If AppState.PrimaryReader.IsClosed = False Then
                 Do While AppState.PrimaryReader.Read

@@ -31,4 +31,17 @@ Partial Friend NotInheritable Class PaymentForm
         TenantMngr.NET.Startup.DefInst.Show()
     End Sub
 
+    ''' <summary>
+    ''' The shared instance Startup's OpenLedgerForm shows, built again once closed (the default-instance
+    ''' fields above are the ones Adjustments' DefInstance uses).
+    ''' </summary>
+    Public Shared Function GetInstance() As PaymentForm
+        If m_vb6FormDefInstance Is Nothing OrElse m_vb6FormDefInstance.IsDisposed Then
+            m_InitializingDefInstance = True
+            m_vb6FormDefInstance = New PaymentForm()
+            m_InitializingDefInstance = False
+        End If
+        Return m_vb6FormDefInstance
+    End Function
+
 End Class

@@ -460,8 +460,8 @@ Friend NotInheritable Class PurchaseOrderForm
     ''' </summary>
     Friend Sub OpenVendorDialog()
         Try
-            MyProjectHelpers.Forms.VendorNameAddForm.Tag = "Updating"
-            MyProjectHelpers.Forms.VendorNameAddForm.ShowDialog()
+            My.Forms.AddItem.Tag = "Updating"
+            My.Forms.AddItem.ShowDialog()
 
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)
@@ -481,8 +481,8 @@ Friend NotInheritable Class PurchaseOrderForm
                 End If
             Next
             If itemSelected > -1 Then
-                MyProjectHelpers.Forms.VendorNameAddForm.Tag = itemSelected
-                MyProjectHelpers.Forms.VendorNameAddForm.ShowDialog()
+                My.Forms.AddItem.Tag = itemSelected
+                My.Forms.AddItem.ShowDialog()
             End If
 
         Catch ex As Exception
@@ -521,8 +521,9 @@ Friend NotInheritable Class PurchaseOrderForm
 #End Region
 
     ''' <summary>
-    ''' Totals column 4 of every row plus shipping and other; sales tax is not added. Rows 40.00 and
-    ''' 60.00 with shipping 10 and other 0 show 110.00. Empty charge text makes CDec throw.
+    ''' Totals column 4 of every row plus shipping, other and the sales tax percentage of the rows, as
+    ''' initUpdateForm does. Rows 40.00 and 60.00 with shipping 10, other 0 and tax 5 show 115.00.
+    ''' Empty charge text makes CDec throw.
     ''' </summary>
     Private Sub QTAE_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles OtherText.LostFocus, ShippingText.LostFocus
         Dim amountvalue As Decimal
@@ -533,7 +534,7 @@ Friend NotInheritable Class PurchaseOrderForm
                 amountvalue += CDec(ListView1.Items(i).SubItems(4).Text) ' loop for item total
             Next
 
-            _AddText_16.Text = Format(amountvalue + CDec(ShippingText.Text) + CDec(OtherText.Text), "0.00")
+            _AddText_16.Text = Format(amountvalue + CDec(ShippingText.Text) + CDec(OtherText.Text) + amountvalue * (CDec(SalesTaxText.Text) / 100), "0.00")
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)
         End Try

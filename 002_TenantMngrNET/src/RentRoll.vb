@@ -40,7 +40,7 @@ Public Class RentRoll
             If AppState.PrimaryReader.IsClosed = False Then
                 Do While AppState.PrimaryReader.Read
                     RowCount += 1
-                    If CInt(AppState.PrimaryReader("Vacant").ToString) = 1 Then
+                    If CInt(AppState.PrimaryReader("Vacant").ToString) <> 1 Then
                         Occupied += 1
                     End If
 

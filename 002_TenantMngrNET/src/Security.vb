@@ -148,7 +148,7 @@ Public Class Security
             End If
 
             For tmp = ListBox3.Items.Count - 1 To 0 Step -1
-                If InStr(1, tmpModuleList, ListBox3.Items(tmp).ToString, CompareMethod.Text) > 0 Then
+                If InStr(1, "," & tmpModuleList, "," & ListBox3.Items(tmp).ToString & ",", CompareMethod.Text) > 0 Then
                     Me.ListBox4.Items.Add(ListBox3.Items(tmp))
                     ListBox3.Items.RemoveAt(tmp)
                 End If

@@ -156,8 +156,8 @@ Partial Public Class Startup
 
     Private Sub OpenSelectedReport(ByVal sender As Object, ByVal e As EventArgs) Handles PrintForm.Click
         Try
-            My.Forms.ShowReports.LoadReports(Application.StartupPath & "\Docs\" & GetFormFileBox().SelectedItem.ToString & ".mdb", GetUnitIdCombo().Items(GetUnitNameCombo().SelectedIndex).ToString, GetPropertyIdCombo().Items(GetPropertyNameCombo().SelectedIndex).ToString)
-            My.Forms.ShowReports.Show()
+            PreviewFile.DefInstance.LoadReportFile(Application.StartupPath & "\Docs\" & GetFormFileBox().SelectedItem.ToString & ".mdb", GetPropertyIdCombo().Items(GetPropertyNameCombo().SelectedIndex).ToString, GetUnitIdCombo().Items(GetUnitNameCombo().SelectedIndex).ToString)
+            PreviewFile.DefInstance.Show()
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)
         End Try

@@ -102,6 +102,7 @@ Partial Public Class Unit
         Me.SetPanel3(New System.Windows.Forms.Panel)
         Me.SetPaneCaption2(New DordeTia.Components.AppearanceClass.GradientLabel)
         Me.SetBalloonTip(New DevComponents.DotNetBar.BalloonTip)
+        Me.ListView1 = New System.Windows.Forms.ListView
         Me.GetTabControl().SuspendLayout()
         Me.GetTabPage1().SuspendLayout()
         Me.GetPanel1().SuspendLayout()
@@ -1183,6 +1184,7 @@ Partial Public Class Unit
         'Panel8
         '
         Me.GetConfigPanel().Controls.Add(Me.GetBillCodeList())
+        Me.GetConfigPanel().Controls.Add(Me.GetDashboardList())
         Me.GetConfigPanel().Dock = System.Windows.Forms.DockStyle.Fill
         Me.GetConfigPanel().Location = New System.Drawing.Point(3, 3)
         Me.GetConfigPanel().Name = "Panel8"
@@ -1196,6 +1198,12 @@ Partial Public Class Unit
         Me.GetBillCodeList().Name = "lbBillCodes"
         Me.GetBillCodeList().Size = New System.Drawing.Size(496, 160)
         Me.GetBillCodeList().TabIndex = 1
+        '
+        'ListView1
+        '
+        Me.GetDashboardList().Location = New System.Drawing.Point(11, 185)
+        Me.GetDashboardList().Size = New System.Drawing.Size(496, 160)
+        Me.GetDashboardList().View = System.Windows.Forms.View.List
         '
         'cbBillCodes
         '

@@ -31,7 +31,7 @@ Partial Public Class Unit
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub HandleRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView2.DoubleClick
         Try
 
             ShowIncludeInfo()
@@ -40,7 +40,7 @@ Partial Public Class Unit
             ErrorLogger.LogException(ex, True)
         End Try
     End Sub
-    Private Sub OnCloseClick(ByVal i_Sender As System.Object, ByVal i_e As System.EventArgs)
+    Private Sub OnCloseClick(ByVal i_Sender As System.Object, ByVal i_e As System.EventArgs) Handles Close_Button.Click
         Try
 
             If MsgBox(StringResolver.GetString(-780267607), vbYesNo + vbQuestion) = vbNo Then Exit Sub
@@ -50,17 +50,17 @@ Partial Public Class Unit
             ErrorLogger.LogException(ex, True)
         End Try
     End Sub
-    Private Sub OnSaveClick(ByVal i_Sender As System.Object, ByVal i_e As System.EventArgs)
+    Private Sub OnSaveClick(ByVal i_Sender As System.Object, ByVal i_e As System.EventArgs) Handles Save_Button.Click
         Try
             If SaveUnit() = True Then
-                MyProjectHelpers.Forms.SearchComplx.fillList()
+                My.Forms.ManageUnits.LoadUnits()
                 Me.Close()
             End If
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)
         End Try
     End Sub
-    Private Sub OnPopulateClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnPopulateClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Floorplan.SelectedIndexChanged
 
         Try
             If _initialized Then Exit Sub

@@ -64,7 +64,7 @@ Friend Class VendorForm
             End If
 
             Call LoadCombos()
-            If Trim(VendorForm.GetInstance.Tag.ToString) <> "Add" Then
+            If Trim(VendorForm.GetInstance.Tag.ToString) <> "0" Then
                 VendID = CInt(VendorForm.GetInstance.Tag)
                 Call LoadVend(Trim(VendorForm.GetInstance.Tag.ToString))
                 VendorForm.GetInstance.Text = "Edit Vendor  "

@@ -29,12 +29,12 @@ Public Class dlgCharge
         ' back to the same columns.
         Try
             ' load values for that a selected item.
-            LateCharge.Text = ApplyCharges.DefInstance.GetChargeList.Items(Me._rowIndex).SubItems(3).Text
-            MiscCharge.Text = ApplyCharges.DefInstance.GetChargeList.Items(Me._rowIndex).SubItems(4).Text
+            LateCharge.Text = ApplyCharges.DefInstance.ListView1.Items(Me._rowIndex).SubItems(3).Text
+            MiscCharge.Text = ApplyCharges.DefInstance.ListView1.Items(Me._rowIndex).SubItems(4).Text
             ' Text matching no list entry leaves the combo box with no selection.
-            NoticeText.SelectedItem = ApplyCharges.DefInstance.GetChargeList.Items(Me._rowIndex).SubItems(5).Text
-            If IsDate(ApplyCharges.DefInstance.GetChargeList.Items(_rowIndex).SubItems(6).Text) Then
-                EffDate.Text = ApplyCharges.DefInstance.GetChargeList.Items(Me._rowIndex).SubItems(6).Text
+            NoticeText.SelectedItem = ApplyCharges.DefInstance.ListView1.Items(Me._rowIndex).SubItems(5).Text
+            If IsDate(ApplyCharges.DefInstance.ListView1.Items(_rowIndex).SubItems(6).Text) Then
+                EffDate.Text = ApplyCharges.DefInstance.ListView1.Items(Me._rowIndex).SubItems(6).Text
                 EffDate.Format = DateTimePickerFormat.Short
             Else
                 ' A single-space custom format shows the picker blank when the row has no valid
@@ -62,10 +62,10 @@ Public Class dlgCharge
     Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
         Try
             With Me
-                ApplyCharges.DefInstance.GetChargeList.Items(Me._rowIndex).SubItems(3).Text = LateCharge.Text
-                ApplyCharges.DefInstance.GetChargeList.Items(Me._rowIndex).SubItems(4).Text = MiscCharge.Text
-                ApplyCharges.DefInstance.GetChargeList.Items(Me._rowIndex).SubItems(5).Text = NoticeText.SelectedItem.ToString
-                ApplyCharges.DefInstance.GetChargeList.Items(Me._rowIndex).SubItems(6).Text = EffDate.Text
+                ApplyCharges.DefInstance.ListView1.Items(Me._rowIndex).SubItems(3).Text = LateCharge.Text
+                ApplyCharges.DefInstance.ListView1.Items(Me._rowIndex).SubItems(4).Text = MiscCharge.Text
+                ApplyCharges.DefInstance.ListView1.Items(Me._rowIndex).SubItems(5).Text = NoticeText.SelectedItem.ToString
+                ApplyCharges.DefInstance.ListView1.Items(Me._rowIndex).SubItems(6).Text = EffDate.Text
                 .Close()
             End With
         Catch ex As Exception

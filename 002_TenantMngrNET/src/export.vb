@@ -59,10 +59,8 @@ Public Class Export
                         LineText = "TRANS,," & Format(AppState.PrimaryReader("date"), "MM/dd/yyyy") & ",Journal Entry: " _
                         & Format(AppState.PrimaryReader("date"), "Short Date")
                         sw.WriteLine(LineText)
-                        ' When transType is "1", the amount lands one field earlier than for every
-                        ' other type, because the other line has one more comma.
                         If AppState.PrimaryReader("transType").ToString = "1" Then
-                            LineText = ","","","","",C," & Format(AppState.PrimaryReader("Amount"), "Fixed")
+                            LineText = ","","","","",C,," & Format(AppState.PrimaryReader("Amount"), "Fixed")
                         Else
                             LineText = ","","","","",C,," & Format(AppState.PrimaryReader("Amount"), "Fixed")
                         End If
@@ -70,12 +68,12 @@ Public Class Export
                         ' The housing-code line is written only when hud is not null, so a block
                         ' is five or six lines long.
                         If Not IsDBNull(AppState.PrimaryReader("hud")) Then
-                            LineText = ",,,,,,,," & AppState.PrimaryReader("hud").ToString
+                            LineText = ",,,,,,,,," & AppState.PrimaryReader("hud").ToString
 
                             sw.WriteLine(LineText)
                         End If
 
-                        LineText = ",,,,,,,," & AppState.PrimaryReader("accountname").ToString
+                        LineText = ",,,,,,,,," & AppState.PrimaryReader("accountname").ToString
                         sw.WriteLine(LineText)
                         ' Two comma-only lines close every block.
                         LineText = ",,,,,,,,"

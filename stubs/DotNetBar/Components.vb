@@ -1,0 +1,147 @@
+' Stand-in for DevComponents.DotNetBar (not available here): the bar manager, balloon tips, super
+' tooltips and tab items.
+' The real manager loads its bars and context menus from a definition (DefinitionName) that is not
+' here: ContextMenus and Bars start empty and hold what the program adds to them.
+Namespace DevComponents.DotNetBar
+
+    Public Class DotNetBarManager
+        Inherits System.ComponentModel.Component
+        Implements IItemHost
+
+        Public Sub New(ByVal container As System.ComponentModel.IContainer)
+            container.Add(Me)
+            ContextMenus = New SubItemsCollection(Nothing, Me)
+        End Sub
+
+        ''' <summary>Raised when an item of the context menus (or of their sub items) is clicked; sender is the item.</summary>
+        Public Event ItemClick As EventHandler
+        Public Event ItemTextChanged As EventHandler
+
+        ''' <summary>Popup menus by Name: a ButtonItem whose SubItems are the menu's items.</summary>
+        Public ReadOnly Property ContextMenus As SubItemsCollection
+        Public ReadOnly Property Bars As New BarsCollection()
+        Public ReadOnly Property AutoDispatchShortcuts As New List(Of eShortcut)
+        Public Property DefinitionName As String
+        Public Property ParentForm As Form
+        Public Property Style As eDotNetBarStyle
+        Public Property ShowShortcutKeysInToolTips As Boolean
+        Public Property ThemeAware As Boolean
+        Public Property LeftDockSite As DockSite
+        Public Property RightDockSite As DockSite
+        Public Property TopDockSite As DockSite
+        Public Property BottomDockSite As DockSite
+
+        ''' <summary>A right click on the control pops up the context menu of that name.</summary>
+        Public Sub SetContextMenuEx(ByVal control As Control, ByVal menuName As String)
+            AddHandler control.MouseUp, Sub(s, e)
+                                            Dim menu As PopupItem = TryCast(ContextMenus(menuName), PopupItem)
+                                            If e.Button = MouseButtons.Right AndAlso menu IsNot Nothing Then menu.PopupMenu(control.PointToScreen(e.Location))
+                                        End Sub
+        End Sub
+
+        Friend Sub OnItemClick(ByVal item As BaseItem)
+            RaiseEvent ItemClick(item, EventArgs.Empty)
+        End Sub
+
+        Private Sub ItemChanged(ByVal item As BaseItem) Implements IItemHost.ItemChanged
+        End Sub
+    End Class
+
+    Public Class BarsCollection
+        Inherits System.Collections.ObjectModel.Collection(Of Bar)
+
+        ''' <summary>The bar of that Name, or Nothing.</summary>
+        Default Public Overloads ReadOnly Property Item(ByVal name As String) As Bar
+            Get
+                For Each b As Bar In Me
+                    If b.Name = name Then Return b
+                Next
+                Return Nothing
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>Keeps a caption and a text per control and shows them as the control's tooltip while Enabled.</summary>
+    Public Class BalloonTip
+        Inherits System.ComponentModel.Component
+
+        Private ReadOnly _tip As New ToolTip()
+        Private ReadOnly _captions As New Dictionary(Of Control, String)
+        Private ReadOnly _texts As New Dictionary(Of Control, String)
+        Private _enabled As Boolean = True
+
+        Public Property AlertAnimation As eAlertAnimation
+        Public Property CaptionIcon As Icon
+
+        Public Property Enabled As Boolean
+            Get
+                Return _enabled
+            End Get
+            Set(ByVal value As Boolean)
+                _enabled = value
+                _tip.Active = value
+            End Set
+        End Property
+
+        Public Sub SetBalloonCaption(ByVal control As Control, ByVal caption As String)
+            _captions(control) = caption
+            ShowTip(control)
+        End Sub
+
+        Public Sub SetBalloonText(ByVal control As Control, ByVal text As String)
+            _texts(control) = text
+            ShowTip(control)
+        End Sub
+
+        Private Sub ShowTip(ByVal control As Control)
+            Dim caption As String = Nothing, text As String = Nothing
+            _captions.TryGetValue(control, caption)
+            _texts.TryGetValue(control, text)
+            _tip.SetToolTip(control, If(String.IsNullOrEmpty(caption), text, caption & vbCrLf & text))
+        End Sub
+    End Class
+
+    Public Class SuperTooltipInfo
+        Public Sub New(ByVal headerText As String, ByVal footerText As String, ByVal bodyText As String, ByVal bodyImage As Image, ByVal footerImage As Image, ByVal color As eTooltipColor)
+            Me.HeaderText = headerText
+            Me.FooterText = footerText
+            Me.BodyText = bodyText
+            Me.BodyImage = bodyImage
+            Me.FooterImage = footerImage
+            Me.Color = color
+        End Sub
+        Public Property HeaderText As String
+        Public Property FooterText As String
+        Public Property BodyText As String
+        Public Property BodyImage As Image
+        Public Property FooterImage As Image
+        Public Property Color As eTooltipColor
+    End Class
+
+    Public Class SuperTooltip
+        Inherits System.ComponentModel.Component
+
+        Private ReadOnly _tooltips As New Dictionary(Of BaseItem, SuperTooltipInfo)
+
+        Public Property DefaultFont As Font
+        Public Property DefaultTooltipSettings As SuperTooltipInfo
+        Public Property MinimumTooltipSize As Size
+
+        Public Sub SetSuperTooltip(ByVal item As BaseItem, ByVal info As SuperTooltipInfo)
+            _tooltips(item) = info
+        End Sub
+    End Class
+
+    Public Class TabItem
+        Inherits System.ComponentModel.Component
+
+        Public Sub New(ByVal container As System.ComponentModel.IContainer)
+            container.Add(Me)
+        End Sub
+
+        Public Property AttachedControl As Control
+        Public Property Name As String
+        Public Property Text As String
+    End Class
+
+End Namespace

@@ -1,0 +1,296 @@
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' The tenant jobs: EditOccup (opened as ProcessMenuCommand's Case does), the move-in and move-out
+''' dialogs reached from it, AdditionalOccupant from its link, LeaseRenewal and CommentCard from
+''' their ribbon buttons. Each runs on a database made from the schema, seeded here.
+''' </summary>
+Public Class TenantTests
+
+    Private Shared Function Seed(ByVal ParamArray sql() As String) As String
+        Dim file As String = NewDatabase()
+        Using c As New SqliteConnection("Data Source=" & file)
+            c.Open()
+            For Each s As String In sql
+                Using cmd As New SqliteCommand(s, c)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+        Return file
+    End Function
+
+    Private Shared Function Scalar(ByVal file As String, ByVal sql As String) As String
+        Using c As New SqliteConnection("Data Source=" & file)
+            c.Open()
+            Using cmd As New SqliteCommand(sql, c)
+                Return Convert.ToString(cmd.ExecuteScalar())
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>Runs the action on the dialog of type T once it shows (a form shown with ShowDialog).</summary>
+    Private Shared Sub OnDialog(Of T As Form)(ByVal act As Action(Of T))
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim f As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                   If f Is Nothing Then Return
+                                   timer.Stop()
+                                   Try
+                                       act(f)
+                                   Finally
+                                       If f.Visible Then f.Close()
+                                   End Try
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>EditOccup for the given Tag, as ProcessMenuCommand shows it.</summary>
+    Private Shared Function OpenOccupant(ByVal db As String, ByVal tag As Object) As EditOccup
+        StartMain(db)
+        Dim f As EditOccup = EditOccup.DefInstance
+        f.Tag = tag
+        f.Show()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub SaveNewOccupantUnderTheChosenTenant()
+        Ui(Sub()
+               Dim db As String = Seed("INSERT INTO Tenants (RowNum, DataComplete) VALUES (3, 0)")
+               Dim f As EditOccup = OpenOccupant(db, Nothing)
+               f.FirstName.Text = "Ann"
+               f.LastName.Text = "Lee"
+               f.GetSsn().Text = "Lee household"
+               f.GetIdNumber().Text = "123-45-6789"
+               f.GetOccupantComboBox().Items.Add("Lee")
+               f.GetOccupantIdComboBox().Items.Add("3")
+               f.GetOccupantComboBox().SelectedIndex = 0
+               f.GetListView2().Items.Add(New ListViewItem(New String() {"Tom", "7", "Son"}))
+               f.GetSaveButton().PerformClick()
+               Assert.True(f.IsDisposed)
+               Assert.Equal("3", Scalar(db, "SELECT TenRowNum FROM Occupants WHERE OccupFirstName = 'Ann'"))
+               Assert.Equal("123-45-6789", Scalar(db, "SELECT OccupSSN FROM Occupants WHERE OccupLastName = 'Lee'"))
+               Assert.Equal("1", Scalar(db, "SELECT DataComplete FROM Tenants WHERE RowNum = 3"))
+               Assert.Equal("Tom", Scalar(db, "SELECT value1 FROM Xref WHERE tablenum = 110 AND value2 = 7"))
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveNewOccupantWithoutNamesWritesNothing()
+        Ui(Sub()
+               Dim db As String = Seed()
+               Dim f As EditOccup = OpenOccupant(db, 0)
+               f.FirstName.Text = "Ann"
+               AnswerDialog(DialogResult.OK)
+               f.GetSaveButton().PerformClick()
+               Assert.False(f.IsDisposed)
+               Assert.Equal("0", Scalar(db, "SELECT COUNT(*) FROM Occupants"))
+               f.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveExistingOccupant()
+        Ui(Sub()
+               Dim db As String = Seed("INSERT INTO Occupants (RowNum, TenRowNum, OccupFirstName, OccupLastName) VALUES (8, 3, 'Old', 'Name')")
+               Dim f As EditOccup = OpenOccupant(db, 8)
+               f.FirstName.Text = "Ben"
+               f.LastName.Text = "Cole"
+               f.GetSsn().Text = "Cole household"
+               f.GetSaveButton().PerformClick()
+               Assert.Equal("Ben Cole", Scalar(db, "SELECT OccupFirstName || ' ' || OccupLastName FROM Occupants WHERE RowNum = 8"))
+               Assert.Equal("1", Scalar(db, "SELECT COUNT(*) FROM OccupProfile WHERE OccupRowNum = 8"))
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CancelClosesOnlyWhenConfirmed()
+        Ui(Sub()
+               Dim f As EditOccup = OpenOccupant(Seed(), Nothing)
+               AnswerDialog(DialogResult.No)
+               f.GetCloseButton().PerformClick()
+               Assert.False(f.IsDisposed)
+               AnswerDialog(DialogResult.Yes)
+               f.GetCloseButton().PerformClick()
+               Assert.True(f.IsDisposed)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NotesStampGoesFirst()
+        Ui(Sub()
+               Dim f As EditOccup = OpenOccupant(Seed(), Nothing)
+               f.GetTabControl1().SelectedTab = f.GetTabPage3()
+               f.Notes.Text = "called back"
+               f.GetButton1().PerformClick()
+               Assert.Equal(Format(Now, "MM/dd/yy") & " - called back", f.Notes.Text)
+               f.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DurationSetsTheEndDateClampedToMonthEnd()
+        Ui(Sub()
+               Dim f As EditOccup = OpenOccupant(Seed(), Nothing)
+               f.GetDateTimePicker4().Format = DateTimePickerFormat.Short
+               f.GetDateTimePicker4().Value = New Date(2025, 1, 31)
+               f.GetComboBox11().Items.Add("1")
+               f.GetComboBox11().SelectedIndex = f.GetComboBox11().Items.Count - 1
+               Assert.Equal(New Date(2025, 2, 28), f.GetDateTimePicker3().Value.Date)
+               f.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SsnIsMaskedWhileChecked()
+        Ui(Sub()
+               Dim f As EditOccup = OpenOccupant(Seed(), Nothing)
+               f.GetCheckBox1().Checked = True
+               Assert.Equal("*"c, f.GetSsn().PasswordChar)
+               f.GetCheckBox1().Checked = False
+               Assert.Equal(ChrW(0), f.GetSsn().PasswordChar)
+               f.Close()
+           End Sub)
+    End Sub
+
+    Private Const Property1 As String = "INSERT INTO EstatePropr (OfficialName, DordeTiaID) VALUES ('Elm Court', 1)"
+    Private Const Unit11 As String = "INSERT INTO AppUnit (DordeTiaID, MeterID, UnitID, Unit) VALUES (1, 11, 1, '101')"
+    Private Const Rent11 As String = "INSERT INTO EstateUnits (DordeTiaID, UnitRent, SecDeposit) VALUES (11, 900, 450)"
+
+    <Fact>
+    Public Sub EditOccupancyMovesTheTenantIn()
+        Ui(Sub()
+               Dim db As String = Seed(Property1, Unit11, Rent11, "INSERT INTO RentalLease (DordeTiaID) VALUES (11)",
+                                       "INSERT INTO Person (DordeTiaID) VALUES (5)")
+               Dim f As EditOccup = OpenOccupant(db, 5)
+               AnswerDialog(DialogResult.OK)
+               OnDialog(Of MoveTenantIn)(Sub(m)
+                                             m.PropertyBox.SelectedIndex = 0
+                                             m.UnitBox.SelectedIndex = 0
+                                             m.LeaseTerm.SelectedItem = "12"
+                                             m.Save_Button.PerformClick()
+                                         End Sub)
+               f.GetButton2().PerformClick()
+               Assert.True(f.DialogAccepted)
+               Assert.Equal(11, f.PendingSecondaryId)
+               Assert.Equal("11 7 12", Scalar(db, "SELECT BillingID || ' ' || StatusID || ' ' || LeasePeriod FROM Person WHERE DordeTiaID = 5"))
+               f.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MoveInWritesLeaseDatesAndDues()
+        Ui(Sub()
+               Dim db As String = Seed(Property1, Unit11, Rent11, "INSERT INTO RentalLease (DordeTiaID) VALUES (11)")
+               StartMain(db)
+               Dim m As New MoveTenantIn With {.Tag = 5}
+               m.Show()
+               m.PropertyBox.SelectedIndex = 0
+               m.UnitBox.SelectedIndex = 0
+               m.RentPaid.Text = "300"
+               Assert.Equal("1,350", m.Amount.Text)
+               m.LeaseTerm.SelectedItem = "1"
+               m.LeaseBegins.Value = New Date(2025, 1, 31)
+               m.Save_Button.PerformClick()
+               Assert.Equal("2025-01-31 2025-02-28 1", Scalar(db, "SELECT LeaseBegins || ' ' || LeaseEnds || ' ' || LeasePeriod FROM RentalLease WHERE DordeTiaID = 11"))
+               Assert.Equal("Deposit 450,Rent 900,Rent Paid 300", Scalar(db, "SELECT group_concat(DueType || ' ' || Amount) FROM (SELECT * FROM NewDue WHERE PersonID = 5 ORDER BY DueType)"))
+               EditOccup.DefInstance.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddOccupantShowsTheUnpaidBalance()
+        Ui(Sub()
+               Dim db As String = Seed("INSERT INTO AdvPayment (TenantID, OccupID, DoneDate, Paid, RegBalance) VALUES (6, 8, '2025-01-05', 350, 200)",
+                                       "INSERT INTO Occupation (TenantID, OccupID, RegBalance) VALUES (6, 8, 500)")
+               Dim f As EditOccup = OpenOccupant(db, 8)
+               f.PendingSecondaryId = 6
+               f.GetButton3().Visible = True
+               Dim balance As String = Nothing, paid As String = Nothing
+               AnswerDialog(DialogResult.OK)
+               OnDialog(Of MoveTenantOut)(Sub(m)
+                                              balance = m.Label2.Text
+                                              paid = m.TotalPaid.Text
+                                          End Sub)
+               f.GetButton3().PerformClick()
+               Assert.Contains("$300.00", balance)
+               Assert.Equal("50.00", paid)
+               f.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ManageLinkEditsTheOccupantList()
+        Ui(Sub()
+               Dim f As EditOccup = OpenOccupant(Seed(), Nothing)
+               f.GetListView2().Items.Add(New ListViewItem(New String() {"Tom", "7", "Son"}))
+               OnDialog(Of AdditionalOccupant)(Sub(a)
+                                                   a.OccupantGrid.Rows.Add("Mia", "4", "Daughter")
+                                                   a.Button2.PerformClick()
+                                               End Sub)
+               Dim link As LinkLabel = f.GetLinkLabel1()
+               GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+               Assert.Equal(New String() {"Tom 7 Son", "Mia 4 Daughter"}, f.GetListView2().Items.Cast(Of ListViewItem)().Select(Function(i) String.Join(" ", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToArray())
+               f.Close()
+           End Sub)
+    End Sub
+
+    ''' <summary>LeaseRenewal from its ribbon button, with the one lessee of the one property chosen.</summary>
+    Private Shared Function OpenRenewal(ByVal db As String) As LeaseRenewal
+        Dim main As Startup = StartMain(db)
+        main.TrigintaTwoButton.RaiseClick()
+        Dim r As LeaseRenewal = main.MdiChildren.OfType(Of LeaseRenewal)().Single()
+        r.UnitNumberBox.SelectedIndex = 0
+        Return r
+    End Function
+
+    Private Shared ReadOnly RenewalData() As String = {
+        "INSERT INTO PropertyInfo (Property_Code, Property_ID) VALUES ('Elm', 'P1')",
+        "INSERT INTO MemberInfo (Property_ID, Lessee_ID, First_Name, Last_Name) VALUES ('P1', 21, 'Ann', 'Lee')",
+        "INSERT INTO LeaseInfo (Lessee_ID, LeaseTerm, StartDate, ExpireDate, RentAmt) VALUES (21, 6, '2025-01-31', '2025-07-31', 900)",
+        "INSERT INTO DetailInfo (Lessee_ID, RentAmt, DepositAmt, PetDepositAmt) VALUES (21, 900, 450, 100)"}
+
+    <Fact>
+    Public Sub RenewalDatesFollowTheOldLeaseAndTerm()
+        Ui(Sub()
+               Dim r As LeaseRenewal = OpenRenewal(Seed(RenewalData))
+               Assert.Equal(New Date(2025, 1, 31), r.OldLeaseStartPicker.Value.Date)
+               Assert.Equal(New Date(2025, 7, 31), r.OldLeaseExpirePicker.Value.Date)
+               Assert.Equal(New Date(2025, 2, 28), r.NewLeaseStartPicker.Value.Date)
+               Assert.Equal(New Date(2025, 7, 31), r.NewLeaseExpirePicker.Value.Date)
+               r.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveScheduledRenewal()
+        Ui(Sub()
+               Dim db As String = Seed(RenewalData)
+               Dim r As LeaseRenewal = OpenRenewal(db)
+               r.NewRentEdit.Text = "950"
+               r.ApplyImmediateCheck.Checked = True
+               AnswerDialog(DialogResult.No)
+               r.SaveButton.PerformClick()
+               Assert.Equal("950 950", Scalar(db, "SELECT d.RentAmt || ' ' || l.RentAmt FROM DetailInfo d, LeaseInfo l WHERE d.Lessee_ID = 21 AND l.Lessee_ID = 21"))
+               Assert.Equal(Format(Now, "Short Date"), Scalar(db, "SELECT '' || LeaseApproved FROM DetailInfo WHERE Lessee_ID = 21"))
+               Assert.Equal(-1, r.UnitNumberBox.SelectedIndex)
+               r.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CommentCardFillsTheSurveyLists()
+        Ui(Sub()
+               Dim main As Startup = StartMain(Seed())
+               main.TrigintaFiveButton.RaiseClick()
+               Dim c As CommentCard = main.MdiChildren.OfType(Of CommentCard)().Single()
+               Assert.Equal("Physician", c.TenantType.Items(1))
+               Assert.Equal(7, c.Income.Items.Count)
+               Assert.Equal(11, c.Employ.Items.Count)
+               c.Close()
+           End Sub)
+    End Sub
+
+End Class

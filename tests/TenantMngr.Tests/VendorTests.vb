@@ -1,0 +1,377 @@
+Imports System.Reflection
+
+''' <summary>Vendors, inventory, purchase orders and work orders, each job started from its ribbon button.</summary>
+Public Class VendorTests
+    Implements IDisposable
+
+    Private db As String
+
+    Private Const Vendors As String = "INSERT INTO Vendors (ID, CompanyName, VendorName, Phone, NoteDebt, CurrentDebt) VALUES (1, 'Acme', 'Ann', '555-0101', '0', '12.50'), (2, 'Acme', 'Bob', '555-0102', '0', '0'), (3, 'Zenith', 'Cy', '555-0103', '0', '0')"
+    Private Const Items As String = "INSERT INTO tblInventory (InventoryID, ProductName, Category, Supplier, Description, Quantity) VALUES (1, 'Hammer', 'Tools', 4, 'claw', 1200), (2, 'Hammer', 'Tools', 4, 'sledge', 3)"
+    Private Const Suppliers As String = "INSERT INTO tblSupplier (SupplierID, SupplierName) VALUES (4, 'Hardware Co')"
+    Private Shared ReadOnly Order As String() = {
+        "INSERT INTO tblPurchaseOrder (strPONumber, ""Customer ID"", Amount, dateAdded, dateRequired, Auto_Id) VALUES ('7', 4, 231.5, '2024-03-05', '2024-03-20', 1), ('8', 4, 10, '2024-03-06', '2024-03-21', 2)",
+        "INSERT INTO tblPurchaseOrderItem (strPONumber) VALUES ('7'), ('7'), ('8')",
+        "INSERT INTO tblCustomer (strID, strCustName) VALUES ('4', 'Oak LLC')",
+        "INSERT INTO data_property (propertyid, placeno, year, active, address1, address2, city, state, zip, phone, fax) VALUES (3, 'Oak', 2024, '1', '12 Oak St', '', 'Springfield', 'IL', '62701', '555-0100', '')",
+        "INSERT INTO data_vendor (vendorId, vendorName, active) VALUES (1, 'Acme', '1')",
+        "INSERT INTO data_vendor (vendorId, vendorName, active, vendorPno, vendorAdd1, vendorAdd2, city, state, zip, Description, salesTax, other, shipping, propertyId, shippedVia, Terms, fOB, orderDate, priority, activeFlag) VALUES (7, 'PO-7', '0', 1, '1 Main St', '', 'Springfield', 'IL', '62701', 'Paint', 8.25, 5, 10, 3, 'Net 30', 'Ground', 'Origin', '2024-03-05', 2, 1)",
+        "INSERT INTO data_vendorItem (vendorId, itemId, Description, price, unit, amount) VALUES (7, 'Bolt', 'steel bolt', 50, 2, 100), (7, 'Nut', 'hex nut', 50, 2, 100)",
+        "INSERT INTO data_company (companyName, address1, address2, city, state, zip) VALUES ('Oak Mgmt', '9 Elm St', '', 'Springfield', 'IL', '62701')",
+        "INSERT INTO Inventory (InventoryId, ItemName, Description, Price, Toss) VALUES (1, 'Bolt', 'steel bolt', 50, 1), (2, 'Nut', 'hex nut', 2.5, 2)"}
+    Private Shared ReadOnly WorkOrders As String() = {
+        "INSERT INTO Contacts (ContactID, Company, PropertyID, PropGuid) VALUES (1, 'Oak LLC', 12, 'X')",
+        "INSERT INTO Workorders (WorkOrderID, PropertyID, RoutineCode, Called, DoNotExceed, ClientContactID) VALUES (5, 1, 'Routine A', '2024-03-05', '2024-04-01', 1), (6, 0, 'Routine B', '2024-03-06', '2024-04-02', 1)",
+        "INSERT INTO WorkOrderScope (WorkOrderNumID) VALUES (5), (5), (6)"}
+
+    ' The main window on a new database holding the rows.
+    Private Function Main(ParamArray sql() As String) As Startup
+        db = NewDatabase()
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db)
+            c.Open()
+            For Each s As String In sql
+                Using cmd As New Mono.Data.Sqlite.SqliteCommand(s, c)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+        Return StartMain(db)
+    End Function
+
+    Private Function Ids(ByVal sql As String) As String
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db), cmd As New Mono.Data.Sqlite.SqliteCommand(sql, c)
+            c.Open()
+            Dim r = cmd.ExecuteReader()
+            Dim found As New List(Of String)
+            While r.Read()
+                found.Add(Convert.ToString(r(0)))
+            End While
+            Return String.Join(",", found)
+        End Using
+    End Function
+
+    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {e})
+    End Sub
+
+    ' Clicks the link in the first cell of the row, as the mouse does.
+    Private Shared Sub ClickLink(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(0)
+        Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(0, row))
+    End Sub
+
+    Private Shared Function Row(ByVal grid As DataGridView, ByVal index As Integer) As String()
+        Return grid.Rows(index).Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)).ToArray()
+    End Function
+
+    Private Shared Function Child(Of T As Form)(ByVal main As Startup) As T
+        Return main.MdiChildren.OfType(Of T)().Single()
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui(Sub()
+               For Each f As Form In Startup.DefInst.MdiChildren
+                   f.Close()
+               Next
+           End Sub)
+    End Sub
+
+    ' ---- ManageVendor and VendorForm
+
+    <Fact>
+    Public Sub VendorListShowsEveryVendor()
+        Ui(Sub()
+               Dim m = Main(Vendors)
+               m.AddVendorButton.RaiseClick()
+               Dim f = Child(Of ManageVendor)(m)
+               Assert.Equal(3, f.VendorGrid.Rows.Count)
+               Assert.Equal({"Acme", "Ann", "555-0101", "0", "12.50"}, Row(f.VendorGrid, 0))
+               f.CloseButton.PerformClick()
+               Assert.True(f.IsDisposed)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VendorOpensInVendorFormAndCancels()
+        Ui(Sub()
+               Dim m = Main(Vendors)
+               m.AddVendorButton.RaiseClick()
+               ClickLink(Child(Of ManageVendor)(m).VendorGrid, 2)
+               Dim v = VendorForm.GetInstance()
+               Assert.True(v.Visible)
+               Assert.Equal("3", v.Tag.ToString())
+               Assert.Equal("Edit Vendor  ", v.Text)
+               v.CancelButton.PerformClick()
+               Assert.True(v.IsDisposed)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddVendorOpensANewVendorForm()
+        Ui(Sub()
+               Dim m = Main(Vendors)
+               m.AddVendorButton.RaiseClick()
+               Child(Of ManageVendor)(m).ShowAllButton.PerformClick()
+               Assert.True(VendorForm.GetInstance().Visible)
+               Assert.Equal("New Vendor  ", VendorForm.GetInstance().Text)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteVendorRemovesOnlyThatVendor()
+        Ui(Sub()
+               Dim m = Main(Vendors)
+               m.AddVendorButton.RaiseClick()
+               Dim f = Child(Of ManageVendor)(m)
+               f.VendorGrid.CurrentCell = f.VendorGrid.Rows(1).Cells(0)
+               AnswerDialog(DialogResult.Yes)
+               f.DeleteButton.PerformClick()
+               Assert.Equal("1,3", Ids("SELECT ID FROM Vendors ORDER BY ID"))
+               Assert.Equal(2, f.VendorGrid.Rows.Count)
+           End Sub)
+    End Sub
+
+    ' ---- ManageInventory
+
+    <Fact>
+    Public Sub InventoryListShowsItemsWithTheirSupplier()
+        Ui(Sub()
+               Dim m = Main(Items, Suppliers)
+               m.ManageInventoryButton.RaiseClick()
+               Dim f = Child(Of ManageInventory)(m)
+               Assert.Equal({"Hammer", "Tools", "Hardware Co", "claw", "1,200"}, Row(f.InventoryGrid, 0))
+               Assert.Equal(2, f.InventoryGrid.Rows.Count)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InventoryItemOpensInAccountSetup()
+        Ui(Sub()
+               Dim m = Main(Items, Suppliers)
+               m.ManageInventoryButton.RaiseClick()
+               ClickLink(Child(Of ManageInventory)(m).InventoryGrid, 1)
+               Assert.True(AccountSetup.DefInst.Visible)
+               Assert.Equal("2", AccountSetup.DefInst.Tag)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewInventoryItemOpensAccountSetupEmpty()
+        Ui(Sub()
+               Dim m = Main(Items, Suppliers)
+               m.ManageInventoryButton.RaiseClick()
+               Child(Of ManageInventory)(m).ButtonCenter.PerformClick()
+               Assert.True(AccountSetup.DefInst.Visible)
+               Assert.Equal(0, AccountSetup.DefInst.Tag)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteInventoryRemovesOnlyThatItem()
+        Ui(Sub()
+               Dim m = Main(Items, Suppliers)
+               m.ManageInventoryButton.RaiseClick()
+               Dim f = Child(Of ManageInventory)(m)
+               f.InventoryGrid.CurrentCell = f.InventoryGrid.Rows(0).Cells(0)
+               AnswerDialog(DialogResult.Yes)
+               f.ButtonLeft.PerformClick()
+               Assert.Equal("2", Ids("SELECT InventoryID FROM tblInventory"))
+               Assert.Equal({"Hammer", "Tools", "Hardware Co", "sledge", "3"}, Row(f.InventoryGrid, 0))
+           End Sub)
+    End Sub
+
+    ' ---- ManagePurchaseOrder, PurchaseOrderForm and AddItem
+
+    Private Function OpenOrder() As PurchaseOrderForm
+        Dim m = Main(Order)
+        m.ManagePOButton.RaiseClick()
+        ClickLink(Child(Of ManagePurchaseOrder)(m).DataGridView1, 0)
+        Return Child(Of PurchaseOrderForm)(m)
+    End Function
+
+    <Fact>
+    Public Sub PurchaseOrderListShowsTheCustomerName()
+        Ui(Sub()
+               Dim m = Main(Order)
+               m.ManagePOButton.RaiseClick()
+               Assert.Equal({"7", "4", "Oak LLC", "Mar 5, 2024", "Mar 20, 2024"}, Row(Child(Of ManagePurchaseOrder)(m).DataGridView1, 0))
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CreatePurchaseOrderOpensAFormWithTheLists()
+        Ui(Sub()
+               Dim m = Main(Order)
+               m.ManagePOButton.RaiseClick()
+               Child(Of ManagePurchaseOrder)(m).Button2.PerformClick()
+               Dim f = Child(Of PurchaseOrderForm)(m)
+               Assert.Equal(0, f.Tag)
+               Assert.Equal({"Select a Vendor", "Acme"}, f.VendorNameList.Items.Cast(Of String)().ToArray())
+               Assert.Equal({"Oak (2024)"}, f.PropertyCombo.Items.Cast(Of String)().ToArray())
+               Assert.Equal(0, f.ListView1.Items.Count)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeletePurchaseOrderRemovesItsItemsAndLeavesTheOtherOrder()
+        Ui(Sub()
+               Dim m = Main(Order)
+               m.ManagePOButton.RaiseClick()
+               Dim f = Child(Of ManagePurchaseOrder)(m)
+               f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells(0)
+               AnswerDialog(DialogResult.Yes)
+               f.Button3.PerformClick()
+               Assert.Equal("8", Ids("SELECT strPONumber FROM tblPurchaseOrder"))
+               Assert.Equal("8", Ids("SELECT strPONumber FROM tblPurchaseOrderItem"))
+               Assert.Equal(1, f.DataGridView1.Rows.Count)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OpenPurchaseOrderLoadsItAndTotalsTaxShippingAndOther()
+        Ui(Sub()
+               Dim f = OpenOrder()
+               Assert.Equal("PO-7", f._AddText_8.Text)
+               Assert.Equal("Acme", f.VendorNameList.SelectedItem)
+               Assert.Equal("Oak (2024)", f.PropertyCombo.SelectedItem)
+               Assert.Equal("1 Main St", f._AddText_1.Text)
+               Assert.Equal(2, f.ListView1.Items.Count)
+               ' 200.00 of items, 8.25% tax (16.50), shipping 10 and other 5
+               Assert.Equal("231.50", f._AddText_16.Text)
+               f.Button1.PerformClick()
+               Assert.True(f.IsDisposed)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BalanceCountsTheTaxWhenShippingChanges()
+        Ui(Sub()
+               Dim f = OpenOrder()
+               f.ShippingText.Text = "20"
+               Raise(f.ShippingText, "OnLostFocus", EventArgs.Empty)
+               Assert.Equal("241.50", f._AddText_16.Text)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CopyAndExitShowsTheOrderAsHtml()
+        Ui(Sub()
+               Dim f = OpenOrder()
+               f.Button3.PerformClick()
+               Dim viewer = Application.OpenForms.Cast(Of Form)().Single(Function(w) w.Text = "VendorAddForm")
+               viewer.Close()
+               For Each part In {"<TD><font size='2'>Nut</font></TD>", "Item Total: 200.00", "Sale tax: 16.50", "Order total: 231.50", "Order No: PO-7", "Ship To: Oak", "Bill To: Oak Mgmt", "Vendor: Acme"}
+                   Assert.Contains(part, AppState.ReportFolder)
+               Next
+               Assert.True(f._AddCheck_0.Checked)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ItemListPopsUpTheSharedMenu()
+        Ui(Sub()
+               Dim f = OpenOrder()
+               Dim menus = Startup.DefInst.GetDotNetBarManager1().ContextMenus
+               Dim menu = TryCast(menus("mainmultimenu"), DevComponents.DotNetBar.ButtonItem)
+               If menu Is Nothing Then
+                   menu = New DevComponents.DotNetBar.ButtonItem With {.Name = "mainmultimenu"}
+                   menus.Add(menu)
+               End If
+               menu.Displayed = True
+               Raise(f.ListView1, "OnMouseUp", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
+               Assert.False(menu.Displayed)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ItemDialogRewritesTheSelectedLine()
+        Ui(Sub()
+               Dim f = OpenOrder()
+               f.ListView1.Items(0).Selected = True
+               Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
+               AddHandler timer.Tick, Sub()
+                                          Dim d = Application.OpenForms.OfType(Of AddItem)().FirstOrDefault()
+                                          If d Is Nothing OrElse Not d.Visible Then Return
+                                          timer.Stop()
+                                          d.InventoryName.SelectedIndex = 2
+                                          d.QuantityBox.Text = "3"
+                                          Raise(d.QuantityBox, "OnLostFocus", EventArgs.Empty)
+                                          d.SaveButton.PerformClick()
+                                          d.CloseButton.PerformClick()
+                                      End Sub
+               timer.Start()
+               f.DeleteSelectedItem()
+               Assert.Equal({"Nut", "hex nut", "2.50", "3", "7.50"}, f.ListView1.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text).ToArray())
+           End Sub)
+    End Sub
+
+    ' ---- ManageWorkOrder and EntryEditForm
+
+    <Fact>
+    Public Sub WorkOrderListShowsEveryOrder()
+        Ui(Sub()
+               Dim m = Main(WorkOrders)
+               m.ManageCorrectiveButton.RaiseClick()
+               Dim f = Child(Of ManageWorkOrder)(m)
+               Assert.Equal({"6", "", "Routine B", "03/06/2024", "04/02/2024"}, Row(f.DataGridView1, 0))
+               Assert.Equal({"5", "12  X", "Routine A", "03/05/2024", "04/01/2024"}, Row(f.DataGridView1, 1))
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RoutineFilterKeepsItsOrdersUntilCleared()
+        Ui(Sub()
+               Dim m = Main(WorkOrders)
+               m.ManageCorrectiveButton.RaiseClick()
+               Dim f = Child(Of ManageWorkOrder)(m)
+               f.RoutineFilterCombo.SelectedIndex = 1
+               f.Button4.PerformClick()
+               Assert.Equal("5", Row(f.DataGridView1, 0)(0))
+               Assert.Equal(1, f.DataGridView1.Rows.Count)
+               f.Button5.PerformClick()
+               Assert.Equal(2, f.DataGridView1.Rows.Count)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WorkOrderOpensInTheEditor()
+        Ui(Sub()
+               Dim m = Main(WorkOrders)
+               m.ManageCorrectiveButton.RaiseClick()
+               ClickLink(Child(Of ManageWorkOrder)(m).DataGridView1, 1)
+               Dim e = EntryEditForm.GetInstance()
+               Assert.True(e.Visible)
+               Assert.Equal("5", e.Tag)
+               Assert.False(e.WorkOrderNum.Enabled)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CreateWorkOrderOpensTheEditorForANewOrder()
+        Ui(Sub()
+               Dim m = Main(WorkOrders)
+               m.ManageCorrectiveButton.RaiseClick()
+               Child(Of ManageWorkOrder)(m).Button2.PerformClick()
+               Dim e = EntryEditForm.GetInstance()
+               Assert.Same(m, e.MdiParent)
+               Assert.True(e.Visible)
+               Assert.True(e.WorkOrderNum.Enabled)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteWorkOrderRemovesItsScopeAndLeavesTheOtherOrder()
+        Ui(Sub()
+               Dim m = Main(WorkOrders)
+               m.ManageCorrectiveButton.RaiseClick()
+               Dim f = Child(Of ManageWorkOrder)(m)
+               f.DataGridView1.CurrentCell = f.DataGridView1.Rows(1).Cells(0)
+               AnswerDialog(DialogResult.Yes)
+               f.Button3.PerformClick()
+               Assert.Equal("6", Ids("SELECT WorkOrderID FROM Workorders"))
+               Assert.Equal("6", Ids("SELECT WorkOrderNumID FROM WorkOrderScope"))
+               Assert.Equal(1, f.DataGridView1.Rows.Count)
+           End Sub)
+    End Sub
+
+End Class
