@@ -431,7 +431,7 @@ Public Class MoneyTests
                AppState.LastUpdate = New Date(2024, 3, 10)
                m.ViewRemindersToolStripMenuItem.PerformClick()
                AppState.LastUpdate = Nothing
-               Dim link = My.Forms.ReminderForm.XpReminderBox.Controls("RemLink0")
+               Dim link = Child(Of ReminderForm)(m).XpReminderBox.Controls("RemLink0")
                Assert.Equal("Monthly commission payment pending for April 2024: Click here to make payment", link.Text)
                Assert.Equal("PayCommission", link.Tag)
            End Sub)
@@ -442,7 +442,7 @@ Public Class MoneyTests
         Ui(Sub()
                Dim m = Main()
                m.ViewRemindersToolStripMenuItem.PerformClick()
-               Dim f = My.Forms.ReminderForm
+               Dim f = Child(Of ReminderForm)(m)
                ' The links of pending charges come from saved queries no file holds: the form's own builder adds one.
                GetType(ReminderForm).GetMethod("LoadReminderName", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {1, 2, "Recurring Charges", "ApplyCharges"})
                Dim link = CType(f.XpReminderBox.Controls("RemLink1"), LinkLabel)
