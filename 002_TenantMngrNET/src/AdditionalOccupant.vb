@@ -89,7 +89,9 @@ Public Class AdditionalOccupant
     End Sub
 
     Private Sub DataGridView1_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OccupantGrid.CellValueChanged
-        If Me.OccupantGrid.Columns(e.ColumnIndex).Name = "Age" Then
+        ' An age already stored as an Integer is left alone: setting it again would raise this
+        ' event again without end on a runtime that raises it for an equal value.
+        If Me.OccupantGrid.Columns(e.ColumnIndex).Name = "Age" AndAlso TypeOf Me.OccupantGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value IsNot Integer Then
             If e IsNot Nothing Then
                 If Not Me.OccupantGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value Is Nothing And Not Trim(Me.OccupantGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value.ToString) = String.Empty Then
                     Try

@@ -49,8 +49,9 @@ Public Class CommentCard
             End If
 
 
-            ' Replaces the fixed designer date with the current date.
-            dateneeded.Text = Now.ToString
+            ' Replaces the fixed designer date with the current date (as a value: a picker may refuse
+            ' the text of a date with its time).
+            dateneeded.Value = Now
             ' Load runs once per instance, so the lists are filled only once per form.
             cmbLoad()
         Catch ex As Exception

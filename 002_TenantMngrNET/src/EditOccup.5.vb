@@ -41,7 +41,7 @@ Partial Public Class EditOccup
     ''' <summary>
     ''' when a duration is selected update the end date
     ''' </summary>
-    Private Sub OnDurationTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LeaseTerm.TextChanged
+    Private Sub OnDurationTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LeaseTerm.SelectedIndexChanged
 
         'if a duration and a start date are entered calculate the end date.
 

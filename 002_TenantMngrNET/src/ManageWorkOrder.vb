@@ -16,8 +16,8 @@ Public Class ManageWorkOrder
             Me.Left = 0
             Me.Top = 0
             ' Both pickers start at today, so the default range is a single day.
-            DateCalled.Text = Now.ToString
-            DateTimePicker1.Text = Now.ToString
+            DateCalled.Value = Now
+            DateTimePicker1.Value = Now
             _includeClosed = False
             LoadOrders(_includeClosed)
 

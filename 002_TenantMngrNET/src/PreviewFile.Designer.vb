@@ -107,7 +107,9 @@ Partial Public Class PreviewFile
         'SaveDialogBox
         '
         Me.SaveDialogBox.DefaultExt = StringResolver.GetString(-780232149)
-        Me.SaveDialogBox.Filter = StringResolver.GetString(-780232143)
+        ' The filter is a hidden string: the stand-in's number is not a filter and would stop the form
+        ' being built, so it is set only when it is one.
+        If StringResolver.GetString(-780232143).Contains("|") Then Me.SaveDialogBox.Filter = StringResolver.GetString(-780232143)
         '
         'PreviewBox
         '

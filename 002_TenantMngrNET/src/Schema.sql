@@ -38,7 +38,7 @@ CREATE TABLE Occupants (RowNum INTEGER PRIMARY KEY, TenRowNum INT, TenName TEXT,
 CREATE TABLE OccupProfile (OccupRowNum INT, Profile1 TEXT, Profile2 TEXT, Profile3 TEXT, Profile4 TEXT,
     Profile5 TEXT, Profile6 TEXT, Profile7 TEXT, DateAdded DATETIME, DateChanged DATETIME);
 CREATE TABLE Xref (tablenum INT, keyid INT, value1 TEXT, value2 DOUBLE, value3 TEXT);
-CREATE TABLE Addr_State (Code TEXT);
+CREATE TABLE Addr_State (Code INT);
 
 -- MoveTenantIn (Person also holds export's person_uid and PersonName: Access names ignore case)
 CREATE TABLE EstatePropr (DordeTiaID INTEGER PRIMARY KEY, OfficialName TEXT);

@@ -128,10 +128,11 @@ Namespace DevComponents.DotNetBar
         Private Const TitleHeight As Integer = 17
         Private ReadOnly _views As New List(Of Control)
         Private _dirty As Boolean = True
+        Private _scale As Single = 1.0!
 
         Public Sub New()
             Items = New SubItemsCollection(Nothing, Me)
-            SetStyle(ControlStyles.ResizeRedraw, True)
+            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.SupportsTransparentBackColor, True)
         End Sub
 
         Public ReadOnly Property Items As SubItemsCollection
@@ -159,28 +160,45 @@ Namespace DevComponents.DotNetBar
             MyBase.OnLayout(e)
         End Sub
 
+        ''' <summary>Makes the buttons; when their natural widths do not fit the bar they are narrowed alike.</summary>
         Private Sub BuildViews()
             _dirty = False
             SuspendLayout()
+            Dim natural As Integer = PlaceItems(1.0!)
+            Dim room As Integer = ClientSize.Width - 3
+            For Each item As BaseItem In Items
+                If item.Visible Then room -= 2
+            Next
+            If natural > room AndAlso natural > 0 Then PlaceItems(CSng(Math.Max(room, 1) / natural))
+            ResumeLayout(False)
+            Invalidate()
+        End Sub
+
+        ''' <summary>Places the views of all items with widths times scale; returns the width they take.</summary>
+        Private Function PlaceItems(ByVal scale As Single) As Integer
             For Each v As Control In _views
                 Controls.Remove(v)
                 v.Dispose()
             Next
             _views.Clear()
-            Dim x As Integer = 3
+            _scale = scale
+            Dim x As Integer = 3, total As Integer = 0
             Dim height As Integer = Math.Max(24, ClientSize.Height - TitleHeight - 4)
             For Each item As BaseItem In Items
-                If item.Visible Then x += PlaceItem(item, x, 2, height, True).Width + 2
+                If Not item.Visible Then Continue For
+                Dim w As Integer = PlaceItem(item, x, 2, height, True).Width
+                x += w + 2
+                total += w
             Next
-            ResumeLayout(False)
-            Invalidate()
-        End Sub
+            Return total
+        End Function
 
         ''' <summary>Places the view(s) of the item at x, y and returns the size they take.</summary>
         Private Function PlaceItem(ByVal item As BaseItem, ByVal x As Integer, ByVal y As Integer, ByVal height As Integer, ByVal large As Boolean) As Size
             Dim container As ItemContainer = TryCast(item, ItemContainer)
             If container Is Nothing Then
                 Dim view As Button = ItemViews.MakeButton(item, large, height, Font)
+                view.Width = Math.Max(24, CInt(view.Width * _scale))
                 view.Location = New Point(x, y)
                 Controls.Add(view)
                 _views.Add(view)
@@ -348,7 +366,7 @@ Namespace DevComponents.DotNetBar
 
         ''' <summary>A button for a ribbon bar item: large (picture above the text) or small.</summary>
         Friend Function MakeButton(ByVal item As BaseItem, ByVal large As Boolean, ByVal height As Integer, ByVal font As Font) As Button
-            Dim view As New Button With {.Name = item.Name, .Tag = item, .Text = item.Text, .Image = item.DisplayImage()}
+            Dim view As New Button With {.Name = item.Name, .Tag = item, .Text = item.Text, .Image = item.DisplayImage(), .AutoEllipsis = True}
             Dim textWidth As Integer = TextRenderer.MeasureText(item.Text, font).Width
             If large Then
                 view.TextImageRelation = TextImageRelation.ImageAboveText

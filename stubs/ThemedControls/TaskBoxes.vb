@@ -95,6 +95,13 @@ Namespace SteepValley.Windows.Forms.ThemedControls
             If _collapsed Then Expand() Else Collapse()
         End Sub
 
+        Protected Overrides Sub OnPaintBackground(ByVal e As PaintEventArgs)
+            MyBase.OnPaintBackground(e)
+            Using body As New SolidBrush(ThemeFormat.BodyColor)
+                e.Graphics.FillRectangle(body, ClientRectangle)
+            End Using
+        End Sub
+
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim f As ThemeFormat = ThemeFormat

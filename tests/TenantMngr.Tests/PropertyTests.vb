@@ -5,7 +5,7 @@ Imports Mono.Data.Sqlite
 Public Class PropertyTests
 
     Private Shared Sub Sql(ByVal db As String, ByVal ParamArray statements As String())
-        Using c As New SqliteConnection("Data Source=" & db)
+        Using c As New SqliteConnection("Data Source=" & db & ";Journal Mode=WAL")
             c.Open()
             For Each s As String In statements
                 Using cmd As New SqliteCommand(s, c)
@@ -18,7 +18,7 @@ Public Class PropertyTests
     ''' <summary>Each row of the query as its values joined by "|".</summary>
     Private Shared Function Rows(ByVal db As String, ByVal query As String) As List(Of String)
         Dim found As New List(Of String)
-        Using c As New SqliteConnection("Data Source=" & db)
+        Using c As New SqliteConnection("Data Source=" & db & ";Journal Mode=WAL")
             c.Open()
             Using r As SqliteDataReader = New SqliteCommand(query, c).ExecuteReader()
                 While r.Read()
@@ -146,6 +146,7 @@ Public Class PropertyTests
                Child(Of ManageProperty)(m).AddButton.PerformClick()
                Dim editor As EditProperty = Child(Of EditProperty)(m)
                editor.Comments.Text = "roof done"
+               editor.TabControl1.SelectedTab = editor.TabPage2
                editor.Button1.PerformClick()
                Assert.Equal(Format(Now, "MMM-dd-yyyy") & " - roof done", editor.Comments.Text)
                AnswerDialog(DialogResult.Yes)
@@ -217,11 +218,11 @@ Public Class PropertyTests
                Dim m As Startup = Main(UnitDb())
                m.ButtonItem6.RaiseClick()
                Dim before As Integer = AppState.PageSize
-               AppState.PageSize = 3
+               AppState.PageSize = 2
                AnswerDialog(DialogResult.OK)
                Child(Of ManageUnits)(m).addButton.PerformClick()
                Assert.Null(Child(Of Unit)(m))
-               AppState.PageSize = 0
+               AppState.PageSize = 5
                Child(Of ManageUnits)(m).addButton.PerformClick()
                AppState.PageSize = before
                Assert.Equal(0, CInt(Child(Of Unit)(m).Tag))

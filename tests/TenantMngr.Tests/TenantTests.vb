@@ -21,13 +21,12 @@ Public Class TenantTests
         Return file
     End Function
 
-    Private Shared Function Scalar(ByVal file As String, ByVal sql As String) As String
-        Using c As New SqliteConnection("Data Source=" & file)
-            c.Open()
-            Using cmd As New SqliteCommand(sql, c)
-                Return Convert.ToString(cmd.ExecuteScalar())
-            End Using
-        End Using
+    ''' <summary>The first value of the query's first row, read on the program's own connection.</summary>
+    Private Shared Function Scalar(ByVal sql As String) As String
+        OleDbHelper.ExecuteReader("SELECT (" & sql & ") AS v")
+        Dim value As String = If(AppState.PrimaryReader.Read(), Convert.ToString(AppState.PrimaryReader("v")), "")
+        AppState.PrimaryReader.Close()
+        Return value
     End Function
 
     ''' <summary>Runs the action on the dialog of type T once it shows (a form shown with ShowDialog).</summary>
@@ -58,8 +57,9 @@ Public Class TenantTests
     <Fact>
     Public Sub SaveNewOccupantUnderTheChosenTenant()
         Ui(Sub()
-               Dim db As String = Seed("INSERT INTO Tenants (RowNum, DataComplete) VALUES (3, 0)")
+               Dim db As String = Seed("INSERT INTO Tenants (RowNum, DataComplete) VALUES (3, 0)", "INSERT INTO Addr_State (Code) VALUES (12), (40)")
                Dim f As EditOccup = OpenOccupant(db, Nothing)
+               f.GetComboBox1().SelectedIndex = 1
                f.FirstName.Text = "Ann"
                f.LastName.Text = "Lee"
                f.GetSsn().Text = "Lee household"
@@ -70,10 +70,10 @@ Public Class TenantTests
                f.GetListView2().Items.Add(New ListViewItem(New String() {"Tom", "7", "Son"}))
                f.GetSaveButton().PerformClick()
                Assert.True(f.IsDisposed)
-               Assert.Equal("3", Scalar(db, "SELECT TenRowNum FROM Occupants WHERE OccupFirstName = 'Ann'"))
-               Assert.Equal("123-45-6789", Scalar(db, "SELECT OccupSSN FROM Occupants WHERE OccupLastName = 'Lee'"))
-               Assert.Equal("1", Scalar(db, "SELECT DataComplete FROM Tenants WHERE RowNum = 3"))
-               Assert.Equal("Tom", Scalar(db, "SELECT value1 FROM Xref WHERE tablenum = 110 AND value2 = 7"))
+               Assert.Equal("3 40", Scalar("SELECT TenRowNum || ' ' || OccupAddrSt FROM Occupants WHERE OccupFirstName = 'Ann'"))
+               Assert.Equal("123-45-6789", Scalar("SELECT OccupSSN FROM Occupants WHERE OccupLastName = 'Lee'"))
+               Assert.Equal("1", Scalar("SELECT DataComplete FROM Tenants WHERE RowNum = 3"))
+               Assert.Equal("Tom", Scalar("SELECT value1 FROM Xref WHERE tablenum = 110 AND value2 = 7"))
            End Sub)
     End Sub
 
@@ -86,7 +86,7 @@ Public Class TenantTests
                AnswerDialog(DialogResult.OK)
                f.GetSaveButton().PerformClick()
                Assert.False(f.IsDisposed)
-               Assert.Equal("0", Scalar(db, "SELECT COUNT(*) FROM Occupants"))
+               Assert.Equal("0", Scalar("SELECT COUNT(*) FROM Occupants"))
                f.Close()
            End Sub)
     End Sub
@@ -100,8 +100,8 @@ Public Class TenantTests
                f.LastName.Text = "Cole"
                f.GetSsn().Text = "Cole household"
                f.GetSaveButton().PerformClick()
-               Assert.Equal("Ben Cole", Scalar(db, "SELECT OccupFirstName || ' ' || OccupLastName FROM Occupants WHERE RowNum = 8"))
-               Assert.Equal("1", Scalar(db, "SELECT COUNT(*) FROM OccupProfile WHERE OccupRowNum = 8"))
+               Assert.Equal("Ben Cole", Scalar("SELECT OccupFirstName || ' ' || OccupLastName FROM Occupants WHERE RowNum = 8"))
+               Assert.Equal("1", Scalar("SELECT COUNT(*) FROM OccupProfile WHERE OccupRowNum = 8"))
            End Sub)
     End Sub
 
@@ -134,6 +134,7 @@ Public Class TenantTests
     Public Sub DurationSetsTheEndDateClampedToMonthEnd()
         Ui(Sub()
                Dim f As EditOccup = OpenOccupant(Seed(), Nothing)
+               f.GetTabControl1().SelectedTab = f.GetTabPage5()
                f.GetDateTimePicker4().Format = DateTimePickerFormat.Short
                f.GetDateTimePicker4().Value = New Date(2025, 1, 31)
                f.GetComboBox11().Items.Add("1")
@@ -175,7 +176,7 @@ Public Class TenantTests
                f.GetButton2().PerformClick()
                Assert.True(f.DialogAccepted)
                Assert.Equal(11, f.PendingSecondaryId)
-               Assert.Equal("11 7 12", Scalar(db, "SELECT BillingID || ' ' || StatusID || ' ' || LeasePeriod FROM Person WHERE DordeTiaID = 5"))
+               Assert.Equal("11 7 12", Scalar("SELECT BillingID || ' ' || StatusID || ' ' || LeasePeriod FROM Person WHERE DordeTiaID = 5"))
                f.Close()
            End Sub)
     End Sub
@@ -194,8 +195,8 @@ Public Class TenantTests
                m.LeaseTerm.SelectedItem = "1"
                m.LeaseBegins.Value = New Date(2025, 1, 31)
                m.Save_Button.PerformClick()
-               Assert.Equal("2025-01-31 2025-02-28 1", Scalar(db, "SELECT LeaseBegins || ' ' || LeaseEnds || ' ' || LeasePeriod FROM RentalLease WHERE DordeTiaID = 11"))
-               Assert.Equal("Deposit 450,Rent 900,Rent Paid 300", Scalar(db, "SELECT group_concat(DueType || ' ' || Amount) FROM (SELECT * FROM NewDue WHERE PersonID = 5 ORDER BY DueType)"))
+               Assert.Equal("2025-01-31 2025-02-28 1", Scalar("SELECT LeaseBegins || ' ' || LeaseEnds || ' ' || LeasePeriod FROM RentalLease WHERE DordeTiaID = 11"))
+               Assert.Equal("Deposit 450,Rent 900,Rent Paid 300", Scalar("SELECT group_concat(DueType || ' ' || Amount) FROM (SELECT * FROM NewDue WHERE PersonID = 5 ORDER BY DueType)"))
                EditOccup.DefInstance.Close()
            End Sub)
     End Sub
@@ -273,8 +274,8 @@ Public Class TenantTests
                r.ApplyImmediateCheck.Checked = True
                AnswerDialog(DialogResult.No)
                r.SaveButton.PerformClick()
-               Assert.Equal("950 950", Scalar(db, "SELECT d.RentAmt || ' ' || l.RentAmt FROM DetailInfo d, LeaseInfo l WHERE d.Lessee_ID = 21 AND l.Lessee_ID = 21"))
-               Assert.Equal(Format(Now, "Short Date"), Scalar(db, "SELECT '' || LeaseApproved FROM DetailInfo WHERE Lessee_ID = 21"))
+               Assert.Equal("950 950", Scalar("SELECT d.RentAmt || ' ' || l.RentAmt FROM DetailInfo d, LeaseInfo l WHERE d.Lessee_ID = 21 AND l.Lessee_ID = 21"))
+               Assert.Equal(Today, CDate(Scalar("SELECT '' || LeaseApproved FROM DetailInfo WHERE Lessee_ID = 21")))
                Assert.Equal(-1, r.UnitNumberBox.SelectedIndex)
                r.Close()
            End Sub)

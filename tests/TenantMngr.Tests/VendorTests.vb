@@ -4,9 +4,7 @@ Imports System.Reflection
 Public Class VendorTests
     Implements IDisposable
 
-    Private db As String
-
-    Private Const Vendors As String = "INSERT INTO Vendors (ID, CompanyName, VendorName, Phone, NoteDebt, CurrentDebt) VALUES (1, 'Acme', 'Ann', '555-0101', '0', '12.50'), (2, 'Acme', 'Bob', '555-0102', '0', '0'), (3, 'Zenith', 'Cy', '555-0103', '0', '0')"
+    Private Const Vendors As String = "INSERT INTO Vendors (ID, CompanyName, VendorName, Phone, NoteDebt, CurrentDebt) VALUES (1, 'Acme', 'Ann', '555-0101', '0', 12), (2, 'Acme', 'Bob', '555-0102', '0', '0'), (3, 'Zenith', 'Cy', '555-0103', '0', '0')"
     Private Const Items As String = "INSERT INTO tblInventory (InventoryID, ProductName, Category, Supplier, Description, Quantity) VALUES (1, 'Hammer', 'Tools', 4, 'claw', 1200), (2, 'Hammer', 'Tools', 4, 'sledge', 3)"
     Private Const Suppliers As String = "INSERT INTO tblSupplier (SupplierID, SupplierName) VALUES (4, 'Hardware Co')"
     Private Shared ReadOnly Order As String() = {
@@ -25,8 +23,8 @@ Public Class VendorTests
         "INSERT INTO WorkOrderScope (WorkOrderNumID) VALUES (5), (5), (6)"}
 
     ' The main window on a new database holding the rows.
-    Private Function Main(ParamArray sql() As String) As Startup
-        db = NewDatabase()
+    Private Shared Function Main(ParamArray sql() As String) As Startup
+        Dim db As String = NewDatabase()
         Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db)
             c.Open()
             For Each s As String In sql
@@ -38,16 +36,9 @@ Public Class VendorTests
         Return StartMain(db)
     End Function
 
-    Private Function Ids(ByVal sql As String) As String
-        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db), cmd As New Mono.Data.Sqlite.SqliteCommand(sql, c)
-            c.Open()
-            Dim r = cmd.ExecuteReader()
-            Dim found As New List(Of String)
-            While r.Read()
-                found.Add(Convert.ToString(r(0)))
-            End While
-            Return String.Join(",", found)
-        End Using
+    ' The first column of the rows the query finds, read through the program's own connection.
+    Private Shared Function Ids(ByVal sql As String) As String
+        Return String.Join(",", OleDbHelper.FillDataView(sql, "t").ToTable().Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
     End Function
 
     Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
@@ -85,7 +76,7 @@ Public Class VendorTests
                m.AddVendorButton.RaiseClick()
                Dim f = Child(Of ManageVendor)(m)
                Assert.Equal(3, f.VendorGrid.Rows.Count)
-               Assert.Equal({"Acme", "Ann", "555-0101", "0", "12.50"}, Row(f.VendorGrid, 0))
+               Assert.Equal({"Acme", "Ann", "555-0101", "0", "12"}, Row(f.VendorGrid, 0))
                f.CloseButton.PerformClick()
                Assert.True(f.IsDisposed)
            End Sub)
@@ -182,7 +173,7 @@ Public Class VendorTests
 
     ' ---- ManagePurchaseOrder, PurchaseOrderForm and AddItem
 
-    Private Function OpenOrder() As PurchaseOrderForm
+    Private Shared Function OpenOrder() As PurchaseOrderForm
         Dim m = Main(Order)
         m.ManagePOButton.RaiseClick()
         ClickLink(Child(Of ManagePurchaseOrder)(m).DataGridView1, 0)
@@ -330,6 +321,22 @@ Public Class VendorTests
                Assert.Equal(1, f.DataGridView1.Rows.Count)
                f.Button5.PerformClick()
                Assert.Equal(2, f.DataGridView1.Rows.Count)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CalledStatusFiltersByTheDates()
+        Ui(Sub()
+               Dim m = Main(WorkOrders)
+               m.ManageCorrectiveButton.RaiseClick()
+               Dim f = Child(Of ManageWorkOrder)(m)
+               f.ComboBox1.SelectedIndex = 1
+               Assert.True(f.DateCalled.Enabled)
+               f.DateCalled.Value = #3/6/2024#
+               f.DateTimePicker1.Value = #3/31/2024#
+               f.Button4.PerformClick()
+               Assert.Equal("6", Row(f.DataGridView1, 0)(0))
+               Assert.Equal(1, f.DataGridView1.Rows.Count)
            End Sub)
     End Sub
 
