@@ -45,7 +45,8 @@ Public Class Adjustments
             IsNotCalledFromLoad = False
 
             Call GetAllProperties()
-            DatePayment.Text = Now.ToString
+            ' Set as a value: a picker may refuse a date's text (with its time, or a one-digit month).
+            DatePayment.Value = Now
             AdjustmentType.Items.Clear()
             AdjustmentType.Items.Add(StringResolver.GetString(-780228554))
             AdjustmentType.Items.Add(StringResolver.GetString(-780210369))
@@ -212,7 +213,7 @@ Public Class Adjustments
             Label2_4.Text = StringResolver.GetString(-780229842)
 
             AdjustmentType.SelectedIndex = 0
-            DatePayment.Text = Format(Today, "M/dd/yyyy")
+            DatePayment.Value = Today
 
             Command1.Visible = False
             Command0.Visible = False

@@ -49,8 +49,9 @@ Public Class MonthlyCredit
             LoadFlag = False
             FillPropertyBox()
             ' Both pickers start at today until a record is loaded.
-            StartDate.Text = Now.ToString
-            EndDate.Text = Now.ToString
+            ' (set as values: a picker may refuse the text of a date with its time).
+            StartDate.Value = Now
+            EndDate.Value = Now
             If AppState.IsEnabled Then
                 BalloonTip1.Enabled = True
             Else

@@ -34,7 +34,8 @@ Public Class dlgCharge
             ' Text matching no list entry leaves the combo box with no selection.
             NoticeText.SelectedItem = ApplyCharges.DefInstance.ListView1.Items(Me._rowIndex).SubItems(5).Text
             If IsDate(ApplyCharges.DefInstance.ListView1.Items(_rowIndex).SubItems(6).Text) Then
-                EffDate.Text = ApplyCharges.DefInstance.ListView1.Items(Me._rowIndex).SubItems(6).Text
+                ' Set as a value: a picker may refuse the text of a date with its time.
+                EffDate.Value = CDate(ApplyCharges.DefInstance.ListView1.Items(Me._rowIndex).SubItems(6).Text)
                 EffDate.Format = DateTimePickerFormat.Short
             Else
                 ' A single-space custom format shows the picker blank when the row has no valid

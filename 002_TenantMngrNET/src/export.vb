@@ -13,8 +13,9 @@ Public Class Export
             ExportType.SelectedIndex = 0
             FileLocation.Text = Application.StartupPath & "\"
             ' The range defaults to the month before now.
-            StartingDate.Text = DateAdd(DateInterval.Month, -1, Now).ToString
-            EndingDate.Text = Now.ToString
+            ' (set as values: a picker may refuse the text of a date with its time).
+            StartingDate.Value = DateAdd(DateInterval.Month, -1, Now)
+            EndingDate.Value = Now
         Catch ex As Exception
             Dim err = ex
             Call ErrorLogger.LogException(err, True)

@@ -25,13 +25,11 @@ Namespace Global.System.Data.OleDb
             Dim keys As New Common.DbConnectionStringBuilder()
             keys.ConnectionString = _connectionString
             Dim file As String = CStr(keys("Data Source"))
-            Inner = New Global.Mono.Data.Sqlite.SqliteConnection("Data Source=" & file & ";FailIfMissing=True")
+            ' WAL lets the primary connection write while the secondary one has a reader open. Every
+            ' connection to the file must ask for it: Mono.Data.Sqlite sets the journal mode on Open.
+            Inner = New Global.Mono.Data.Sqlite.SqliteConnection("Data Source=" & file & ";FailIfMissing=True;Journal Mode=Wal")
             Try
                 Inner.Open()
-                ' Lets the primary connection write while the secondary one has a reader open.
-                Using wal As New Global.Mono.Data.Sqlite.SqliteCommand("PRAGMA journal_mode=WAL", Inner)
-                    wal.ExecuteNonQuery()
-                End Using
             Catch ex As Global.Mono.Data.Sqlite.SqliteException
                 Throw New OleDbException(ex.Message & " (" & file & ")", ex)
             End Try

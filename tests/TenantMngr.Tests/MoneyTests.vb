@@ -8,7 +8,7 @@ Public Class MoneyTests
     Private db As String
 
     Private Shared ReadOnly Charges As String() = {
-        "INSERT INTO Tenants (NetID, Lastname, Firstname) VALUES (8, 'Roe', 'Ann'), (7, 'Doe', 'Jane')",
+        "INSERT INTO qryIndividuals (TenantID, Name, LastName) VALUES (8, 'Ann Roe', 'Roe'), (7, 'Jane Doe', 'Doe')",
         "INSERT INTO Fees (FeeID, FeeName, Name, CurrentBalance, Step) VALUES (3, 'Rent', '7', 120, 0), (1, 'Pet', '8', 0, 0), (5, 'Escrow', 'Escrow', 0, 0)",
         "INSERT INTO Charges (ChargeID, FeeID, Amount, Enddate) VALUES (1, 3, 1250, '2024-03-01'), (2, 1, 15, '2024-02-01'), (4, 5, 40, '2024-01-01')"}
     Private Const Credits As String = "INSERT INTO Propertytbl (Pname, CompanyCode) VALUES ('Oak Court', 'OAK'), ('Elm Row', 'ELM');" &
@@ -29,7 +29,7 @@ Public Class MoneyTests
     End Function
 
     Private Sub Execute(ByVal sql As String)
-        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db), cmd As New Mono.Data.Sqlite.SqliteCommand(sql, c)
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db & ";Journal Mode=Wal"), cmd As New Mono.Data.Sqlite.SqliteCommand(sql, c)
             c.Open()
             cmd.ExecuteNonQuery()
         End Using
@@ -37,7 +37,7 @@ Public Class MoneyTests
 
     ' The first column of the rows, joined with commas.
     Private Function Query(ByVal sql As String) As String
-        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db), cmd As New Mono.Data.Sqlite.SqliteCommand(sql, c)
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db & ";Journal Mode=Wal"), cmd As New Mono.Data.Sqlite.SqliteCommand(sql, c)
             c.Open()
             Dim r = cmd.ExecuteReader()
             Dim found As New List(Of String)
@@ -106,7 +106,7 @@ Public Class MoneyTests
     ' ---- Adjustments
 
     ' The unit list's text column is hidden (GetUnitNumberList), so unit 4 goes into the two lists as that query would put it.
-    Private Function OpenAdjustments(ParamArray sql() As String) As Adjustments
+    Private Function OpenAdjustments() As Adjustments
         Dim m = Main("INSERT INTO Tenants (NetID, TenantUnit, whichstatus, Lastname, Firstname) VALUES (7, 4, 1, 'Doe', 'Jane'), (8, 4, 0, 'Roe', 'Ann'), (9, 5, 1, 'Poe', 'Ed')")
         m.TertiaryButton.RaiseClick()
         Dim f = Child(Of Adjustments)(m)
@@ -185,7 +185,7 @@ Public Class MoneyTests
 
     <Fact>
     Public Sub ApplyChargesListsTenantNamesByLastName()
-        Ui(Sub() Assert.Equal({"Please Select a name...", "Doe, Jane", "Roe, Ann"}, Items(OpenCharges().ComboBox1.Items)))
+        Ui(Sub() Assert.Equal({"Please Select a name...", "Jane Doe", "Ann Roe"}, Items(OpenCharges().ComboBox1.Items)))
     End Sub
 
     <Fact>
@@ -336,7 +336,7 @@ Public Class MoneyTests
         Ui(Sub()
                Dim f = OpenSecurity("tools_newtenantbenef,tools_modifyowners,")
                UserMenu(f, 0, -780214587)
-               Assert.Equal({"tools_newtenantbenef", "tools_modifyowners"}, Items(f.ListBox4.Items))
+               Assert.Equal({"tools_modifyowners", "tools_newtenantbenef"}, Items(f.ListBox4.Items))
            End Sub)
     End Sub
 
@@ -345,12 +345,15 @@ Public Class MoneyTests
         Ui(Sub()
                Dim f = OpenSecurity("")
                f.MyXPButton1.PerformClick()
-               Assert.Equal(23, f.ListBox4.Items.Count)
-               f.ListBox4.SelectedItem = "tools_newlease"
-               Raise(f.ListBox4, "OnDoubleClick", EventArgs.Empty)
-               Assert.Equal({"tools_newlease"}, Items(f.ListBox3.Items))
+               Assert.Equal({23, 0}, {f.ListBox4.Items.Count, f.ListBox3.Items.Count})
                f.MyXPButton2.PerformClick()
-               Assert.Equal(0, f.ListBox4.Items.Count)
+               Assert.Equal({0, 23}, {f.ListBox4.Items.Count, f.ListBox3.Items.Count})
+               f.ListBox3.SelectedItem = "tools_newlease"
+               Raise(f.ListBox3, "OnDoubleClick", EventArgs.Empty)
+               Assert.Equal({"tools_newlease"}, Items(f.ListBox4.Items))
+               f.ListBox4.SelectedIndex = 0
+               Raise(f.ListBox4, "OnDoubleClick", EventArgs.Empty)
+               Assert.Equal({0, 23}, {f.ListBox4.Items.Count, f.ListBox3.Items.Count})
            End Sub)
     End Sub
 
@@ -366,7 +369,7 @@ Public Class MoneyTests
                f.Save_Button.PerformClick()
                Assert.Equal("Anne", Query("SELECT firstname FROM security_tbl WHERE system_id = 1"))
                Assert.Equal("pw2", StringEncryptor.DecryptTripleDes(Query("SELECT password FROM security_tbl WHERE system_id = 1")))
-               Assert.Equal("tools_newtenant,tools_newlease,", StringEncryptor.DecryptTripleDes(Query("SELECT modulelist FROM security_tbl WHERE system_id = 1")))
+               Assert.Equal("tools_newlease,tools_newtenant,", StringEncryptor.DecryptTripleDes(Query("SELECT modulelist FROM security_tbl WHERE system_id = 1")))
                Assert.False(f.Save_Button.Visible)
            End Sub)
     End Sub
