@@ -1,7 +1,8 @@
 ' Stand-in for DevComponents.DotNetBar (not available here): the bar manager, balloon tips, super
 ' tooltips and tab items.
-' The real manager loads its bars and context menus from a definition (DefinitionName) that is not
-' here: ContextMenus and Bars start empty and hold what the program adds to them.
+' The manager loads its context menus from its definition: DefinitionName names an XML file in the
+' program's folder, <definition><menu name="..."><item name="..."/>...</menu>...</definition>; each
+' menu is a ButtonItem in ContextMenus whose SubItems are its items (Text = Name).
 Namespace DevComponents.DotNetBar
 
     Public Class DotNetBarManager
@@ -21,7 +22,31 @@ Namespace DevComponents.DotNetBar
         Public ReadOnly Property ContextMenus As SubItemsCollection
         Public ReadOnly Property Bars As New BarsCollection()
         Public ReadOnly Property AutoDispatchShortcuts As New List(Of eShortcut)
+        Private _definitionName As String
+
         Public Property DefinitionName As String
+            Get
+                Return _definitionName
+            End Get
+            Set(ByVal value As String)
+                _definitionName = value
+                Dim file As String = IO.Path.Combine(Application.StartupPath, value)
+                If Not IO.File.Exists(file) Then Return
+                For Each menu As Xml.XmlElement In LoadXml(file).SelectNodes("/definition/menu")
+                    Dim popup As New ButtonItem With {.Name = menu.GetAttribute("name"), .Text = menu.GetAttribute("name")}
+                    For Each entry As Xml.XmlElement In menu.SelectNodes("item")
+                        popup.SubItems.Add(New ButtonItem With {.Name = entry.GetAttribute("name"), .Text = entry.GetAttribute("name")})
+                    Next
+                    ContextMenus.Add(popup)
+                Next
+            End Set
+        End Property
+
+        Private Shared Function LoadXml(ByVal file As String) As Xml.XmlDocument
+            Dim doc As New Xml.XmlDocument()
+            doc.Load(file)
+            Return doc
+        End Function
         Public Property ParentForm As Form
         Public Property Style As eDotNetBarStyle
         Public Property ShowShortcutKeysInToolTips As Boolean
