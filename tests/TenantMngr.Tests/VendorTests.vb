@@ -284,10 +284,13 @@ Public Class VendorTests
                                           Dim d = Application.OpenForms.OfType(Of AddItem)().FirstOrDefault()
                                           If d Is Nothing OrElse Not d.Visible Then Return
                                           timer.Stop()
-                                          d.InventoryName.SelectedIndex = 2
-                                          d.QuantityBox.Text = "3"
-                                          Raise(d.QuantityBox, "OnLostFocus", EventArgs.Empty)
-                                          d.SaveButton.PerformClick()
+                                          Try ' a failure here must still close the dialog
+                                              d.InventoryName.SelectedIndex = 2
+                                              d.QuantityBox.Text = "3"
+                                              Raise(d.QuantityBox, "OnLostFocus", EventArgs.Empty)
+                                              d.SaveButton.PerformClick()
+                                          Catch
+                                          End Try
                                           d.CloseButton.PerformClick()
                                       End Sub
                timer.Start()
