@@ -133,9 +133,9 @@ Public Class ManageUnits
     Private Sub addButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addButton.Click
         Try
 
-            ' Both sides are evaluated. With PageSize 10 and 10 rows the add is refused, and a
+            ' Both sides are evaluated. With PageSize 10 and 8 rows the add is refused, and a
             ' PageSize of 0 never refuses.
-            If Not (AppState.PageSize = 0) And AppState.PageSize <= UnitGrid.Rows.Count Then
+            If Not (AppState.PageSize = 0) And AppState.PageSize >= UnitGrid.Rows.Count Then
 
                 MsgBox("All Visits Have Been Displayed For The Total Number Of Records")
                 Exit Sub

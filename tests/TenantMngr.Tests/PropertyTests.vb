@@ -213,16 +213,16 @@ Public Class PropertyTests
     End Sub
 
     <Fact>
-    Public Sub NewUnitOpensAnEmptyUnitUnlessTheLicenceLimitIsReached()
+    Public Sub NewUnitOpensAnEmptyUnitUnlessThePageSizeRefuses()
         Ui(Sub()
                Dim m As Startup = Main(UnitDb())
                m.ButtonItem6.RaiseClick()
                Dim before As Integer = AppState.PageSize
-               AppState.PageSize = 2
+               AppState.PageSize = 50
                AnswerDialog(DialogResult.OK)
                Child(Of ManageUnits)(m).addButton.PerformClick()
                Assert.Null(Child(Of Unit)(m))
-               AppState.PageSize = 5
+               AppState.PageSize = 0
                Child(Of ManageUnits)(m).addButton.PerformClick()
                AppState.PageSize = before
                Assert.Equal(0, CInt(Child(Of Unit)(m).Tag))
