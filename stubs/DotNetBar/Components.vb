@@ -1,8 +1,10 @@
 ' Stand-in for DevComponents.DotNetBar (not available here): the bar manager, balloon tips, super
 ' tooltips and tab items.
-' The manager loads its context menus from its definition: DefinitionName names an XML file in the
-' program's folder, <definition><menu name="..."><item name="..."/>...</menu>...</definition>; each
-' menu is a ButtonItem in ContextMenus whose SubItems are its items (Text = Name).
+' The manager loads its context menus and bars from its definition: DefinitionName names an XML file
+' in the program's folder, <definition><menu name="..."><item name="..."/>...</menu>
+' <bar name="..."><item name="..."/><combo name="..."/>...</bar></definition>; each menu is a
+' ButtonItem in ContextMenus whose SubItems are its items, each bar a Bar in Bars, shown in the top
+' dock site with a button for each item (Text = Name).
 Namespace DevComponents.DotNetBar
 
     Public Class DotNetBarManager
@@ -39,6 +41,19 @@ Namespace DevComponents.DotNetBar
                     Next
                     ContextMenus.Add(popup)
                 Next
+                For Each node As Xml.XmlElement In LoadXml(file).SelectNodes("/definition/bar")
+                    Dim bar As New Bar(Me) With {.Name = node.GetAttribute("name"), .Dock = DockStyle.Fill}
+                    Dim strip As New ToolStrip()
+                    For Each entry As Xml.XmlElement In node.SelectNodes("item|combo")
+                        Dim item As BaseItem = If(entry.Name = "combo", DirectCast(New ComboBoxItem(), BaseItem), New ButtonItem())
+                        item.Name = entry.GetAttribute("name")
+                        item.Text = item.Name
+                        bar.Items.Add(item)
+                        If TypeOf item Is ButtonItem Then strip.Items.Add(ItemViews.MakeStripButton(item))
+                    Next
+                    bar.Controls.Add(strip)
+                    Bars.Add(bar)
+                Next
             End Set
         End Property
 
@@ -53,7 +68,20 @@ Namespace DevComponents.DotNetBar
         Public Property ThemeAware As Boolean
         Public Property LeftDockSite As DockSite
         Public Property RightDockSite As DockSite
+        Private _topDockSite As DockSite
+
+        ''' <summary>The definition's bars show in the top dock site.</summary>
         Public Property TopDockSite As DockSite
+            Get
+                Return _topDockSite
+            End Get
+            Set(ByVal value As DockSite)
+                _topDockSite = value
+                For Each bar As Bar In Bars
+                    value.Controls.Add(bar)
+                Next
+            End Set
+        End Property
         Public Property BottomDockSite As DockSite
 
         ''' <summary>A right click on the control pops up the context menu of that name.</summary>

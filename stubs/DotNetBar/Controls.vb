@@ -241,7 +241,12 @@ Namespace DevComponents.DotNetBar
         Implements System.ComponentModel.ISupportInitialize
 
         Public Sub New()
-            Items = New SubItemsCollection(Nothing, Nothing)
+            Me.New(Nothing)
+        End Sub
+
+        ''' <summary>A bar whose items raise the host manager's ItemClick.</summary>
+        Friend Sub New(ByVal host As IItemHost)
+            Items = New SubItemsCollection(Nothing, host)
         End Sub
 
         Public ReadOnly Property Items As SubItemsCollection

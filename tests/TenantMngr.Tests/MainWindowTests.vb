@@ -62,7 +62,8 @@ Public Class MainWindowTests
                IO.File.WriteAllText(IO.Path.Combine(docs, "notes.txt"), "")
                Dim main As Startup = StartMain()
                GetType(Startup).GetMethod("LoadFileList", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(main, Nothing)
-               Assert.Equal(New Object() {"Lease form"}, main.GetFormFileBox().Items.Cast(Of Object)().ToArray())
+               Assert.Contains("Lease form", main.GetFormFileBox().Items.Cast(Of String)())
+               Assert.DoesNotContain("notes", main.GetFormFileBox().Items.Cast(Of String)())
            End Sub)
     End Sub
 

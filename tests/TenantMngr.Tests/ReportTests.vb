@@ -63,14 +63,23 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub PreviewFileLoadsATemplateAndPrintsItsText()
-        Dim template As String = IO.Path.GetTempFileName()
-        IO.File.WriteAllText(template, "{\rtf1\ansi Lease for unit 4B\par}")
+    Public Sub PrintButtonPreviewsATemplateFromDocsThatPrintsAndCloses()
+        Dim docs As String = IO.Path.Combine(Application.StartupPath, "Docs")
+        IO.Directory.CreateDirectory(docs)
+        IO.File.WriteAllText(IO.Path.Combine(docs, "Lease.mdb"), "{\rtf1\ansi Lease for unit 4B\par}")
         Ui(Sub()
-               StartMain()
+               Dim main As Startup = StartMain()
+               ' The property and tenant lists come from hidden SQL: one entry each, as LoadComboBoxes starts them.
+               For Each combo As ComboBox In New ComboBox() {main.GetPropertyNameCombo(), main.GetPropertyIdCombo(), main.GetUnitNameCombo(), main.GetUnitIdCombo()}
+                   combo.Items.Clear()
+                   combo.SelectedIndex = combo.Items.Add("0")
+               Next
+               main.GetFormFileBox().Items.Add("Lease")
+               main.GetFormFileBox().SelectedItem = "Lease"
+               main.RibbonTabItem2.RaiseClick()
+               main.PrintForm.PerformClick()
                Dim preview As PreviewFile = PreviewFile.DefInstance
-               preview.LoadReportFile(template, "1", "")
-               preview.Show()
+               Assert.True(preview.Visible)
                Assert.Contains("Lease for unit 4B", preview.PreviewBox.Text)
                ' No printer can be had here: the page handler is given a page drawn on a bitmap.
                Using page As New Bitmap(850, 1100), g As Graphics = Graphics.FromImage(page)
@@ -80,7 +89,8 @@ Public Class ReportTests
                    Assert.Equal(preview.PreviewBox.TextLength, GetType(PreviewFile).GetField("m_intPrintPosition", flags).GetValue(preview))
                    Assert.False(e.HasMorePages)
                End Using
-               preview.Close()
+               preview.Toolbar.Bars(StringResolver.GetString(-780231805)).Items(StringResolver.GetString(-780231605)).RaiseClick()
+               Assert.True(preview.IsDisposed)
            End Sub)
     End Sub
 
