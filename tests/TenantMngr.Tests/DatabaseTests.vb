@@ -1,10 +1,9 @@
 ''' <summary>OleDbHelper as the program calls it, over the OleDb stand-in, on databases made from Schema.sql.</summary>
 Public Class DatabaseTests
 
-    ''' <summary>Opens a new database as the program does; with three charges when asked.</summary>
-    Private Shared Sub Open(Optional ByVal withCharges As Boolean = False)
-        OleDbHelper.OpenConnections("Data Source=" & NewDatabase())
-        If withCharges Then OleDbHelper.ExecuteNonQuery("INSERT INTO Charges (ChargeID, ChargeDate, Amount) VALUES (1, '2021-03-04', 10), (2, '2021-03-31 22:00:00', 20), (3, '2021-04-01', 30)")
+    ''' <summary>Opens a new database holding the rows, as the program does.</summary>
+    Private Shared Sub Open(ByVal ParamArray rows() As String)
+        OleDbHelper.OpenConnections("Data Source=" & NewDatabase(rows))
     End Sub
 
     Private Shared Function Ids(ByVal query As String) As String
@@ -27,10 +26,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub PrimaryAndSecondaryReadersAreOpenAtOnce()
-        Open()
-        OleDbHelper.ExecuteNonQuery("INSERT INTO PROPERTY (PropID) VALUES (1), (2)")
-        OleDbHelper.ExecuteNonQuery("INSERT INTO TENANT (TenantID) VALUES (10), (11)")
-        OleDbHelper.ExecuteNonQuery("INSERT INTO TenantRight (TenantID, PropID) VALUES (10, 2), (11, 2)")
+        Open("INSERT INTO PROPERTY (PropID) VALUES (1), (2)", "INSERT INTO TENANT (TenantID) VALUES (10), (11)", "INSERT INTO TenantRight (TenantID, PropID) VALUES (10, 2), (11, 2)")
         Dim counts As New List(Of String)
         Assert.True(OleDbHelper.ExecuteReader("select * from PROPERTY"))
         While AppState.PrimaryReader.Read
@@ -48,8 +44,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub FillDataViewFillsAView()
-        Open()
-        OleDbHelper.ExecuteNonQuery("INSERT INTO Vendors (CompanyName, CurrentDebt) VALUES ('Acme', 5.5), ('Brick Co', 0)")
+        Open("INSERT INTO Vendors (CompanyName, CurrentDebt) VALUES ('Acme', 5.5), ('Brick Co', 0)")
         Dim view As DataView = OleDbHelper.FillDataView("SELECT * FROM Vendors ORDER BY CompanyName", "Vendors")
         Assert.Equal("Vendors", view.Table.TableName)
         Assert.Equal(2, view.Count)
@@ -74,7 +69,7 @@ Public Class DatabaseTests
     <InlineData("SELECT dbo.Charges.ChargeID FROM dbo.Charges WHERE dbo.Charges.Amount = 10", "SELECT Charges.ChargeID FROM Charges WHERE Charges.Amount = 10")>
     Public Sub AccessFormGivesTheRowsOfItsSqliteEquivalent(ByVal access As String, ByVal plain As String)
         Dim outcome = Function(sql As String)
-                          Open(True)
+                          Open("INSERT INTO Charges (ChargeID, ChargeDate, Amount) VALUES (1, '2021-03-04', 10), (2, '2021-03-31 22:00:00', 20), (3, '2021-04-01', 30)")
                           If Not sql.StartsWith("DELETE") Then Return Ids(sql)
                           Return OleDbHelper.ExecuteNonQuery(sql) & " deleted, left " & Ids("SELECT ChargeID FROM Charges")
                       End Function

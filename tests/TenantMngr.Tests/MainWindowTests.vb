@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class MainWindowTests
 
     <Fact>
@@ -36,9 +34,7 @@ Public Class MainWindowTests
         Ui(Sub()
                Dim main As Startup = StartMain()
                main.ButtonItem5.RaiseClick()
-               Dim opened As Form = Array.Find(main.MdiChildren, Function(f) TypeOf f Is ManageProperty)
-               Assert.NotNull(opened)
-               opened.Close()
+               Assert.NotNull(Child(Of ManageProperty)())
            End Sub)
     End Sub
 
@@ -61,7 +57,7 @@ Public Class MainWindowTests
                IO.File.WriteAllText(IO.Path.Combine(docs, "Lease form.mdb"), "")
                IO.File.WriteAllText(IO.Path.Combine(docs, "notes.txt"), "")
                Dim main As Startup = StartMain()
-               GetType(Startup).GetMethod("LoadFileList", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(main, Nothing)
+               Raise(main, "LoadFileList")
                Assert.Contains("Lease form", main.GetFormFileBox().Items.Cast(Of String)())
                Assert.DoesNotContain("notes", main.GetFormFileBox().Items.Cast(Of String)())
            End Sub)

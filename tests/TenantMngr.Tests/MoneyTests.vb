@@ -3,9 +3,6 @@
 ''' reminders, each job started from its button on the main window.
 ''' </summary>
 Public Class MoneyTests
-    Implements IDisposable
-
-    Private db As String
 
     Private Shared ReadOnly Charges As String() = {
         "INSERT INTO qryIndividuals (TenantID, Name, LastName) VALUES (8, 'Ann Roe', 'Roe'), (7, 'Jane Doe', 'Doe')",
@@ -19,84 +16,12 @@ Public Class MoneyTests
         "INSERT INTO cashtransactions (date, amount, num, memo, transType, displayorder, createdon, accountid, person_uid, unt_uid) VALUES " &
         "('2024-03-10', 125.5, '101', 'rent', '1', 1, '2024-03-10', 1, 1, 1), ('2024-03-12', 40, '102', 'fee', '0', 1, '2024-03-12', 1, 1, 2), ('2024-05-01', 9, '103', 'late', '0', 1, '2024-05-01', 1, 1, 1)"
 
-    ' The main window on a new database holding the rows.
-    Private Function Main(ParamArray sql() As String) As Startup
-        db = NewDatabase()
-        For Each s As String In sql
-            Execute(s)
-        Next
-        Return StartMain(db)
-    End Function
-
-    Private Sub Execute(ByVal sql As String)
-        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db & ";Journal Mode=Wal"), cmd As New Mono.Data.Sqlite.SqliteCommand(sql, c)
-            c.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
-    ' The first column of the rows, joined with commas.
-    Private Function Query(ByVal sql As String) As String
-        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db & ";Journal Mode=Wal"), cmd As New Mono.Data.Sqlite.SqliteCommand(sql, c)
-            c.Open()
-            Dim r = cmd.ExecuteReader()
-            Dim found As New List(Of String)
-            While r.Read()
-                found.Add(Convert.ToString(r(0)))
-            End While
-            Return String.Join(",", found)
-        End Using
-    End Function
-
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, New Object() {e})
-    End Sub
-
-    Private Shared Function Child(Of T As Form)(ByVal main As Startup) As T
-        Return main.MdiChildren.OfType(Of T)().Single()
-    End Function
-
-    Private Shared Function Items(ByVal list As IEnumerable) As String()
-        Return list.Cast(Of Object)().Select(Function(o) o.ToString()).ToArray()
-    End Function
-
-    ' The item of the bar manager's context menu that HandleMenuItemClick knows by that id's name
-    ' (the menus come from the manager's definition file; the item is added when it has none).
-    Private Shared Function MenuItem(ByVal main As Startup, ByVal menuName As String, ByVal id As Integer) As DevComponents.DotNetBar.ButtonItem
-        Dim menus = main.DotNetBarManager1.ContextMenus
-        If menus(menuName) Is Nothing Then menus.Add(New DevComponents.DotNetBar.ButtonItem With {.Name = menuName})
-        Dim menu = menus(menuName)
-        If menu.SubItems(StringResolver.GetString(id)) Is Nothing Then menu.SubItems.Add(New DevComponents.DotNetBar.ButtonItem With {.Name = StringResolver.GetString(id)})
-        Return CType(menu.SubItems(StringResolver.GetString(id)), DevComponents.DotNetBar.ButtonItem)
-    End Function
-
-    ' Runs the action on the next modal T once it shows; call it before the action that shows it.
-    Private Shared Sub OnDialog(Of T As Form)(ByVal action As Action(Of T))
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Modal)
-                                   If f IsNot Nothing Then
-                                       timer.Stop()
-                                       action(f)
-                                   End If
-                               End Sub
-        timer.Start()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Ui(Sub()
-               For Each f As Form In Startup.DefInst.MdiChildren
-                   f.Close()
-               Next
-           End Sub)
-    End Sub
-
     <Fact>
     Public Sub PaymentButtonsOpenTheirForms()
         Ui(Sub()
-               Dim m = Main()
+               Dim m = StartMain()
                m.SecondaryButton.RaiseClick()
-               Assert.Same(PaymentForm.GetInstance(), Child(Of PaymentForm)(m))
+               Assert.Same(PaymentForm.GetInstance(), Child(Of PaymentForm)())
                m.QuaternaryButton.RaiseClick()
                Assert.True(ViewPayment.DefInstance.Visible)
                ViewPayment.DefInstance.Close()
@@ -107,9 +32,8 @@ Public Class MoneyTests
 
     ' The unit list's text column is hidden (GetUnitNumberList), so unit 4 goes into the two lists as that query would put it.
     Private Function OpenAdjustments() As Adjustments
-        Dim m = Main("INSERT INTO Tenants (NetID, TenantUnit, whichstatus, Lastname, Firstname) VALUES (7, 4, 1, 'Doe', 'Jane'), (8, 4, 0, 'Roe', 'Ann'), (9, 5, 1, 'Poe', 'Ed')")
-        m.TertiaryButton.RaiseClick()
-        Dim f = Child(Of Adjustments)(m)
+        StartMain("INSERT INTO Tenants (NetID, TenantUnit, whichstatus, Lastname, Firstname) VALUES (7, 4, 1, 'Doe', 'Jane'), (8, 4, 0, 'Roe', 'Ann'), (9, 5, 1, 'Poe', 'Ed')").TertiaryButton.RaiseClick()
+        Dim f = Child(Of Adjustments)()
         f.ComboBox1.Items.Add(4)
         f.UnitNumber.Items.Add("4")
         f.UnitNumber.SelectedIndex = 0
@@ -120,7 +44,7 @@ Public Class MoneyTests
     Public Sub AdjustmentsListsTheTenantsOfTheUnit()
         Ui(Sub()
                Dim f = OpenAdjustments()
-               Assert.Equal({"7", "8"}, Items(f.ListBox3.Items))
+               Assert.Equal("7|8", Texts(f.ListBox3.Items))
                Assert.StartsWith("Doe, Jane", f.AddList.Items(0).ToString())
                Assert.Contains(" Active", f.AddList.Items(0).ToString())
                Assert.Contains(" Inactive", f.AddList.Items(1).ToString())
@@ -135,9 +59,9 @@ Public Class MoneyTests
                Dim rows As String() = {StringResolver.GetString(-780229357) & "', 500, ''", StringResolver.GetString(-780229332) & "', 200, ''",
                                        StringResolver.GetString(-780223802) & "', 100, ''", StringResolver.GetString(-780223789) & "', 150, ''", "misc', 90, '" & other & "'"}
                For Each r As String In rows
-                   Execute("INSERT INTO Charges (chargesTenantID, chargesProperty, ChargeType, amount, TransactionType) VALUES (7, 4, '" & r & ")")
+                   Sql("INSERT INTO Charges (chargesTenantID, chargesProperty, ChargeType, amount, TransactionType) VALUES (7, 4, '" & r & ")")
                Next
-               Execute("INSERT INTO Charges (chargesTenantID, chargesProperty, ChargeType, amount, TransactionType) VALUES (7, 5, 'misc', 1000, '" & other & "')")
+               Sql("INSERT INTO Charges (chargesTenantID, chargesProperty, ChargeType, amount, TransactionType) VALUES (7, 5, 'misc', 1000, '" & other & "')")
                f.AddList.SelectedIndex = 0
                Dim money As String = StringResolver.GetString(-780223850)
                Assert.Equal(Format(300D, money), f.Label2_2.Text)
@@ -178,14 +102,13 @@ Public Class MoneyTests
     ' ---- ApplyCharges and dlgCharge
 
     Private Function OpenCharges() As ApplyCharges
-        Dim m = Main(Charges)
-        m.QuinaryButton.RaiseClick()
-        Return Child(Of ApplyCharges)(m)
+        StartMain(Charges).QuinaryButton.RaiseClick()
+        Return Child(Of ApplyCharges)()
     End Function
 
     <Fact>
     Public Sub ApplyChargesListsTenantNamesByLastName()
-        Ui(Sub() Assert.Equal({"Please Select a name...", "Jane Doe", "Ann Roe"}, Items(OpenCharges().ComboBox1.Items)))
+        Ui(Sub() Assert.Equal("Please Select a name...|Jane Doe|Ann Roe", Texts(OpenCharges().ComboBox1.Items)))
     End Sub
 
     <Fact>
@@ -195,7 +118,7 @@ Public Class MoneyTests
                Assert.Equal(3, f.ListView1.Items.Count)
                f.ComboBox1.SelectedIndex = 1
                Dim row = f.ListView1.Items.Cast(Of ListViewItem)().Single()
-               Assert.Equal({"Rent", "1,250.00", "120.00", "0.00", "0.00", "7", ""}, Items(row.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text)))
+               Assert.Equal("Rent|1,250.00|120.00|0.00|0.00|7|", Texts(row.SubItems))
            End Sub)
     End Sub
 
@@ -222,7 +145,7 @@ Public Class MoneyTests
                AppState.Balance = 25
                f.MyXPButton2.PerformClick()
                AppState.Balance = 0
-               Assert.Equal({"0.00", "0.00", "25.00"}, Items(f.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(3).Text)))
+               Assert.Equal("0.00|0.00|25.00", Texts(f.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(3).Text)))
            End Sub)
     End Sub
 
@@ -233,7 +156,7 @@ Public Class MoneyTests
                f.MyXPButton2.PerformClick()
                f.SaveChanges.PerformClick()
                Assert.True(f.IsDisposed)
-               Assert.Equal("Batch Changed Fees to the following Tenants:0", Query("SELECT Activity FROM UserActivtyLogs"))
+               Assert.Equal("Batch Changed Fees to the following Tenants:0", Sql("SELECT Activity FROM UserActivtyLogs"))
            End Sub)
     End Sub
 
@@ -243,10 +166,7 @@ Public Class MoneyTests
                Dim f = OpenCharges()
                f.ListView1.Items(0).Checked = True
                Dim shown As String = Nothing
-               OnDialog(Of DataEnvironment1)(Sub(d)
-                                                 shown = d.Text
-                                                 d.Close()
-                                             End Sub)
+               OnDialog(Of DataEnvironment1)(Sub(d) shown = d.Text)
                f.Button1.PerformClick()
                Assert.Equal("EscrowReport.rpt", shown)
            End Sub)
@@ -257,86 +177,73 @@ Public Class MoneyTests
     <Fact>
     Public Sub MonthlyCreditListsProperties()
         Ui(Sub()
-               Dim m = Main(Credits)
-               m.SenaryButton.RaiseClick()
-               Assert.Equal({"Oak Court", "Elm Row"}, Items(Child(Of MonthlyCredit)(m).PropertyBox.Items))
+               StartMain(Credits).SenaryButton.RaiseClick()
+               Assert.Equal("Oak Court|Elm Row", Texts(Child(Of MonthlyCredit)().PropertyBox.Items))
            End Sub)
     End Sub
 
     <Fact>
     Public Sub MonthlyCreditListsThePropertysUnitsInOrder()
         Ui(Sub()
-               Dim m = Main(Credits)
-               m.SenaryButton.RaiseClick()
-               Dim f = Child(Of MonthlyCredit)(m)
+               StartMain(Credits).SenaryButton.RaiseClick()
+               Dim f = Child(Of MonthlyCredit)()
                f.PropertyBox.SelectedIndex = 0
-               Assert.Equal({"3 - A", "3 - B"}, Items(f.UnitNumber.Items))
-               Assert.Equal({"2", "1"}, Items(f.ComboBox1.Items))
+               Assert.Equal("3 - A|3 - B", Texts(f.UnitNumber.Items))
+               Assert.Equal("2|1", Texts(f.ComboBox1.Items))
            End Sub)
     End Sub
 
     <Fact>
     Public Sub MonthlyCreditDeletesTheChosenCredit()
         Ui(Sub()
-               Dim m = Main(Credits)
+               Dim m = StartMain(Credits)
                m.SenaryButton.RaiseClick()
-               Dim f = Child(Of MonthlyCredit)(m)
+               Dim f = Child(Of MonthlyCredit)()
                f.PropertyBox.SelectedIndex = 0
                f.UnitNumber.SelectedIndex = 0
                ' The credit list's query is hidden: the row goes in as UnitNumberchange adds it.
                f.ListView1.Items.Add(New ListViewItem("Senior") With {.Tag = 9})
                f.ListView1.Items(0).Selected = True
-               MenuItem(m, StringResolver.GetString(-780238512), -780215997)
-               Dim delete = MenuItem(m, StringResolver.GetString(-780238512), -780215969)
                Raise(f.ListView1, "OnMouseUp", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
                AnswerDialog(DialogResult.Yes)
-               delete.RaiseClick()
-               Assert.Equal("10", Query("SELECT ID FROM MRentTbl"))
+               m.DotNetBarManager1.ContextMenus(StringResolver.GetString(-780238512)).SubItems(StringResolver.GetString(-780215969)).RaiseClick()
+               Assert.Equal("10", Sql("SELECT ID FROM MRentTbl"))
            End Sub)
     End Sub
 
     ' ---- Security
 
     Private Function OpenSecurity(ByVal modules As String) As Security
-        Dim m = Main("INSERT INTO security_tbl (system_id, firstname, surname, username, password, modulelist) VALUES (1, 'Ann', 'Lee', 'alee', '" &
-                     StringEncryptor.EncryptTripleDes("pw1") & "', '" & StringEncryptor.EncryptTripleDes(modules) & "'), (2, 'Bob', 'Kay', 'bkay', '', '')")
-        m.NonaryButton.RaiseClick()
-        Return Child(Of Security)(m)
+        StartMain("INSERT INTO security_tbl (system_id, firstname, surname, username, password, modulelist) VALUES (1, 'Ann', 'Lee', 'alee', '" &
+                  StringEncryptor.EncryptTripleDes("pw1") & "', '" & StringEncryptor.EncryptTripleDes(modules) & "'), (2, 'Bob', 'Kay', 'bkay', '', '')").NonaryButton.RaiseClick()
+        Return Child(Of Security)()
     End Function
 
-    ' Chooses the user and clicks the Tools menu's item of that id.
+    ' Chooses the user and clicks the shipped Tools menu's item of that id.
     Private Shared Sub UserMenu(ByVal f As Security, ByVal index As Integer, ByVal id As Integer)
         f.ListBox1.SelectedIndex = index
         Raise(f.ListBox1, "OnMouseUp", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
-        MenuItem(Startup.DefInst, "Tools", id).RaiseClick()
+        Startup.DefInst.DotNetBarManager1.ContextMenus("Tools").SubItems(StringResolver.GetString(id)).RaiseClick()
     End Sub
 
     <Fact>
     Public Sub SecurityListsUsers()
         Ui(Sub()
                Dim f = OpenSecurity("")
-               Assert.Equal({"Ann - Lee", "Bob - Kay"}, Items(f.ListBox1.Items))
-               Assert.Equal({"1", "2"}, Items(f.ListBox2.Items))
+               Assert.Equal("Ann - Lee|Bob - Kay", Texts(f.ListBox1.Items))
+               Assert.Equal("1|2", Texts(f.ListBox2.Items))
            End Sub)
     End Sub
 
     <Fact>
     Public Sub SecurityEditLoadsTheUserAndDecryptsItsRights()
         Ui(Sub()
-               Dim f = OpenSecurity("tools_newtenant,tools_modifyusers,")
+               Dim f = OpenSecurity("tools_newtenantbenef,tools_modifyusers,")
                UserMenu(f, 0, -780214587)
                Assert.Equal({"Ann", "Lee", "alee", "pw1"}, {f.firstName.Text, f.lastName.Text, f.userName.Text, f.password.Text})
-               Assert.Equal({"tools_modifyusers", "tools_newtenant"}, Items(f.ListBox4.Items))
+               ' Only whole names count: tools_newtenantbenef grants no tools_newtenant.
+               Assert.Equal("tools_modifyusers|tools_newtenantbenef", Texts(f.ListBox4.Items))
                Assert.True(f.Save_Button.Visible)
-           End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub ModuleListGrantsOnlyTheModulesNamedInIt()
-        Ui(Sub()
-               Dim f = OpenSecurity("tools_newtenantbenef,tools_modifyowners,")
-               UserMenu(f, 0, -780214587)
-               Assert.Equal({"tools_modifyowners", "tools_newtenantbenef"}, Items(f.ListBox4.Items))
            End Sub)
     End Sub
 
@@ -350,7 +257,7 @@ Public Class MoneyTests
                Assert.Equal({0, 23}, {f.ListBox4.Items.Count, f.ListBox3.Items.Count})
                f.ListBox3.SelectedItem = "tools_newlease"
                Raise(f.ListBox3, "OnDoubleClick", EventArgs.Empty)
-               Assert.Equal({"tools_newlease"}, Items(f.ListBox4.Items))
+               Assert.Equal("tools_newlease", Texts(f.ListBox4.Items))
                f.ListBox4.SelectedIndex = 0
                Raise(f.ListBox4, "OnDoubleClick", EventArgs.Empty)
                Assert.Equal({0, 23}, {f.ListBox4.Items.Count, f.ListBox3.Items.Count})
@@ -367,9 +274,9 @@ Public Class MoneyTests
                f.ListBox3.SelectedItem = "tools_newlease"
                Raise(f.ListBox3, "OnDoubleClick", EventArgs.Empty)
                f.Save_Button.PerformClick()
-               Assert.Equal("Anne", Query("SELECT firstname FROM security_tbl WHERE system_id = 1"))
-               Assert.Equal("pw2", StringEncryptor.DecryptTripleDes(Query("SELECT password FROM security_tbl WHERE system_id = 1")))
-               Assert.Equal("tools_newlease,tools_newtenant,", StringEncryptor.DecryptTripleDes(Query("SELECT modulelist FROM security_tbl WHERE system_id = 1")))
+               Assert.Equal("Anne", Sql("SELECT firstname FROM security_tbl WHERE system_id = 1"))
+               Assert.Equal("pw2", StringEncryptor.DecryptTripleDes(Sql("SELECT password FROM security_tbl WHERE system_id = 1")))
+               Assert.Equal("tools_newlease,tools_newtenant,", StringEncryptor.DecryptTripleDes(Sql("SELECT modulelist FROM security_tbl WHERE system_id = 1")))
                Assert.False(f.Save_Button.Visible)
            End Sub)
     End Sub
@@ -380,8 +287,8 @@ Public Class MoneyTests
                Dim f = OpenSecurity("")
                AnswerDialog(DialogResult.Yes)
                UserMenu(f, 1, -780214572)
-               Assert.Equal("1", Query("SELECT system_id FROM security_tbl"))
-               Assert.Equal({"Ann - Lee"}, Items(f.ListBox1.Items))
+               Assert.Equal("1", Sql("SELECT system_id FROM security_tbl"))
+               Assert.Equal("Ann - Lee", Texts(f.ListBox1.Items))
            End Sub)
     End Sub
 
@@ -389,9 +296,8 @@ Public Class MoneyTests
 
     ' Exports March 2024 into a new folder and returns the file's lines.
     Private Function ExportMarch() As String()
-        Dim m = Main(Cash)
-        m.ExportButton.RaiseClick()
-        Dim f = Child(Of Export)(m)
+        StartMain(Cash).ExportButton.RaiseClick()
+        Dim f = Child(Of Export)()
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(folder)
         f.FileLocation.Text = folder & "\"
@@ -430,11 +336,11 @@ Public Class MoneyTests
     <Fact>
     Public Sub RemindersLinkTheCommissionDueAfterTheLastUpdate()
         Ui(Sub()
-               Dim m = Main()
+               Dim m = StartMain()
                AppState.LastUpdate = New Date(2024, 3, 10)
                m.ViewRemindersToolStripMenuItem.PerformClick()
                AppState.LastUpdate = Nothing
-               Dim link = Child(Of ReminderForm)(m).XpReminderBox.Controls("RemLink0")
+               Dim link = Child(Of ReminderForm)().XpReminderBox.Controls("RemLink0")
                Assert.Equal("Monthly commission payment pending for April 2024: Click here to make payment", link.Text)
                Assert.Equal("PayCommission", link.Tag)
            End Sub)
@@ -443,14 +349,13 @@ Public Class MoneyTests
     <Fact>
     Public Sub ReminderLinkOpensApplyCharges()
         Ui(Sub()
-               Dim m = Main()
-               m.ViewRemindersToolStripMenuItem.PerformClick()
-               Dim f = Child(Of ReminderForm)(m)
+               StartMain().ViewRemindersToolStripMenuItem.PerformClick()
+               Dim f = Child(Of ReminderForm)()
                ' The links of pending charges come from saved queries no file holds: the form's own builder adds one.
-               GetType(ReminderForm).GetMethod("LoadReminderName", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {1, 2, "Recurring Charges", "ApplyCharges"})
+               Raise(f, "LoadReminderName", 1, 2, "Recurring Charges", "ApplyCharges")
                Dim link = CType(f.XpReminderBox.Controls("RemLink1"), LinkLabel)
-               GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(link.Links(0))})
-               Assert.NotNull(Child(Of ApplyCharges)(m))
+               Raise(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
+               Assert.NotNull(Child(Of ApplyCharges)())
            End Sub)
     End Sub
 

@@ -29,19 +29,11 @@ Public Class ReportTests
 
     <Fact>
     Public Sub CopyAndExitShowsThePurchaseOrderDocument()
-        Dim db As String = NewDatabase()
-        Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db)
-            conn.Open()
-            Using cmd As New Mono.Data.Sqlite.SqliteCommand(
-                "insert into data_property (propertyid, placeno, year, active, address1, address2, city, state, zip, phone, fax) values (1, 'Oak Court', 2020, '1', '12 Oak St', '', 'Springfield', 'IL', '62701', '555-0100', '555-0101');" &
-                "insert into data_company (companyName, address1, address2, city, state, zip, companyPhone, companyFax) values ('Acme Rentals', '1 Main St', '', 'Springfield', 'IL', '62701', '555-0200', '555-0201');" &
-                "insert into data_vendor (vendorId, vendorName, active) values (7, 'Smith & Sons', '1');", conn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
         Dim text As String = Nothing
         Ui(Sub()
-               StartMain(db)
+               StartMain("insert into data_property (propertyid, placeno, year, active, address1, address2, city, state, zip, phone, fax) values (1, 'Oak Court', 2020, '1', '12 Oak St', '', 'Springfield', 'IL', '62701', '555-0100', '555-0101')",
+                         "insert into data_company (companyName, address1, address2, city, state, zip, companyPhone, companyFax) values ('Acme Rentals', '1 Main St', '', 'Springfield', 'IL', '62701', '555-0200', '555-0201')",
+                         "insert into data_vendor (vendorId, vendorName, active) values (7, 'Smith & Sons', '1')")
                Dim order As PurchaseOrderForm = PurchaseOrderForm.GetInstance()
                order.Tag = "0"
                order.Show()
@@ -84,9 +76,8 @@ Public Class ReportTests
                ' No printer can be had here: the page handler is given a page drawn on a bitmap.
                Using page As New Bitmap(850, 1100), g As Graphics = Graphics.FromImage(page)
                    Dim e As New System.Drawing.Printing.PrintPageEventArgs(g, New Rectangle(50, 50, 750, 1000), New Rectangle(0, 0, 850, 1100), Nothing)
-                   Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
-                   GetType(PreviewFile).GetMethod("PrintDocumentBox_PrintPage", flags).Invoke(preview, New Object() {preview.PrintDocumentBox, e})
-                   Assert.Equal(preview.PreviewBox.TextLength, GetType(PreviewFile).GetField("m_intPrintPosition", flags).GetValue(preview))
+                   Raise(preview, "PrintDocumentBox_PrintPage", preview.PrintDocumentBox, e)
+                   Assert.Equal(preview.PreviewBox.TextLength, GetType(PreviewFile).GetField("m_intPrintPosition", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(preview))
                    Assert.False(e.HasMorePages)
                End Using
                preview.Toolbar.Bars(StringResolver.GetString(-780231805)).Items(StringResolver.GetString(-780231605)).RaiseClick()

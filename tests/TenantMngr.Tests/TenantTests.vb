@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports Mono.Data.Sqlite
-
 ''' <summary>
 ''' The tenant jobs: EditOccup (opened as ProcessMenuCommand's Case does), the move-in and move-out
 ''' dialogs reached from it, AdditionalOccupant from its link, LeaseRenewal and CommentCard from
@@ -8,46 +5,9 @@ Imports Mono.Data.Sqlite
 ''' </summary>
 Public Class TenantTests
 
-    Private Shared Function Seed(ByVal ParamArray sql() As String) As String
-        Dim file As String = NewDatabase()
-        Using c As New SqliteConnection("Data Source=" & file)
-            c.Open()
-            For Each s As String In sql
-                Using cmd As New SqliteCommand(s, c)
-                    cmd.ExecuteNonQuery()
-                End Using
-            Next
-        End Using
-        Return file
-    End Function
-
-    ''' <summary>The first value of the query's first row, read on the program's own connection.</summary>
-    Private Shared Function Scalar(ByVal sql As String) As String
-        OleDbHelper.ExecuteReader("SELECT (" & sql & ") AS v")
-        Dim value As String = If(AppState.PrimaryReader.Read(), Convert.ToString(AppState.PrimaryReader("v")), "")
-        AppState.PrimaryReader.Close()
-        Return value
-    End Function
-
-    ''' <summary>Runs the action on the dialog of type T once it shows (a form shown with ShowDialog).</summary>
-    Private Shared Sub OnDialog(Of T As Form)(ByVal act As Action(Of T))
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   Dim f As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                   If f Is Nothing Then Return
-                                   timer.Stop()
-                                   Try
-                                       act(f)
-                                   Finally
-                                       If f.Visible Then f.Close()
-                                   End Try
-                               End Sub
-        timer.Start()
-    End Sub
-
-    ''' <summary>EditOccup for the given Tag, as ProcessMenuCommand shows it.</summary>
-    Private Shared Function OpenOccupant(ByVal db As String, ByVal tag As Object) As EditOccup
-        StartMain(db)
+    ''' <summary>EditOccup for the given Tag, as ProcessMenuCommand shows it, on a database holding the rows.</summary>
+    Private Shared Function OpenOccupant(ByVal tag As Object, ByVal ParamArray rows() As String) As EditOccup
+        StartMain(rows)
         Dim f As EditOccup = EditOccup.DefInstance
         f.Tag = tag
         f.Show()
@@ -57,8 +17,7 @@ Public Class TenantTests
     <Fact>
     Public Sub SaveNewOccupantUnderTheChosenTenant()
         Ui(Sub()
-               Dim db As String = Seed("INSERT INTO Tenants (RowNum, DataComplete) VALUES (3, 0)", "INSERT INTO Addr_State (Code) VALUES (12), (40)")
-               Dim f As EditOccup = OpenOccupant(db, Nothing)
+               Dim f As EditOccup = OpenOccupant(Nothing, "INSERT INTO Tenants (RowNum, DataComplete) VALUES (3, 0)", "INSERT INTO Addr_State (Code) VALUES (12), (40)")
                f.GetComboBox1().SelectedIndex = 1
                f.FirstName.Text = "Ann"
                f.LastName.Text = "Lee"
@@ -70,45 +29,42 @@ Public Class TenantTests
                f.GetListView2().Items.Add(New ListViewItem(New String() {"Tom", "7", "Son"}))
                f.GetSaveButton().PerformClick()
                Assert.True(f.IsDisposed)
-               Assert.Equal("3 40", Scalar("SELECT TenRowNum || ' ' || OccupAddrSt FROM Occupants WHERE OccupFirstName = 'Ann'"))
-               Assert.Equal("123-45-6789", Scalar("SELECT OccupSSN FROM Occupants WHERE OccupLastName = 'Lee'"))
-               Assert.Equal("1", Scalar("SELECT DataComplete FROM Tenants WHERE RowNum = 3"))
-               Assert.Equal("Tom", Scalar("SELECT value1 FROM Xref WHERE tablenum = 110 AND value2 = 7"))
+               Assert.Equal("3 40", Sql("SELECT TenRowNum || ' ' || OccupAddrSt FROM Occupants WHERE OccupFirstName = 'Ann'"))
+               Assert.Equal("123-45-6789", Sql("SELECT OccupSSN FROM Occupants WHERE OccupLastName = 'Lee'"))
+               Assert.Equal("1", Sql("SELECT DataComplete FROM Tenants WHERE RowNum = 3"))
+               Assert.Equal("Tom", Sql("SELECT value1 FROM Xref WHERE tablenum = 110 AND value2 = 7"))
            End Sub)
     End Sub
 
     <Fact>
     Public Sub SaveNewOccupantWithoutNamesWritesNothing()
         Ui(Sub()
-               Dim db As String = Seed()
-               Dim f As EditOccup = OpenOccupant(db, 0)
+               Dim f As EditOccup = OpenOccupant(0)
                f.FirstName.Text = "Ann"
                AnswerDialog(DialogResult.OK)
                f.GetSaveButton().PerformClick()
                Assert.False(f.IsDisposed)
-               Assert.Equal("0", Scalar("SELECT COUNT(*) FROM Occupants"))
-               f.Close()
+               Assert.Equal("0", Sql("SELECT COUNT(*) FROM Occupants"))
            End Sub)
     End Sub
 
     <Fact>
     Public Sub SaveExistingOccupant()
         Ui(Sub()
-               Dim db As String = Seed("INSERT INTO Occupants (RowNum, TenRowNum, OccupFirstName, OccupLastName) VALUES (8, 3, 'Old', 'Name')")
-               Dim f As EditOccup = OpenOccupant(db, 8)
+               Dim f As EditOccup = OpenOccupant(8, "INSERT INTO Occupants (RowNum, TenRowNum, OccupFirstName, OccupLastName) VALUES (8, 3, 'Old', 'Name')")
                f.FirstName.Text = "Ben"
                f.LastName.Text = "Cole"
                f.GetSsn().Text = "Cole household"
                f.GetSaveButton().PerformClick()
-               Assert.Equal("Ben Cole", Scalar("SELECT OccupFirstName || ' ' || OccupLastName FROM Occupants WHERE RowNum = 8"))
-               Assert.Equal("1", Scalar("SELECT COUNT(*) FROM OccupProfile WHERE OccupRowNum = 8"))
+               Assert.Equal("Ben Cole", Sql("SELECT OccupFirstName || ' ' || OccupLastName FROM Occupants WHERE RowNum = 8"))
+               Assert.Equal("1", Sql("SELECT COUNT(*) FROM OccupProfile WHERE OccupRowNum = 8"))
            End Sub)
     End Sub
 
     <Fact>
     Public Sub CancelClosesOnlyWhenConfirmed()
         Ui(Sub()
-               Dim f As EditOccup = OpenOccupant(Seed(), Nothing)
+               Dim f As EditOccup = OpenOccupant(Nothing)
                AnswerDialog(DialogResult.No)
                f.GetCloseButton().PerformClick()
                Assert.False(f.IsDisposed)
@@ -121,38 +77,35 @@ Public Class TenantTests
     <Fact>
     Public Sub NotesStampGoesFirst()
         Ui(Sub()
-               Dim f As EditOccup = OpenOccupant(Seed(), Nothing)
+               Dim f As EditOccup = OpenOccupant(Nothing)
                f.GetTabControl1().SelectedTab = f.GetTabPage3()
                f.Notes.Text = "called back"
                f.GetButton1().PerformClick()
                Assert.Equal(Format(Now, "MM/dd/yy") & " - called back", f.Notes.Text)
-               f.Close()
            End Sub)
     End Sub
 
     <Fact>
     Public Sub DurationSetsTheEndDateClampedToMonthEnd()
         Ui(Sub()
-               Dim f As EditOccup = OpenOccupant(Seed(), Nothing)
+               Dim f As EditOccup = OpenOccupant(Nothing)
                f.GetTabControl1().SelectedTab = f.GetTabPage5()
                f.GetDateTimePicker4().Format = DateTimePickerFormat.Short
                f.GetDateTimePicker4().Value = New Date(2025, 1, 31)
                f.GetComboBox11().Items.Add("1")
                f.GetComboBox11().SelectedIndex = f.GetComboBox11().Items.Count - 1
                Assert.Equal(New Date(2025, 2, 28), f.GetDateTimePicker3().Value.Date)
-               f.Close()
            End Sub)
     End Sub
 
     <Fact>
     Public Sub SsnIsMaskedWhileChecked()
         Ui(Sub()
-               Dim f As EditOccup = OpenOccupant(Seed(), Nothing)
+               Dim f As EditOccup = OpenOccupant(Nothing)
                f.GetCheckBox1().Checked = True
                Assert.Equal("*"c, f.GetSsn().PasswordChar)
                f.GetCheckBox1().Checked = False
                Assert.Equal(ChrW(0), f.GetSsn().PasswordChar)
-               f.Close()
            End Sub)
     End Sub
 
@@ -163,9 +116,7 @@ Public Class TenantTests
     <Fact>
     Public Sub EditOccupancyMovesTheTenantIn()
         Ui(Sub()
-               Dim db As String = Seed(Property1, Unit11, Rent11, "INSERT INTO RentalLease (DordeTiaID) VALUES (11)",
-                                       "INSERT INTO Person (DordeTiaID) VALUES (5)")
-               Dim f As EditOccup = OpenOccupant(db, 5)
+               Dim f As EditOccup = OpenOccupant(5, Property1, Unit11, Rent11, "INSERT INTO RentalLease (DordeTiaID) VALUES (11)", "INSERT INTO Person (DordeTiaID) VALUES (5)")
                AnswerDialog(DialogResult.OK)
                OnDialog(Of MoveTenantIn)(Sub(m)
                                              m.PropertyBox.SelectedIndex = 0
@@ -176,16 +127,14 @@ Public Class TenantTests
                f.GetButton2().PerformClick()
                Assert.True(f.DialogAccepted)
                Assert.Equal(11, f.PendingSecondaryId)
-               Assert.Equal("11 7 12", Scalar("SELECT BillingID || ' ' || StatusID || ' ' || LeasePeriod FROM Person WHERE DordeTiaID = 5"))
-               f.Close()
+               Assert.Equal("11 7 12", Sql("SELECT BillingID || ' ' || StatusID || ' ' || LeasePeriod FROM Person WHERE DordeTiaID = 5"))
            End Sub)
     End Sub
 
     <Fact>
     Public Sub MoveInWritesLeaseDatesAndDues()
         Ui(Sub()
-               Dim db As String = Seed(Property1, Unit11, Rent11, "INSERT INTO RentalLease (DordeTiaID) VALUES (11)")
-               StartMain(db)
+               StartMain(Property1, Unit11, Rent11, "INSERT INTO RentalLease (DordeTiaID) VALUES (11)")
                Dim m As New MoveTenantIn With {.Tag = 5}
                m.Show()
                m.PropertyBox.SelectedIndex = 0
@@ -195,8 +144,8 @@ Public Class TenantTests
                m.LeaseTerm.SelectedItem = "1"
                m.LeaseBegins.Value = New Date(2025, 1, 31)
                m.Save_Button.PerformClick()
-               Assert.Equal("2025-01-31 2025-02-28 1", Scalar("SELECT LeaseBegins || ' ' || LeaseEnds || ' ' || LeasePeriod FROM RentalLease WHERE DordeTiaID = 11"))
-               Assert.Equal("Deposit 450,Rent 900,Rent Paid 300", Scalar("SELECT group_concat(DueType || ' ' || Amount) FROM (SELECT * FROM NewDue WHERE PersonID = 5 ORDER BY DueType)"))
+               Assert.Equal("2025-01-31 2025-02-28 1", Sql("SELECT LeaseBegins || ' ' || LeaseEnds || ' ' || LeasePeriod FROM RentalLease WHERE DordeTiaID = 11"))
+               Assert.Equal("Deposit 450,Rent 900,Rent Paid 300", Sql("SELECT group_concat(DueType || ' ' || Amount) FROM (SELECT * FROM NewDue WHERE PersonID = 5 ORDER BY DueType)"))
                EditOccup.DefInstance.Close()
            End Sub)
     End Sub
@@ -204,9 +153,8 @@ Public Class TenantTests
     <Fact>
     Public Sub AddOccupantShowsTheUnpaidBalance()
         Ui(Sub()
-               Dim db As String = Seed("INSERT INTO AdvPayment (TenantID, OccupID, DoneDate, Paid, RegBalance) VALUES (6, 8, '2025-01-05', 350, 200)",
-                                       "INSERT INTO Occupation (TenantID, OccupID, RegBalance) VALUES (6, 8, 500)")
-               Dim f As EditOccup = OpenOccupant(db, 8)
+               Dim f As EditOccup = OpenOccupant(8, "INSERT INTO AdvPayment (TenantID, OccupID, DoneDate, Paid, RegBalance) VALUES (6, 8, '2025-01-05', 350, 200)",
+                                                 "INSERT INTO Occupation (TenantID, OccupID, RegBalance) VALUES (6, 8, 500)")
                f.PendingSecondaryId = 6
                f.GetButton3().Visible = True
                Dim balance As String = Nothing, paid As String = Nothing
@@ -218,31 +166,28 @@ Public Class TenantTests
                f.GetButton3().PerformClick()
                Assert.Contains("$300.00", balance)
                Assert.Equal("50.00", paid)
-               f.Close()
            End Sub)
     End Sub
 
     <Fact>
     Public Sub ManageLinkEditsTheOccupantList()
         Ui(Sub()
-               Dim f As EditOccup = OpenOccupant(Seed(), Nothing)
+               Dim f As EditOccup = OpenOccupant(Nothing)
                f.GetListView2().Items.Add(New ListViewItem(New String() {"Tom", "7", "Son"}))
                OnDialog(Of AdditionalOccupant)(Sub(a)
                                                    a.OccupantGrid.Rows.Add("Mia", "4", "Daughter")
                                                    a.Button2.PerformClick()
                                                End Sub)
                Dim link As LinkLabel = f.GetLinkLabel1()
-               GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(link.Links(0))})
-               Assert.Equal(New String() {"Tom 7 Son", "Mia 4 Daughter"}, f.GetListView2().Items.Cast(Of ListViewItem)().Select(Function(i) String.Join(" ", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToArray())
-               f.Close()
+               Raise(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
+               Assert.Equal({"Tom|7|Son", "Mia|4|Daughter"}, f.GetListView2().Items.Cast(Of ListViewItem)().Select(Function(i) Texts(i.SubItems)))
            End Sub)
     End Sub
 
     ''' <summary>LeaseRenewal from its ribbon button, with the one lessee of the one property chosen.</summary>
-    Private Shared Function OpenRenewal(ByVal db As String) As LeaseRenewal
-        Dim main As Startup = StartMain(db)
-        main.TrigintaTwoButton.RaiseClick()
-        Dim r As LeaseRenewal = main.MdiChildren.OfType(Of LeaseRenewal)().Single()
+    Private Shared Function OpenRenewal() As LeaseRenewal
+        StartMain(RenewalData).TrigintaTwoButton.RaiseClick()
+        Dim r As LeaseRenewal = Child(Of LeaseRenewal)()
         r.UnitNumberBox.SelectedIndex = 0
         Return r
     End Function
@@ -256,41 +201,36 @@ Public Class TenantTests
     <Fact>
     Public Sub RenewalDatesFollowTheOldLeaseAndTerm()
         Ui(Sub()
-               Dim r As LeaseRenewal = OpenRenewal(Seed(RenewalData))
+               Dim r As LeaseRenewal = OpenRenewal()
                Assert.Equal(New Date(2025, 1, 31), r.OldLeaseStartPicker.Value.Date)
                Assert.Equal(New Date(2025, 7, 31), r.OldLeaseExpirePicker.Value.Date)
                Assert.Equal(New Date(2025, 2, 28), r.NewLeaseStartPicker.Value.Date)
                Assert.Equal(New Date(2025, 7, 31), r.NewLeaseExpirePicker.Value.Date)
-               r.Close()
            End Sub)
     End Sub
 
     <Fact>
     Public Sub SaveScheduledRenewal()
         Ui(Sub()
-               Dim db As String = Seed(RenewalData)
-               Dim r As LeaseRenewal = OpenRenewal(db)
+               Dim r As LeaseRenewal = OpenRenewal()
                r.NewRentEdit.Text = "950"
                r.ApplyImmediateCheck.Checked = True
                AnswerDialog(DialogResult.No)
                r.SaveButton.PerformClick()
-               Assert.Equal("950 950", Scalar("SELECT d.RentAmt || ' ' || l.RentAmt FROM DetailInfo d, LeaseInfo l WHERE d.Lessee_ID = 21 AND l.Lessee_ID = 21"))
-               Assert.Equal(Today, CDate(Scalar("SELECT '' || LeaseApproved FROM DetailInfo WHERE Lessee_ID = 21")))
+               Assert.Equal("950 950", Sql("SELECT d.RentAmt || ' ' || l.RentAmt FROM DetailInfo d, LeaseInfo l WHERE d.Lessee_ID = 21 AND l.Lessee_ID = 21"))
+               Assert.Equal(Today, CDate(Sql("SELECT '' || LeaseApproved FROM DetailInfo WHERE Lessee_ID = 21")))
                Assert.Equal(-1, r.UnitNumberBox.SelectedIndex)
-               r.Close()
            End Sub)
     End Sub
 
     <Fact>
     Public Sub CommentCardFillsTheSurveyLists()
         Ui(Sub()
-               Dim main As Startup = StartMain(Seed())
-               main.TrigintaFiveButton.RaiseClick()
-               Dim c As CommentCard = main.MdiChildren.OfType(Of CommentCard)().Single()
+               StartMain().TrigintaFiveButton.RaiseClick()
+               Dim c As CommentCard = Child(Of CommentCard)()
                Assert.Equal("Physician", c.TenantType.Items(1))
                Assert.Equal(7, c.Income.Items.Count)
                Assert.Equal(11, c.Employ.Items.Count)
-               c.Close()
            End Sub)
     End Sub
 

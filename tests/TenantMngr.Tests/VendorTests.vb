@@ -1,8 +1,5 @@
-Imports System.Reflection
-
 ''' <summary>Vendors, inventory, purchase orders and work orders, each job started from its ribbon button.</summary>
 Public Class VendorTests
-    Implements IDisposable
 
     Private Const Vendors As String = "INSERT INTO Vendors (ID, CompanyName, VendorName, Phone, NoteDebt, CurrentDebt) VALUES (1, 'Acme', 'Ann', '555-0101', '0', 12), (2, 'Acme', 'Bob', '555-0102', '0', '0'), (3, 'Zenith', 'Cy', '555-0103', '0', '0')"
     Private Const Items As String = "INSERT INTO tblInventory (InventoryID, ProductName, Category, Supplier, Description, Quantity) VALUES (1, 'Hammer', 'Tools', 4, 'claw', 1200), (2, 'Hammer', 'Tools', 4, 'sledge', 3)"
@@ -22,61 +19,15 @@ Public Class VendorTests
         "INSERT INTO Workorders (WorkOrderID, PropertyID, RoutineCode, Called, DoNotExceed, ClientContactID) VALUES (5, 1, 'Routine A', '2024-03-05', '2024-04-01', 1), (6, 0, 'Routine B', '2024-03-06', '2024-04-02', 1)",
         "INSERT INTO WorkOrderScope (WorkOrderNumID) VALUES (5), (5), (6)"}
 
-    ' The main window on a new database holding the rows.
-    Private Shared Function Main(ParamArray sql() As String) As Startup
-        Dim db As String = NewDatabase()
-        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db)
-            c.Open()
-            For Each s As String In sql
-                Using cmd As New Mono.Data.Sqlite.SqliteCommand(s, c)
-                    cmd.ExecuteNonQuery()
-                End Using
-            Next
-        End Using
-        Return StartMain(db)
-    End Function
-
-    ' The first column of the rows the query finds, read through the program's own connection.
-    Private Shared Function Ids(ByVal sql As String) As String
-        Return String.Join(",", OleDbHelper.FillDataView(sql, "t").ToTable().Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
-    End Function
-
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {e})
-    End Sub
-
-    ' Clicks the link in the first cell of the row, as the mouse does.
-    Private Shared Sub ClickLink(ByVal grid As DataGridView, ByVal row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(0)
-        Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(0, row))
-    End Sub
-
-    Private Shared Function Row(ByVal grid As DataGridView, ByVal index As Integer) As String()
-        Return grid.Rows(index).Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)).ToArray()
-    End Function
-
-    Private Shared Function Child(Of T As Form)(ByVal main As Startup) As T
-        Return main.MdiChildren.OfType(Of T)().Single()
-    End Function
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Ui(Sub()
-               For Each f As Form In Startup.DefInst.MdiChildren
-                   f.Close()
-               Next
-           End Sub)
-    End Sub
-
     ' ---- ManageVendor and VendorForm
 
     <Fact>
     Public Sub VendorListShowsEveryVendor()
         Ui(Sub()
-               Dim m = Main(Vendors)
-               m.AddVendorButton.RaiseClick()
-               Dim f = Child(Of ManageVendor)(m)
+               StartMain(Vendors).AddVendorButton.RaiseClick()
+               Dim f = Child(Of ManageVendor)()
                Assert.Equal(3, f.VendorGrid.Rows.Count)
-               Assert.Equal({"Acme", "Ann", "555-0101", "0", "12"}, Row(f.VendorGrid, 0))
+               Assert.Equal("Acme|Ann|555-0101|0|12", Texts(f.VendorGrid.Rows(0).Cells))
                f.CloseButton.PerformClick()
                Assert.True(f.IsDisposed)
            End Sub)
@@ -85,9 +36,8 @@ Public Class VendorTests
     <Fact>
     Public Sub VendorOpensInVendorFormAndCancels()
         Ui(Sub()
-               Dim m = Main(Vendors)
-               m.AddVendorButton.RaiseClick()
-               ClickLink(Child(Of ManageVendor)(m).VendorGrid, 2)
+               StartMain(Vendors).AddVendorButton.RaiseClick()
+               ClickLink(Child(Of ManageVendor)().VendorGrid, 2)
                Dim v = VendorForm.GetInstance()
                Assert.True(v.Visible)
                Assert.Equal("3", v.Tag.ToString())
@@ -100,9 +50,8 @@ Public Class VendorTests
     <Fact>
     Public Sub AddVendorOpensANewVendorForm()
         Ui(Sub()
-               Dim m = Main(Vendors)
-               m.AddVendorButton.RaiseClick()
-               Child(Of ManageVendor)(m).ShowAllButton.PerformClick()
+               StartMain(Vendors).AddVendorButton.RaiseClick()
+               Child(Of ManageVendor)().ShowAllButton.PerformClick()
                Assert.True(VendorForm.GetInstance().Visible)
                Assert.Equal("New Vendor  ", VendorForm.GetInstance().Text)
            End Sub)
@@ -111,13 +60,12 @@ Public Class VendorTests
     <Fact>
     Public Sub DeleteVendorRemovesOnlyThatVendor()
         Ui(Sub()
-               Dim m = Main(Vendors)
-               m.AddVendorButton.RaiseClick()
-               Dim f = Child(Of ManageVendor)(m)
+               StartMain(Vendors).AddVendorButton.RaiseClick()
+               Dim f = Child(Of ManageVendor)()
                f.VendorGrid.CurrentCell = f.VendorGrid.Rows(1).Cells(0)
                AnswerDialog(DialogResult.Yes)
                f.DeleteButton.PerformClick()
-               Assert.Equal("1,3", Ids("SELECT ID FROM Vendors ORDER BY ID"))
+               Assert.Equal("1,3", Sql("SELECT ID FROM Vendors ORDER BY ID"))
                Assert.Equal(2, f.VendorGrid.Rows.Count)
            End Sub)
     End Sub
@@ -127,10 +75,9 @@ Public Class VendorTests
     <Fact>
     Public Sub InventoryListShowsItemsWithTheirSupplier()
         Ui(Sub()
-               Dim m = Main(Items, Suppliers)
-               m.ManageInventoryButton.RaiseClick()
-               Dim f = Child(Of ManageInventory)(m)
-               Assert.Equal({"Hammer", "Tools", "Hardware Co", "claw", "1,200"}, Row(f.InventoryGrid, 0))
+               StartMain(Items, Suppliers).ManageInventoryButton.RaiseClick()
+               Dim f = Child(Of ManageInventory)()
+               Assert.Equal("Hammer|Tools|Hardware Co|claw|1,200", Texts(f.InventoryGrid.Rows(0).Cells))
                Assert.Equal(2, f.InventoryGrid.Rows.Count)
            End Sub)
     End Sub
@@ -138,9 +85,8 @@ Public Class VendorTests
     <Fact>
     Public Sub InventoryItemOpensInAccountSetup()
         Ui(Sub()
-               Dim m = Main(Items, Suppliers)
-               m.ManageInventoryButton.RaiseClick()
-               ClickLink(Child(Of ManageInventory)(m).InventoryGrid, 1)
+               StartMain(Items, Suppliers).ManageInventoryButton.RaiseClick()
+               ClickLink(Child(Of ManageInventory)().InventoryGrid, 1)
                Assert.True(AccountSetup.DefInst.Visible)
                Assert.Equal("2", AccountSetup.DefInst.Tag)
            End Sub)
@@ -149,9 +95,8 @@ Public Class VendorTests
     <Fact>
     Public Sub NewInventoryItemOpensAccountSetupEmpty()
         Ui(Sub()
-               Dim m = Main(Items, Suppliers)
-               m.ManageInventoryButton.RaiseClick()
-               Child(Of ManageInventory)(m).ButtonCenter.PerformClick()
+               StartMain(Items, Suppliers).ManageInventoryButton.RaiseClick()
+               Child(Of ManageInventory)().ButtonCenter.PerformClick()
                Assert.True(AccountSetup.DefInst.Visible)
                Assert.Equal(0, AccountSetup.DefInst.Tag)
            End Sub)
@@ -160,45 +105,41 @@ Public Class VendorTests
     <Fact>
     Public Sub DeleteInventoryRemovesOnlyThatItem()
         Ui(Sub()
-               Dim m = Main(Items, Suppliers)
-               m.ManageInventoryButton.RaiseClick()
-               Dim f = Child(Of ManageInventory)(m)
+               StartMain(Items, Suppliers).ManageInventoryButton.RaiseClick()
+               Dim f = Child(Of ManageInventory)()
                f.InventoryGrid.CurrentCell = f.InventoryGrid.Rows(0).Cells(0)
                AnswerDialog(DialogResult.Yes)
                f.ButtonLeft.PerformClick()
-               Assert.Equal("2", Ids("SELECT InventoryID FROM tblInventory"))
-               Assert.Equal({"Hammer", "Tools", "Hardware Co", "sledge", "3"}, Row(f.InventoryGrid, 0))
+               Assert.Equal("2", Sql("SELECT InventoryID FROM tblInventory"))
+               Assert.Equal("Hammer|Tools|Hardware Co|sledge|3", Texts(f.InventoryGrid.Rows(0).Cells))
            End Sub)
     End Sub
 
     ' ---- ManagePurchaseOrder, PurchaseOrderForm and AddItem
 
     Private Shared Function OpenOrder() As PurchaseOrderForm
-        Dim m = Main(Order)
-        m.ManagePOButton.RaiseClick()
-        ClickLink(Child(Of ManagePurchaseOrder)(m).DataGridView1, 0)
-        Return Child(Of PurchaseOrderForm)(m)
+        StartMain(Order).ManagePOButton.RaiseClick()
+        ClickLink(Child(Of ManagePurchaseOrder)().DataGridView1, 0)
+        Return Child(Of PurchaseOrderForm)()
     End Function
 
     <Fact>
     Public Sub PurchaseOrderListShowsTheCustomerName()
         Ui(Sub()
-               Dim m = Main(Order)
-               m.ManagePOButton.RaiseClick()
-               Assert.Equal({"7", "4", "Oak LLC", "Mar 5, 2024", "Mar 20, 2024"}, Row(Child(Of ManagePurchaseOrder)(m).DataGridView1, 0))
+               StartMain(Order).ManagePOButton.RaiseClick()
+               Assert.Equal("7|4|Oak LLC|Mar 5, 2024|Mar 20, 2024", Texts(Child(Of ManagePurchaseOrder)().DataGridView1.Rows(0).Cells))
            End Sub)
     End Sub
 
     <Fact>
     Public Sub CreatePurchaseOrderOpensAFormWithTheLists()
         Ui(Sub()
-               Dim m = Main(Order)
-               m.ManagePOButton.RaiseClick()
-               Child(Of ManagePurchaseOrder)(m).Button2.PerformClick()
-               Dim f = Child(Of PurchaseOrderForm)(m)
+               StartMain(Order).ManagePOButton.RaiseClick()
+               Child(Of ManagePurchaseOrder)().Button2.PerformClick()
+               Dim f = Child(Of PurchaseOrderForm)()
                Assert.Equal(0, f.Tag)
-               Assert.Equal({"Select a Vendor", "Acme"}, f.VendorNameList.Items.Cast(Of String)().ToArray())
-               Assert.Equal({"Oak (2024)"}, f.PropertyCombo.Items.Cast(Of String)().ToArray())
+               Assert.Equal("Select a Vendor|Acme", Texts(f.VendorNameList.Items))
+               Assert.Equal("Oak (2024)", Texts(f.PropertyCombo.Items))
                Assert.Equal(0, f.ListView1.Items.Count)
            End Sub)
     End Sub
@@ -206,14 +147,13 @@ Public Class VendorTests
     <Fact>
     Public Sub DeletePurchaseOrderRemovesItsItemsAndLeavesTheOtherOrder()
         Ui(Sub()
-               Dim m = Main(Order)
-               m.ManagePOButton.RaiseClick()
-               Dim f = Child(Of ManagePurchaseOrder)(m)
+               StartMain(Order).ManagePOButton.RaiseClick()
+               Dim f = Child(Of ManagePurchaseOrder)()
                f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells(0)
                AnswerDialog(DialogResult.Yes)
                f.Button3.PerformClick()
-               Assert.Equal("8", Ids("SELECT strPONumber FROM tblPurchaseOrder"))
-               Assert.Equal("8", Ids("SELECT strPONumber FROM tblPurchaseOrderItem"))
+               Assert.Equal("8", Sql("SELECT strPONumber FROM tblPurchaseOrder"))
+               Assert.Equal("8", Sql("SELECT strPONumber FROM tblPurchaseOrderItem"))
                Assert.Equal(1, f.DataGridView1.Rows.Count)
            End Sub)
     End Sub
@@ -262,12 +202,7 @@ Public Class VendorTests
     Public Sub ItemListPopsUpTheSharedMenu()
         Ui(Sub()
                Dim f = OpenOrder()
-               Dim menus = Startup.DefInst.GetDotNetBarManager1().ContextMenus
-               Dim menu = TryCast(menus("mainmultimenu"), DevComponents.DotNetBar.ButtonItem)
-               If menu Is Nothing Then
-                   menu = New DevComponents.DotNetBar.ButtonItem With {.Name = "mainmultimenu"}
-                   menus.Add(menu)
-               End If
+               Dim menu = CType(Startup.DefInst.GetDotNetBarManager1().ContextMenus("mainmultimenu"), DevComponents.DotNetBar.ButtonItem)
                menu.Displayed = True
                Raise(f.ListView1, "OnMouseUp", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
                Assert.False(menu.Displayed)
@@ -279,23 +214,15 @@ Public Class VendorTests
         Ui(Sub()
                Dim f = OpenOrder()
                f.ListView1.Items(0).Selected = True
-               Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
-               AddHandler timer.Tick, Sub()
-                                          Dim d = Application.OpenForms.OfType(Of AddItem)().FirstOrDefault()
-                                          If d Is Nothing OrElse Not d.Visible Then Return
-                                          timer.Stop()
-                                          Try ' a failure here must still close the dialog
-                                              d.InventoryName.SelectedIndex = 2
-                                              d.QuantityBox.Text = "3"
-                                              Raise(d.QuantityBox, "OnLostFocus", EventArgs.Empty)
-                                              d.SaveButton.PerformClick()
-                                          Catch
-                                          End Try
-                                          d.CloseButton.PerformClick()
-                                      End Sub
-               timer.Start()
+               OnDialog(Of AddItem)(Sub(d)
+                                        d.InventoryName.SelectedIndex = 2
+                                        d.QuantityBox.Text = "3"
+                                        Raise(d.QuantityBox, "OnLostFocus", EventArgs.Empty)
+                                        d.SaveButton.PerformClick()
+                                        d.CloseButton.PerformClick()
+                                    End Sub)
                f.DeleteSelectedItem()
-               Assert.Equal({"Nut", "hex nut", "2.50", "3", "7.50"}, f.ListView1.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text).ToArray())
+               Assert.Equal("Nut|hex nut|2.50|3|7.50", Texts(f.ListView1.Items(0).SubItems))
            End Sub)
     End Sub
 
@@ -304,23 +231,21 @@ Public Class VendorTests
     <Fact>
     Public Sub WorkOrderListShowsEveryOrder()
         Ui(Sub()
-               Dim m = Main(WorkOrders)
-               m.ManageCorrectiveButton.RaiseClick()
-               Dim f = Child(Of ManageWorkOrder)(m)
-               Assert.Equal({"6", "", "Routine B", "03/06/2024", "04/02/2024"}, Row(f.DataGridView1, 0))
-               Assert.Equal({"5", "12  X", "Routine A", "03/05/2024", "04/01/2024"}, Row(f.DataGridView1, 1))
+               StartMain(WorkOrders).ManageCorrectiveButton.RaiseClick()
+               Dim f = Child(Of ManageWorkOrder)()
+               Assert.Equal("6||Routine B|03/06/2024|04/02/2024", Texts(f.DataGridView1.Rows(0).Cells))
+               Assert.Equal("5|12  X|Routine A|03/05/2024|04/01/2024", Texts(f.DataGridView1.Rows(1).Cells))
            End Sub)
     End Sub
 
     <Fact>
     Public Sub RoutineFilterKeepsItsOrdersUntilCleared()
         Ui(Sub()
-               Dim m = Main(WorkOrders)
-               m.ManageCorrectiveButton.RaiseClick()
-               Dim f = Child(Of ManageWorkOrder)(m)
+               StartMain(WorkOrders).ManageCorrectiveButton.RaiseClick()
+               Dim f = Child(Of ManageWorkOrder)()
                f.RoutineFilterCombo.SelectedIndex = 1
                f.Button4.PerformClick()
-               Assert.Equal("5", Row(f.DataGridView1, 0)(0))
+               Assert.Equal("5", f.DataGridView1.Rows(0).Cells(0).Value)
                Assert.Equal(1, f.DataGridView1.Rows.Count)
                f.Button5.PerformClick()
                Assert.Equal(2, f.DataGridView1.Rows.Count)
@@ -330,15 +255,14 @@ Public Class VendorTests
     <Fact>
     Public Sub CalledStatusFiltersByTheDates()
         Ui(Sub()
-               Dim m = Main(WorkOrders)
-               m.ManageCorrectiveButton.RaiseClick()
-               Dim f = Child(Of ManageWorkOrder)(m)
+               StartMain(WorkOrders).ManageCorrectiveButton.RaiseClick()
+               Dim f = Child(Of ManageWorkOrder)()
                f.ComboBox1.SelectedIndex = 1
                Assert.True(f.DateCalled.Enabled)
                f.DateCalled.Value = #3/6/2024#
                f.DateTimePicker1.Value = #3/31/2024#
                f.Button4.PerformClick()
-               Assert.Equal("6", Row(f.DataGridView1, 0)(0))
+               Assert.Equal("6", f.DataGridView1.Rows(0).Cells(0).Value)
                Assert.Equal(1, f.DataGridView1.Rows.Count)
            End Sub)
     End Sub
@@ -346,9 +270,8 @@ Public Class VendorTests
     <Fact>
     Public Sub WorkOrderOpensInTheEditor()
         Ui(Sub()
-               Dim m = Main(WorkOrders)
-               m.ManageCorrectiveButton.RaiseClick()
-               ClickLink(Child(Of ManageWorkOrder)(m).DataGridView1, 1)
+               StartMain(WorkOrders).ManageCorrectiveButton.RaiseClick()
+               ClickLink(Child(Of ManageWorkOrder)().DataGridView1, 1)
                Dim e = EntryEditForm.GetInstance()
                Assert.True(e.Visible)
                Assert.Equal("5", e.Tag)
@@ -359,9 +282,9 @@ Public Class VendorTests
     <Fact>
     Public Sub CreateWorkOrderOpensTheEditorForANewOrder()
         Ui(Sub()
-               Dim m = Main(WorkOrders)
+               Dim m = StartMain(WorkOrders)
                m.ManageCorrectiveButton.RaiseClick()
-               Child(Of ManageWorkOrder)(m).Button2.PerformClick()
+               Child(Of ManageWorkOrder)().Button2.PerformClick()
                Dim e = EntryEditForm.GetInstance()
                Assert.Same(m, e.MdiParent)
                Assert.True(e.Visible)
@@ -372,14 +295,13 @@ Public Class VendorTests
     <Fact>
     Public Sub DeleteWorkOrderRemovesItsScopeAndLeavesTheOtherOrder()
         Ui(Sub()
-               Dim m = Main(WorkOrders)
-               m.ManageCorrectiveButton.RaiseClick()
-               Dim f = Child(Of ManageWorkOrder)(m)
+               StartMain(WorkOrders).ManageCorrectiveButton.RaiseClick()
+               Dim f = Child(Of ManageWorkOrder)()
                f.DataGridView1.CurrentCell = f.DataGridView1.Rows(1).Cells(0)
                AnswerDialog(DialogResult.Yes)
                f.Button3.PerformClick()
-               Assert.Equal("6", Ids("SELECT WorkOrderID FROM Workorders"))
-               Assert.Equal("6", Ids("SELECT WorkOrderNumID FROM WorkOrderScope"))
+               Assert.Equal("6", Sql("SELECT WorkOrderID FROM Workorders"))
+               Assert.Equal("6", Sql("SELECT WorkOrderNumID FROM WorkOrderScope"))
                Assert.Equal(1, f.DataGridView1.Rows.Count)
            End Sub)
     End Sub
