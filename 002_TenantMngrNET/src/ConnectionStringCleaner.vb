@@ -3,12 +3,12 @@ Module ConnectionStringCleaner
     Public Function TruncateAtMarkers(ByVal cadena As String) As String
         Dim posicion As Long = InStr(cadena, StringResolver.GetString(-780144194))
         If posicion > 0 Then
-            Mid(cadena, CInt(posicion)) = StringResolver.GetString(-780213084)
+            cadena = Left(cadena, CInt(posicion) - 1) & StringResolver.GetString(-780213084)
         End If
 
         posicion = InStr(cadena, StringResolver.GetString(-780141250))
         If posicion > 0 Then
-            Mid(cadena, CInt(posicion)) = StringResolver.GetString(-780213084)
+            cadena = Left(cadena, CInt(posicion) - 1) & StringResolver.GetString(-780213084)
         End If
 
         Return cadena

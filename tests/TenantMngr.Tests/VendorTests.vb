@@ -306,4 +306,10 @@ Public Class VendorTests
            End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AmountsAreCutAtTheirMarkerBeforeSaving()
+        Dim marker As String = StringResolver.GetString(-780144194)
+        Assert.Equal("12.5" & StringResolver.GetString(-780213084), ConnectionStringCleaner.TruncateAtMarkers("12.5" & marker & "99"))
+    End Sub
+
 End Class
