@@ -157,17 +157,9 @@ Namespace DevComponents.DotNetBar
     Public Class SuperTooltipInfo
         Public Sub New(ByVal headerText As String, ByVal footerText As String, ByVal bodyText As String, ByVal bodyImage As Image, ByVal footerImage As Image, ByVal color As eTooltipColor)
             Me.HeaderText = headerText
-            Me.FooterText = footerText
-            Me.BodyText = bodyText
-            Me.BodyImage = bodyImage
-            Me.FooterImage = footerImage
             Me.Color = color
         End Sub
         Public Property HeaderText As String
-        Public Property FooterText As String
-        Public Property BodyText As String
-        Public Property BodyImage As Image
-        Public Property FooterImage As Image
         Public Property Color As eTooltipColor
     End Class
 
