@@ -1,9 +1,6 @@
 ' Stand-in for DataDynamics.ActiveReports (the report engine), not rebuilt: only the members the
-' program's report classes use. A report loads its layout from a manifest resource of the given
-' type's assembly; the layout this stand-in reads is plain XML that it defines itself:
-'   <Layout><Section Type="PageHeader|Detail|PageFooter|GroupHeader|GroupFooter" Name="...">
-'     <Control Type="Label|TextBox|Line|RichTextBox"/>...</Section>...</Layout>
-' The program ships no layout, so no report can be built from it here.
+' program's report classes use, so that they compile. LoadLayout refuses: no engine and no layout
+' is here, and nothing in the program creates a report.
 Namespace DataDynamics.ActiveReports
 
     Public Class ActiveReport
@@ -20,47 +17,10 @@ Namespace DataDynamics.ActiveReports
             End Get
         End Property
 
-        ''' <summary>Reads the sections and their controls from the layout resource.</summary>
+        ''' <summary>No report engine is here: a layout can't be loaded.</summary>
         Public Sub LoadLayout(ByVal type As Type, ByVal resourceName As String)
-            Dim stream As System.IO.Stream = type.Assembly.GetManifestResourceStream(resourceName)
-            If stream Is Nothing Then
-                Throw New ArgumentException("Report layout resource not found: " & resourceName, "resourceName")
-            End If
-            Dim doc As New System.Xml.XmlDocument()
-            Using stream
-                doc.Load(stream)
-            End Using
-            _sections.Clear()
-            For Each node As System.Xml.XmlElement In doc.GetElementsByTagName("Section")
-                Dim section As Section = CreateSection(node.GetAttribute("Type"))
-                section.Name = node.GetAttribute("Name")
-                For Each child As System.Xml.XmlElement In node.GetElementsByTagName("Control")
-                    section.Controls.Add(CreateControl(child.GetAttribute("Type")))
-                Next
-                _sections.Add(section)
-            Next
+            Throw New NotSupportedException("No report engine is available to load " & resourceName)
         End Sub
-
-        Private Shared Function CreateSection(ByVal kind As String) As Section
-            Select Case kind
-                Case "PageHeader" : Return New PageHeader()
-                Case "PageFooter" : Return New PageFooter()
-                Case "GroupHeader" : Return New GroupHeader()
-                Case "GroupFooter" : Return New GroupFooter()
-                Case "Detail" : Return New Detail()
-            End Select
-            Throw New FormatException("Unknown report section type: " & kind)
-        End Function
-
-        Private Shared Function CreateControl(ByVal kind As String) As ReportControl
-            Select Case kind
-                Case "Label" : Return New Label()
-                Case "TextBox" : Return New TextBox()
-                Case "Line" : Return New Line()
-                Case "RichTextBox" : Return New RichTextBox()
-            End Select
-            Throw New FormatException("Unknown report control type: " & kind)
-        End Function
     End Class
 
     Public Class SectionCollection
