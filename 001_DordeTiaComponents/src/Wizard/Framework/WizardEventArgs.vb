@@ -9,28 +9,12 @@ Namespace Wizard.Framework
     Public Class WizardEventArgs
         Inherits System.EventArgs
 
-        Private _currentIndex As Integer
-        Private _headerTitle As String
         Private _allowPageChange As Boolean = True
         Private _newTabIndex As Integer
 
         Public Sub New(ByVal currentIndex As Integer, ByVal headerTitle As String)
-            _currentIndex = currentIndex
-            _headerTitle = headerTitle
             _newTabIndex = currentIndex
         End Sub
-
-        Public ReadOnly Property CurrentIndex() As Integer
-            Get
-                Return _currentIndex
-            End Get
-        End Property
-
-        Public ReadOnly Property HeaderTitle() As String
-            Get
-                Return _headerTitle
-            End Get
-        End Property
 
         Public Property AllowPageChange() As Boolean
             Get
