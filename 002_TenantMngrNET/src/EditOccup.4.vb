@@ -22,9 +22,8 @@ Partial Public Class EditOccup
                 Return False
             End If
 
-            'add the occupant record, under the tenant picked in the tenant lists
-            sql = "Insert Into Occupants (TenRowNum, TenName, OccupFirstName, OccupLastName, OccupDateAdded) Values (" & _
-            GetOccupantIdComboBox().Items(GetOccupantComboBox().SelectedIndex).ToString & ", '" & _
+            'add the occupant record
+            sql = "Insert Into Occupants (TenName, OccupFirstName, OccupLastName, OccupDateAdded) Values ('" & _
             GetSsn().Text.Replace("'", "''") & "', '" & FirstName.Text.Replace("'", "''") & "', '" & _
             LastName.Text.Replace("'", "''") & "', '" & _
             now_date & "')"
@@ -146,14 +145,13 @@ Partial Public Class EditOccup
                 sql = sql & _
                 ", OccupMoveOutDate = '" & GetDateTimePicker3().Text & "'"
             End If
-            ' With no referral selected, Null is stored. Otherwise the combo text goes through
-            ' ToSqlNumber.
+            ' With no referral selected, Null is stored. Otherwise the choice's index is stored.
             If GetComboBox11().SelectedIndex = -1 Then
                 sql = sql & _
                 ", OccupReferal = Null"
             Else
                 sql = sql & _
-                ", OccupReferal = " & ToSqlNumber(GetComboBox11().Text)
+                ", OccupReferal = " & GetComboBox11().SelectedIndex
             End If
             sql = sql & _
                 " Where RowNum = " & OccupRowNum
@@ -335,7 +333,7 @@ Partial Public Class EditOccup
                 ", OccupReferal = Null"
             Else
                 sql = sql & _
-                ", OccupReferal = " & ToSqlNumber(GetComboBox11().Text)
+                ", OccupReferal = " & GetComboBox11().SelectedIndex
             End If
             sql = sql & _
                 " Where RowNum = " & RecordId

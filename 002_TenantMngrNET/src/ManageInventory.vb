@@ -130,7 +130,7 @@ Public Class ManageInventory
             Dim msg As String = "Are you sure you want to delete " & InventoryGrid.CurrentRow.Cells(0).Value.ToString & " from Inventory"
 
             If MsgBox(msg, MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                Dim X As String = "Delete * from tblInventory where InventoryID=" & InventoryGrid.CurrentRow.Tag.ToString
+                Dim X As String = "Delete * from tblInventory where ProductName='" & InventoryGrid.CurrentRow.Cells(0).Value.ToString.Replace("'", "''") & "'"
                 OleDbHelper.ExecuteNonQuery(X)
                 LoadTenantRows()
             End If

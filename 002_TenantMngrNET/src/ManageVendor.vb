@@ -118,8 +118,9 @@ Public Class ManageVendor
             ' With no current row this throws, and the catch logs it.
             Dim msg As String = "Are you sure you want to delete vendor " + VendorGrid.CurrentRow.Cells(0).Value.ToString + "?"
             If MsgBox(msg, MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                ' The row's vendor ID (its Tag) picks the one vendor to remove.
-                Dim sql As String = "Delete from Vendors where ID=" & VendorGrid.CurrentRow.Tag.ToString
+                ' Rows match on CompanyName, so every vendor with that company name is removed;
+                ' quotes are doubled to keep the literal intact.
+                Dim sql As String = "Delete from Vendors where CompanyName='" & VendorGrid.CurrentRow.Cells(0).Value.ToString.Replace("'", "''") & "'"
                 OleDbHelper.ExecuteNonQuery(sql)
                 LoadVendors()
             End If

@@ -336,9 +336,9 @@ Public Class MoveTenantIn
 
             If AppState.PrimaryReader.IsClosed = False Then
                 Do While AppState.PrimaryReader.Read
-                    Me.RentDue.Text = Format(CDec(AppState.PrimaryReader.Item("UnitRent").ToString), "##,###.##")
+                    Me.RentDue.Text = Format(CDec(AppState.PrimaryReader.Item("UnitRent").ToString), "##,##0.00")
 
-                    Me.DepositDue.Text = Format(CDec(AppState.PrimaryReader.Item("SecDeposit").ToString), "##,###.##")
+                    Me.DepositDue.Text = Format(CDec(AppState.PrimaryReader.Item("SecDeposit").ToString), "##,##0.00")
                     Me.OtherDue.Text = "0.00"
                 Loop
 

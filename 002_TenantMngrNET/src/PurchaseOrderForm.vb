@@ -455,12 +455,12 @@ Friend NotInheritable Class PurchaseOrderForm
     End Sub
 
     ''' <summary>
-    ''' Tag is set before ShowDialog. Here it is "Updating", while DeleteSelectedItem passes a row
+    ''' Tag is set before ShowDialog. Here it is -1, a new line, while DeleteSelectedItem passes a row
     ''' index.
     ''' </summary>
     Friend Sub OpenVendorDialog()
         Try
-            My.Forms.AddItem.Tag = "Updating"
+            My.Forms.AddItem.Tag = -1
             My.Forms.AddItem.ShowDialog()
 
         Catch ex As Exception

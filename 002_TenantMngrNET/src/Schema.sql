@@ -4,8 +4,12 @@
 -- MONEY = Currency (Decimal), DOUBLE = Double, DATETIME = Date/Time, BIT = Yes/No, TEXT = Text.
 -- SQL hidden in the string table can't be known, so its tables and columns are not here.
 
--- ManageProperty
-CREATE TABLE PROPERTY (PropID INTEGER PRIMARY KEY, BuildingType TEXT, Address TEXT, Type TEXT, BuildingName TEXT);
+-- ManageProperty: PROPERTY is EditProperty's Properties under another name (its property rows, not
+-- ManageUnits' unit rows); BuildingType has no column there, and a delete reaches Properties
+CREATE VIEW PROPERTY AS SELECT PropertyID AS PropID, NULL AS BuildingType, Address, Status AS Type,
+    PropertyName AS BuildingName FROM Properties WHERE UnitCodeNumber IS NULL;
+CREATE TRIGGER PROPERTY_Delete INSTEAD OF DELETE ON PROPERTY
+BEGIN DELETE FROM Properties WHERE PropertyID = OLD.PropID; END;
 CREATE TABLE TENANT (TenantID INTEGER PRIMARY KEY);
 CREATE TABLE TenantRight (TenantID INT, PropID INT);
 

@@ -65,6 +65,13 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
                     Security.DefInstance.LoadRecordForEdit()
                 Case StringResolver.GetString(-780214572)
                     Security.DefInstance.DeleteRecord()
+                    'Purchase order items
+                Case "Add Item"
+                    PurchaseOrderForm.GetInstance().OpenVendorDialog()
+                Case "Edit Item"
+                    PurchaseOrderForm.GetInstance().DeleteSelectedItem()
+                Case "Remove Item"
+                    PurchaseOrderForm.GetInstance().RemoveSelectedItem()
 
             End Select
         Catch ex As Exception

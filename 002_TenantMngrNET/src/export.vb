@@ -61,9 +61,9 @@ Public Class Export
                         & Format(AppState.PrimaryReader("date"), "Short Date")
                         sw.WriteLine(LineText)
                         If AppState.PrimaryReader("transType").ToString = "1" Then
-                            LineText = ","","","","",C,," & Format(AppState.PrimaryReader("Amount"), "Fixed")
+                            LineText = ","""","""","""","""",C,," & Format(AppState.PrimaryReader("Amount"), "Fixed")
                         Else
-                            LineText = ","","","","",C,," & Format(AppState.PrimaryReader("Amount"), "Fixed")
+                            LineText = ","""","""","""","""",C,," & Format(AppState.PrimaryReader("Amount"), "Fixed")
                         End If
                         sw.WriteLine(LineText)
                         ' The housing-code line is written only when hud is not null, so a block

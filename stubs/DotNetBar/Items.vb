@@ -42,6 +42,11 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
+        ''' <summary>The item's Text: ProcessMenuCommand matches a clicked item by its string form.</summary>
+        Public Overrides Function ToString() As String
+            Return Text
+        End Function
+
         Public Property Visible As Boolean
             Get
                 Return _visible

@@ -26,7 +26,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub PrimaryAndSecondaryReadersAreOpenAtOnce()
-        Open("INSERT INTO PROPERTY (PropID) VALUES (1), (2)", "INSERT INTO TENANT (TenantID) VALUES (10), (11)", "INSERT INTO TenantRight (TenantID, PropID) VALUES (10, 2), (11, 2)")
+        Open("INSERT INTO Properties (PropertyID) VALUES (1), (2)", "INSERT INTO TENANT (TenantID) VALUES (10), (11)", "INSERT INTO TenantRight (TenantID, PropID) VALUES (10, 2), (11, 2)")
         Dim counts As New List(Of String)
         Assert.True(OleDbHelper.ExecuteReader("select * from PROPERTY"))
         While AppState.PrimaryReader.Read

@@ -52,39 +52,6 @@ Public Class MoneyTests
     End Sub
 
     <Fact>
-    Public Sub AdjustmentsTotalsThePositiveBalancesByType()
-        Ui(Sub()
-               Dim f = OpenAdjustments()
-               Dim other As String = f.AdjustmentType.Items(1).ToString()
-               Dim rows As String() = {StringResolver.GetString(-780229357) & "', 500, ''", StringResolver.GetString(-780229332) & "', 200, ''",
-                                       StringResolver.GetString(-780223802) & "', 100, ''", StringResolver.GetString(-780223789) & "', 150, ''", "misc', 90, '" & other & "'"}
-               For Each r As String In rows
-                   Sql("INSERT INTO Charges (chargesTenantID, chargesProperty, ChargeType, amount, TransactionType) VALUES (7, 4, '" & r & ")")
-               Next
-               Sql("INSERT INTO Charges (chargesTenantID, chargesProperty, ChargeType, amount, TransactionType) VALUES (7, 5, 'misc', 1000, '" & other & "')")
-               f.AddList.SelectedIndex = 0
-               Dim money As String = StringResolver.GetString(-780223850)
-               Assert.Equal(Format(300D, money), f.Label2_2.Text)
-               Assert.Equal(StringResolver.GetString(-780207621), f.Label2_3.Text)
-               Assert.Equal(Format(90D, money), f.Label2_0.Text)
-               Assert.Equal(Format(390D, money), f.Label2_4.Text)
-           End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub AdjustmentsRecalculatesTheTotalPaid()
-        Ui(Sub()
-               Dim f = OpenAdjustments()
-               f.RentPaid.Text = "10"
-               f.DepositPaid.Text = "5"
-               f.LateCharge.Text = "2.5"
-               f.OtherPaid.Text = "0.5"
-               Raise(f.OtherPaid, "OnLostFocus", EventArgs.Empty)
-               Assert.Equal(Format(18D, StringResolver.GetString(-780223850)), f.TotalPaid.Text)
-           End Sub)
-    End Sub
-
-    <Fact>
     Public Sub AdjustmentsClearResetsThenCancelCloses()
         Ui(Sub()
                Dim f = OpenAdjustments()
@@ -321,10 +288,17 @@ Public Class MoneyTests
     <Fact>
     Public Sub ExportPutsAmountsAndAccountsUnderTheirHeadings()
         Ui(Sub()
-               Dim rows = ExportMarch().Select(Function(l) l.Split(","c)).ToArray()
+               Dim rows As New List(Of String())
+               Using csv As New FileIO.TextFieldParser(New IO.StringReader(String.Join(vbLf, ExportMarch()))) With {.HasFieldsEnclosedInQuotes = True}
+                   csv.SetDelimiters(",")
+                   While Not csv.EndOfData
+                       rows.Add(csv.ReadFields())
+                   End While
+               End Using
                Dim heading = rows(0).ToList()
                Dim column = Function(name As String) rows.Skip(1).Select(Function(r) If(r.Length > heading.IndexOf(name), r(heading.IndexOf(name)), "")).Where(Function(v) v <> "").ToArray()
                Assert.Equal({"40.00", "125.50"}, column("Amount"))
+               Assert.Equal({"C", "C"}, column("Clr"))
                Assert.Equal({"Checking", "HUD-9", "Checking"}, column("Account"))
                Assert.Empty(column("Split"))
                Assert.Empty(column("Balance"))

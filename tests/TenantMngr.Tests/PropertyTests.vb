@@ -1,19 +1,21 @@
 ''' <summary>Properties and units: ManageProperty, EditProperty, ManageUnits, Unit, IncludeInfo, Floorplan, RentRoll, RentChange.</summary>
 Public Class PropertyTests
 
-    Private Shared ReadOnly PropertyRows As String() = {"INSERT INTO PROPERTY (PropID, BuildingName, BuildingType, Address, Type) VALUES (1, 'Oak Court', 'Tower', '1 Oak St', 'Residential'), (7, 'Elm House', 'Duplex', '7 Elm St', 'Commercial')",
-            "INSERT INTO TENANT (TenantID) VALUES (1), (2), (3)",
+    ' Two properties and a unit row (ManageUnits'), which the property list leaves out.
+    Private Shared ReadOnly PropertyRows As String() = {"INSERT INTO TENANT (TenantID) VALUES (1), (2), (3)",
             "INSERT INTO TenantRight (TenantID, PropID) VALUES (1, 1), (2, 1), (3, 7)",
             "INSERT INTO SSCU (GenericDescr, Code) VALUES ('OH', 'St'), ('TX', 'St')",
-            "INSERT INTO Properties (PropertyID, PropertyName, Address, City, State, Manager, ManagerPhone, Status) VALUES (7, 'Elm House', '7 Elm St', 'Dayton', 'OH', 'Ann Lee', '555-0101', 'Duplex')"}
+            "INSERT INTO Properties (PropertyID, PropertyName, Address, City, State, Manager, ManagerPhone, Status, ZipCode) VALUES (1, 'Oak Court', '1 Oak St', 'Akron', 'OH', 'Bo Ray', '555-0100', 'Residential', ''), (7, 'Elm House', '7 Elm St', 'Dayton', 'OH', 'Ann Lee', '555-0101', 'Commercial', '45402-1234')",
+            "INSERT INTO Properties (PropertyID, PropertyNumber, UnitCode, UnitCodeNumber) VALUES (9, '12', 'A1', 1)"}
 
     <Fact>
     Public Sub PropertyListShowsEachPropertyWithItsTenantCount()
         Ui(Sub()
                StartMain(PropertyRows).ButtonItem5.RaiseClick()
                Dim grid As DataGridView = Child(Of ManageProperty)().TenantGrid
-               Assert.Equal("Oak Court|Tower|1 Oak St|Residential|2", Texts(grid.Rows(0).Cells))
-               Assert.Equal("Elm House|Duplex|7 Elm St|Commercial|1", Texts(grid.Rows(1).Cells))
+               Assert.Equal(2, grid.Rows.Count)
+               Assert.Equal("Oak Court||1 Oak St|Residential|2", Texts(grid.Rows(0).Cells))
+               Assert.Equal("Elm House||7 Elm St|Commercial|1", Texts(grid.Rows(1).Cells))
                Assert.Equal("7", grid.Rows(1).Tag)
            End Sub)
     End Sub
@@ -28,9 +30,14 @@ Public Class PropertyTests
                Assert.Equal("Ann Lee", editor.Manager.Text)
                Assert.Equal("OH", editor.State.Text)
                editor.City.Text = "Akron"
+               editor.Address.Text = "9 Elm St"
+               ' Tabbing through the ZIP box keeps its ZIP+4.
+               Raise(editor.ZipCode, "OnEnter", EventArgs.Empty)
+               Raise(editor.ZipCode, "OnLeave", EventArgs.Empty)
                editor.Save_Button.PerformClick()
                Assert.True(editor.IsDisposed)
-               Assert.Equal("7|Elm House|Akron|Ann Lee", Sql("SELECT PropertyID, PropertyName, City, Manager FROM Properties"))
+               Assert.Equal("7|Elm House|Akron|Ann Lee|45402-1234", Sql("SELECT PropertyID, PropertyName, City, Manager, ZipCode FROM Properties WHERE PropertyID = 7"))
+               Assert.Equal("Elm House||9 Elm St|Commercial|1", Texts(Child(Of ManageProperty)().TenantGrid.Rows(1).Cells))
            End Sub)
     End Sub
 
@@ -45,9 +52,13 @@ Public Class PropertyTests
                editor.Address.Text = "9 Pine Ave"
                editor.City.Text = "Toledo"
                editor.Manager.Text = "Bo Ray"
+               editor.Type.Text = "Duplex"
                editor.Save_Button.PerformClick()
                Assert.True(editor.IsDisposed)
-               Assert.Matches("^7\|Elm House\|7 Elm St\|Dayton\|Ann Lee,\d+\|Pine Plaza\|9 Pine Ave\|Toledo\|Bo Ray$", Sql("SELECT PropertyID, PropertyName, Address, City, Manager FROM Properties ORDER BY PropertyID"))
+               Assert.Equal("10|Pine Plaza|9 Pine Ave|Toledo|Bo Ray", Sql("SELECT PropertyID, PropertyName, Address, City, Manager FROM Properties WHERE PropertyID > 9"))
+               Dim grid As DataGridView = Child(Of ManageProperty)().TenantGrid
+               Assert.Equal("Pine Plaza||9 Pine Ave|Duplex|0", Texts(grid.Rows(2).Cells))
+               Assert.Equal("10", grid.Rows(2).Tag)
            End Sub)
     End Sub
 
@@ -62,7 +73,7 @@ Public Class PropertyTests
                AnswerDialog(DialogResult.OK)
                editor.Save_Button.PerformClick()
                Assert.False(editor.IsDisposed)
-               Assert.Equal("7", Sql("SELECT PropertyID FROM Properties"))
+               Assert.Equal("1,7,9", Sql("SELECT PropertyID FROM Properties"))
            End Sub)
     End Sub
 
@@ -90,7 +101,7 @@ Public Class PropertyTests
                list.TenantGrid.CurrentCell = list.TenantGrid.Rows(0).Cells(0)
                AnswerDialog(DialogResult.Yes)
                list.DeleteButton.PerformClick()
-               Assert.Equal("7", Sql("SELECT PropID FROM PROPERTY"))
+               Assert.Equal("7,9", Sql("SELECT PropertyID FROM Properties"))
                Assert.Equal(1, list.TenantGrid.Rows.Count)
                Assert.Equal("Elm House", list.TenantGrid.Rows(0).Cells(0).Value)
            End Sub)

@@ -15,23 +15,20 @@ Public Class TenantTests
     End Function
 
     <Fact>
-    Public Sub SaveNewOccupantUnderTheChosenTenant()
+    Public Sub SaveNewOccupantWithItsReferral()
         Ui(Sub()
-               Dim f As EditOccup = OpenOccupant(Nothing, "INSERT INTO Tenants (RowNum, DataComplete) VALUES (3, 0)", "INSERT INTO Addr_State (Code) VALUES (12), (40)")
+               Dim f As EditOccup = OpenOccupant(Nothing, "INSERT INTO Addr_State (Code) VALUES (12), (40)")
                f.GetComboBox1().SelectedIndex = 1
                f.FirstName.Text = "Ann"
                f.LastName.Text = "Lee"
                f.GetSsn().Text = "Lee household"
                f.GetIdNumber().Text = "123-45-6789"
-               f.GetOccupantComboBox().Items.Add("Lee")
-               f.GetOccupantIdComboBox().Items.Add("3")
-               f.GetOccupantComboBox().SelectedIndex = 0
+               f.GetComboBox11().SelectedIndex = 2
                f.GetListView2().Items.Add(New ListViewItem(New String() {"Tom", "7", "Son"}))
                f.GetSaveButton().PerformClick()
                Assert.True(f.IsDisposed)
-               Assert.Equal("3 40", Sql("SELECT TenRowNum || ' ' || OccupAddrSt FROM Occupants WHERE OccupFirstName = 'Ann'"))
+               Assert.Equal("Lee household|40|2|1", Sql("SELECT TenName, OccupAddrSt, OccupReferal, OccupDataComplete FROM Occupants WHERE OccupFirstName = 'Ann'"))
                Assert.Equal("123-45-6789", Sql("SELECT OccupSSN FROM Occupants WHERE OccupLastName = 'Lee'"))
-               Assert.Equal("1", Sql("SELECT DataComplete FROM Tenants WHERE RowNum = 3"))
                Assert.Equal("Tom", Sql("SELECT value1 FROM Xref WHERE tablenum = 110 AND value2 = 7"))
            End Sub)
     End Sub
@@ -55,8 +52,9 @@ Public Class TenantTests
                f.FirstName.Text = "Ben"
                f.LastName.Text = "Cole"
                f.GetSsn().Text = "Cole household"
+               f.GetComboBox11().SelectedIndex = 4
                f.GetSaveButton().PerformClick()
-               Assert.Equal("Ben Cole", Sql("SELECT OccupFirstName || ' ' || OccupLastName FROM Occupants WHERE RowNum = 8"))
+               Assert.Equal("Ben Cole 4.0", Sql("SELECT OccupFirstName || ' ' || OccupLastName || ' ' || OccupReferal FROM Occupants WHERE RowNum = 8"))
                Assert.Equal("1", Sql("SELECT COUNT(*) FROM OccupProfile WHERE OccupRowNum = 8"))
            End Sub)
     End Sub
@@ -132,20 +130,21 @@ Public Class TenantTests
     End Sub
 
     <Fact>
-    Public Sub MoveInWritesLeaseDatesAndDues()
+    Public Sub MoveInWritesLeaseDatesAndDuesOfAUnitWithNoDeposit()
         Ui(Sub()
-               StartMain(Property1, Unit11, Rent11, "INSERT INTO RentalLease (DordeTiaID) VALUES (11)")
+               StartMain(Property1, Unit11, "INSERT INTO EstateUnits (DordeTiaID, UnitRent, SecDeposit) VALUES (11, 900, 0)", "INSERT INTO RentalLease (DordeTiaID) VALUES (11)")
                Dim m As New MoveTenantIn With {.Tag = 5}
                m.Show()
                m.PropertyBox.SelectedIndex = 0
                m.UnitBox.SelectedIndex = 0
                m.RentPaid.Text = "300"
-               Assert.Equal("1,350", m.Amount.Text)
+               Assert.Equal("0.00", m.DepositDue.Text)
+               Assert.Equal("900", m.Amount.Text)
                m.LeaseTerm.SelectedItem = "1"
                m.LeaseBegins.Value = New Date(2025, 1, 31)
                m.Save_Button.PerformClick()
                Assert.Equal("2025-01-31 2025-02-28 1", Sql("SELECT LeaseBegins || ' ' || LeaseEnds || ' ' || LeasePeriod FROM RentalLease WHERE DordeTiaID = 11"))
-               Assert.Equal("Deposit 450,Rent 900,Rent Paid 300", Sql("SELECT group_concat(DueType || ' ' || Amount) FROM (SELECT * FROM NewDue WHERE PersonID = 5 ORDER BY DueType)"))
+               Assert.Equal("Rent 900,Rent Paid 300", Sql("SELECT group_concat(DueType || ' ' || Amount) FROM (SELECT * FROM NewDue WHERE PersonID = 5 ORDER BY DueType)"))
                EditOccup.DefInstance.Close()
            End Sub)
     End Sub
@@ -220,6 +219,10 @@ Public Class TenantTests
                Assert.Equal("950 950", Sql("SELECT d.RentAmt || ' ' || l.RentAmt FROM DetailInfo d, LeaseInfo l WHERE d.Lessee_ID = 21 AND l.Lessee_ID = 21"))
                Assert.Equal(Today, CDate(Sql("SELECT '' || LeaseApproved FROM DetailInfo WHERE Lessee_ID = 21")))
                Assert.Equal(-1, r.UnitNumberBox.SelectedIndex)
+               ' The untouched deposits were saved as the boxes' currency text and read back as amounts.
+               r.PropertyBox.SelectedIndex = 0
+               r.UnitNumberBox.SelectedIndex = 0
+               Assert.Equal({Format(950, "c"), Format(450, "c"), Format(100, "c")}, {r.OldRentEdit.Text, r.OldDepositEdit.Text, r.OldPetDepositEdit.Text})
            End Sub)
     End Sub
 

@@ -58,15 +58,15 @@ Public Class VendorTests
     End Sub
 
     <Fact>
-    Public Sub DeleteVendorRemovesOnlyThatVendor()
+    Public Sub DeleteVendorRemovesEveryVendorOfThatCompany()
         Ui(Sub()
                StartMain(Vendors).AddVendorButton.RaiseClick()
                Dim f = Child(Of ManageVendor)()
                f.VendorGrid.CurrentCell = f.VendorGrid.Rows(1).Cells(0)
                AnswerDialog(DialogResult.Yes)
                f.DeleteButton.PerformClick()
-               Assert.Equal("1,3", Sql("SELECT ID FROM Vendors ORDER BY ID"))
-               Assert.Equal(2, f.VendorGrid.Rows.Count)
+               Assert.Equal("3", Sql("SELECT ID FROM Vendors ORDER BY ID"))
+               Assert.Equal(1, f.VendorGrid.Rows.Count)
            End Sub)
     End Sub
 
@@ -103,15 +103,15 @@ Public Class VendorTests
     End Sub
 
     <Fact>
-    Public Sub DeleteInventoryRemovesOnlyThatItem()
+    Public Sub DeleteInventoryRemovesEveryItemOfThatName()
         Ui(Sub()
-               StartMain(Items, Suppliers).ManageInventoryButton.RaiseClick()
+               StartMain(Items, Suppliers, "INSERT INTO tblInventory (InventoryID, ProductName, Category, Supplier, Description, Quantity) VALUES (3, 'Saw', 'Tools', 4, 'hand', 2)").ManageInventoryButton.RaiseClick()
                Dim f = Child(Of ManageInventory)()
                f.InventoryGrid.CurrentCell = f.InventoryGrid.Rows(0).Cells(0)
                AnswerDialog(DialogResult.Yes)
                f.ButtonLeft.PerformClick()
-               Assert.Equal("2", Sql("SELECT InventoryID FROM tblInventory"))
-               Assert.Equal("Hammer|Tools|Hardware Co|sledge|3", Texts(f.InventoryGrid.Rows(0).Cells))
+               Assert.Equal("3", Sql("SELECT InventoryID FROM tblInventory"))
+               Assert.Equal("Saw|Tools|Hardware Co|hand|2", Texts(f.InventoryGrid.Rows(0).Cells))
            End Sub)
     End Sub
 
@@ -209,8 +209,36 @@ Public Class VendorTests
            End Sub)
     End Sub
 
+    ''' <summary>Clicks the entry of PurchaseOrderForm's item menu through the main window's bar manager.</summary>
+    Private Shared Sub ClickItemMenu(ByVal entry As String)
+        Startup.DefInst.DotNetBarManager1.ContextMenus("mainmultimenu").SubItems(entry).RaiseClick()
+    End Sub
+
     <Fact>
-    Public Sub ItemDialogRewritesTheSelectedLine()
+    Public Sub ItemMenuAddsALineAndRecomputesTheBalance()
+        Ui(Sub()
+               Dim f = OpenOrder()
+               Dim refused As String = Nothing
+               OnDialog(Of AddItem)(Sub(d)
+                                        d.InventoryName.SelectedIndex = 1
+                                        d.QuantityBox.Text = "x"
+                                        Raise(d.QuantityBox, "OnLostFocus", EventArgs.Empty)
+                                        refused = d.TotalPriceBox.Text
+                                        d.QuantityBox.Text = "2"
+                                        Raise(d.QuantityBox, "OnLostFocus", EventArgs.Empty)
+                                        d.SaveButton.PerformClick()
+                                    End Sub)
+               ClickItemMenu("Add Item")
+               Assert.Equal("50.00", refused)
+               Assert.Equal(3, f.ListView1.Items.Count)
+               Assert.Equal("Bolt|steel bolt|50.00|2|100.00", Texts(f.ListView1.Items(2).SubItems))
+               ' 300.00 of items, 8.25% tax (24.75), shipping 10 and other 5
+               Assert.Equal("339.75", f._AddText_16.Text)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ItemMenuEditRewritesTheSelectedLine()
         Ui(Sub()
                Dim f = OpenOrder()
                f.ListView1.Items(0).Selected = True
@@ -221,8 +249,21 @@ Public Class VendorTests
                                         d.SaveButton.PerformClick()
                                         d.CloseButton.PerformClick()
                                     End Sub)
-               f.DeleteSelectedItem()
+               ClickItemMenu("Edit Item")
                Assert.Equal("Nut|hex nut|2.50|3|7.50", Texts(f.ListView1.Items(0).SubItems))
+               Assert.Equal(2, f.ListView1.Items.Count)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ItemMenuRemoveTakesTheSelectedLineAway()
+        Ui(Sub()
+               Dim f = OpenOrder()
+               f.ListView1.Items(0).Selected = True
+               AnswerDialog(DialogResult.Yes)
+               ClickItemMenu("Remove Item")
+               Assert.Equal(1, f.ListView1.Items.Count)
+               Assert.Equal("Nut", f.ListView1.Items(0).Text)
            End Sub)
     End Sub
 

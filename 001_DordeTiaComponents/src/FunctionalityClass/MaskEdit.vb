@@ -337,8 +337,8 @@ Namespace FunctionalityClass
                     Me.Text = Replace(Me.Text, "-", "")
                     Me.Text = Replace(Me.Text, "(", "")
                     Me.Text = Replace(Me.Text, ")", "")
-                ' ZipPlus4 shares this branch so its dash is removed as well.
-                Case 7, 9 'ssn
+                ' ZipCode and ZipPlus4 share this branch so their dash is removed as well.
+                Case 7, 8, 9 'ssn
                     Me.Text = Replace(Me.Text, "-", "")
                 Case 1 'number
                 Case 4
