@@ -4,9 +4,8 @@
 ' SQL goes through AccessSql.Translate first. Readers give Access's types: declared INT columns,
 ' counts and AutoNumber keys as Integer, MONEY as Decimal (a MONEY holding an amount written as
 ' currency text, "$450.00", comes back as that amount, as Access's Currency column stores it),
-' DOUBLE as Double, DATETIME as Date
-' (a DATETIME holding text that is no date comes back as that text), BIT as Boolean, NULL as
-' DBNull. Errors from SQLite surface as OleDbException.
+' DOUBLE as Double, DATETIME as Date (a DATETIME holding text that is no date comes back as that
+' text), BIT as Boolean, NULL as DBNull. Errors from SQLite surface as OleDbException.
 Namespace Global.System.Data.OleDb
 
     Public NotInheritable Class OleDbConnection
@@ -154,9 +153,10 @@ Namespace Global.System.Data.OleDb
             If TypeOf v Is Long AndAlso CLng(v) >= Integer.MinValue AndAlso CLng(v) <= Integer.MaxValue Then
                 Return CInt(v)
             End If
-            ' SQLite reads currency text in a MONEY column as 0; GetString gives the text (and throws for a number).
-            Dim amount As Decimal
+            ' SQLite reads currency text in a MONEY column as 0; GetString gives the text (and throws
+            ' for a number).
             If TypeOf v Is Decimal AndAlso CDec(v) = 0 Then
+                Dim amount As Decimal
                 Try
                     If Decimal.TryParse(_inner.GetString(ordinal), Globalization.NumberStyles.Currency, Globalization.CultureInfo.CurrentCulture, amount) Then Return amount
                 Catch ex As InvalidCastException
