@@ -135,12 +135,12 @@ Namespace AppearanceClass
                 ' Use a new value to calculate the rectangle for progress.
                 newValueRect.Width = _
                     CInt(newValueRect.Width * _
-                         CDec((val - min) / (max - min)))
+                         CDec(If(max = min, 0, (val - min) / (max - min))))
 
                 ' Use an old value to calculate the rectangle for progress.
                 prevValueRect.Width = _
                     CInt(prevValueRect.Width * _
-                         CDec((oldValue - min) / (max - min)))
+                         CDec(If(max = min, 0, (oldValue - min) / (max - min))))
 
                 ' Calculate the invalidated rectangle.
                 Dim invalidatedRect As New Rectangle()
@@ -199,6 +199,7 @@ Namespace AppearanceClass
             ' The bar width is proportional to the client width, so any resize needs a full
             ' repaint.
             Invalidate()
+            MyBase.OnResize(e)
         End Sub  'OnResize
 
         Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
@@ -207,7 +208,7 @@ Namespace AppearanceClass
             ' Integer "/" in VB yields a Double, so this is a fraction from 0 to 1. For example,
             ' Minimum 0, Maximum 100 and Value 25 give 0.25, and a 200 px wide control gets a 50
             ' px bar.
-            Dim percent As New Decimal((val - min) / (max - min))
+            Dim percent As New Decimal(If(max = min, 0, (val - min) / (max - min)))
             Dim rect As Rectangle = ClientRectangle
 
             ' CInt rounds to the nearest integer, with halves going to the even neighbour.
@@ -222,7 +223,6 @@ Namespace AppearanceClass
                 DrawFixedBorder(gr)
             End If
             bar.Dispose()
-            gr.Dispose()
         End Sub  'OnPaint
 
         Private Sub Draw3DBorder(ByVal g As Graphics)
@@ -281,6 +281,7 @@ Namespace AppearanceClass
             ElseIf TextAlign = ContentAlignment.TopRight Then
                 g.DrawString(Caption, Font, p.Brush, New PointF(ClientRectangle.Width - strLen, 0))
             End If
+            p.Dispose()
         End Sub  'Draw3DBorder
 
         Private Sub DrawFixedBorder(ByVal g As Graphics)
@@ -329,6 +330,7 @@ Namespace AppearanceClass
             ElseIf TextAlign = ContentAlignment.TopRight Then
                 g.DrawString(Caption, Font, p.Brush, New PointF(ClientRectangle.Width - strLen, 0))
             End If
+            p.Dispose()
         End Sub  'DrawFixedBorder
 
 
