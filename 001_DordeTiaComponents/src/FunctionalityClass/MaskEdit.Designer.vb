@@ -16,6 +16,11 @@ Namespace FunctionalityClass
                 If Not (components Is Nothing) Then
                     components.Dispose()
                 End If
+
+                If ErrProv IsNot Nothing Then
+                    ErrProv.Dispose()
+                    ErrProv = Nothing
+                End If
             End If
             MyBase.Dispose(disposing)
         End Sub
