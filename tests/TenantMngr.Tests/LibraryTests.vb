@@ -38,6 +38,20 @@ Public Class LibraryTests
         Dim m = Leave(TestMaskEdit.MaskedTypes.Phone, "(000)000-0000", "555123")
         Assert.Equal("555123", m.Text)
         Assert.Contains("phone", m.ErrProv.GetError(m))
+        Dim bad = Leave(TestMaskEdit.MaskedTypes.Numeric, "##,###.##", "1.2.3")
+        Assert.Equal("1.2.3", bad.Text)
+        Assert.NotEqual("", bad.ErrProv.GetError(bad))
+    End Sub
+
+    <Fact>
+    Public Sub MaskEditTakesADecimalPointOnlyWhereTheMaskHasOne()
+        For Each type In {TestMaskEdit.MaskedTypes.Numeric, TestMaskEdit.MaskedTypes.SSN}
+            Dim m As New TestMaskEdit()
+            m.MaskType = type
+            Dim dot As New KeyPressEventArgs("."c)
+            Raise(m, "OnKeyPress", dot)
+            Assert.Equal(type = TestMaskEdit.MaskedTypes.SSN, dot.Handled)
+        Next
     End Sub
 
     <Fact>
@@ -48,6 +62,9 @@ Public Class LibraryTests
         p.Value = 80
         Assert.Equal(50, p.Value)
         p.Value = 3
+        Assert.Equal(10, p.Value)
+        p.Maximum = 10
+        p.Value = 10
         Assert.Equal(10, p.Value)
     End Sub
 

@@ -137,10 +137,10 @@ Namespace FunctionalityClass
                         MaskFormat = "###,###,###,###"
                         Me.MaxLength = 15
                     Case 8
-                        MaskFormat = "#####"
+                        MaskFormat = "00000"
                         Me.MaxLength = 5
                     Case 9
-                        MaskFormat = "#####-####"
+                        MaskFormat = "00000-0000"
                         Me.MaxLength = 9
 
                 End Select
@@ -274,7 +274,7 @@ Namespace FunctionalityClass
             End If
             Select Case tmpMask
 
-                Case 0, 5 'currency, percent
+                Case 0, 5, 1, 4 'currency, percent, digit, number
                     ' Only digits, "." and the listed control keys get through; "-", "," and "$"
                     ' are swallowed, so a negative amount cannot be typed.
                     Select Case e.KeyChar
@@ -291,7 +291,7 @@ Namespace FunctionalityClass
                     End Select
                 Case 3 'mask date
                     Select Case e.KeyChar
-                        Case "0", "1", "2", "3", "4", "5", "6", "7", "8", "9", "/"
+                        Case "0", "1", "2", "3", "4", "5", "6", "7", "8", "9"
                         Case Chr(Keys.Back), "."
                         Case Else
                             e.Handled = True
@@ -300,11 +300,11 @@ Namespace FunctionalityClass
                             End If
                     End Select
 
-                Case 1, 2, 6, 7, 4, 8, 9 'number, ein, phone, ssn
+                Case 2, 6, 7, 8, 9 'ein, phone, ssn, zip
                     Select Case e.KeyChar
                         Case "0", "1", "2", "3", "4", "5", "6", "7", "8", "9"
-                        ' "." is let through here even though these masks have no decimal part.
-                        Case Chr(Keys.Back), "."
+                        ' "." is not accepted here, since these masks have no decimal part.
+                        Case Chr(Keys.Back)
                         Case Else
                             e.Handled = True
                             If Me.Text <> "" Then
@@ -347,21 +347,28 @@ Namespace FunctionalityClass
         End Sub
 
         Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            MyBase.OnLeave(e)
             On Error Resume Next
             Dim dVal As Decimal
             Dim strDate As String
+            Dim bParsed As Boolean = True
             ' This parse runs for every mask, dates included. Under On Error Resume Next, text
             ' that is not a number leaves dVal at 0, which the date branch never uses.
             If Me.Text = "" Then
                 dVal = 0
             Else
                 dVal = CDec(Me.Text)
+                bParsed = (Err.Number = 0)
             End If
 
             ' The hint is cleared before the validation check, so it also goes away while
             ' validation is off.
             ErrProv.SetError(Me, "")
             If _usevalidation = False Then
+                Exit Sub
+            End If
+            If Not bParsed AndAlso tmpMask <> MaskedTypes.MaskDt Then
+                ErrProv.SetError(Me, "Please enter in a valid number.")
                 Exit Sub
             End If
 
