@@ -94,6 +94,7 @@ Partial Friend Class PopupForm
 
         'Fill the rectangle with the gradient
         e.Graphics.FillRectangle(gradBrush, recGradientRectangle)
+        gradBrush.Dispose()
 
         Dim bm As New Bitmap(PictureBox2.Width, PictureBox2.Height)
         Dim g As Graphics = Graphics.FromImage(bm)
@@ -106,7 +107,11 @@ Partial Friend Class PopupForm
         Dim centery As Single = (PictureBox2.Height - PictureBox4.Height) / 2
         g.FillRectangle(gradBru, rect)
         g.DrawImage(PictureBox4.Image, centerx, centery)
+        g.Dispose()
+        gradBru.Dispose()
+        Dim oldImage As Image = PictureBox2.Image
         PictureBox2.Image = bm
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
 
     End Sub
