@@ -63,11 +63,12 @@ Public Class Adjustments
     Private Sub GetAllTenantsAdd(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnitNumber.SelectedIndexChanged
         Try
             Dim MovedOutStr As String = String.Empty
-            OleDbHelper.ExecuteReader("SELECT * FROM Tenants WHERE TenantUnit =" & ComboBox1.Items(UnitNumber.SelectedIndex))
             AddList.Items.Clear()
             ListBox1.Items.Clear()
             ListBox2.Items.Clear()
             ListBox3.Items.Clear()
+            If UnitNumber.SelectedIndex = -1 Then Exit Sub
+            OleDbHelper.ExecuteReader("SELECT * FROM Tenants WHERE TenantUnit =" & ComboBox1.Items(UnitNumber.SelectedIndex))
             If AppState.PrimaryReader.IsClosed = False Then
                 While AppState.PrimaryReader.Read
                     If AppState.PrimaryReader("whichstatus") = 0 Then
@@ -296,14 +297,14 @@ Public Class Adjustments
 
     Private Sub ReversePost(ByVal sender As Object, ByVal e As System.EventArgs) Handles Command0.Click
         Try
-            If FinCheckControls() = False Then
-                Exit Sub
-            End If
-
-            If ReversTransTrigger() = False Then
-                Exit Sub
-            End If
             If MsgBox("Do you like to post this reverse transactions", MsgBoxStyle.Question + vbYesNo) = MsgBoxResult.Yes Then
+                If FinCheckControls() = False Then
+                    Exit Sub
+                End If
+
+                If ReversTransTrigger() = False Then
+                    Exit Sub
+                End If
                 InsRecord()
             End If
             Call GetPropertyList()
@@ -367,28 +368,30 @@ Public Class Adjustments
             End If
 
             Dim sql As String
+            Dim SqlLastName As String = Replace(LastName1, "'", "''")
+            Dim SqlFirstName As String = Replace(FirstName1, "'", "''")
             If CType(RentPaid.Text, Decimal) > 0 Then
 
-                sql = StringResolver.GetString(-780217021) & ComboBox1.Items(UnitNumber.SelectedIndex) & StringResolver.GetString(-780214052) & TenantId & StringResolver.GetString(-780227896) & LastName1 & StringResolver.GetString(-780209602) & FirstName1 & StringResolver.GetString(-780209602) & Format(Now, StringResolver.GetString(-780212497)) & StringResolver.GetString(-780224350) & WhtActivity & StringResolver.GetString(-780224325) & LastName1 & StringResolver.GetString(-780213084) & FirstName1 & StringResolver.GetString(-780224435) & Wht & StringResolver.GetString(-780209962) & CType(RentPaid.Text, Decimal) & StringResolver.GetString(-780227922)
-                OleDbHelper.ExecuteNonQuery(sql)
+                sql = StringResolver.GetString(-780217021) & ComboBox1.Items(UnitNumber.SelectedIndex) & StringResolver.GetString(-780214052) & TenantId & StringResolver.GetString(-780227896) & SqlLastName & StringResolver.GetString(-780209602) & SqlFirstName & StringResolver.GetString(-780209602) & Format(Now, StringResolver.GetString(-780212497)) & StringResolver.GetString(-780224350) & WhtActivity & StringResolver.GetString(-780224325) & SqlLastName & StringResolver.GetString(-780213084) & SqlFirstName & StringResolver.GetString(-780224435) & Wht & StringResolver.GetString(-780209962) & CType(RentPaid.Text, Decimal) & StringResolver.GetString(-780227922)
+                If OleDbHelper.ExecuteNonQuery(sql) = -1 Then Return False
 
             End If
 
             If CType(DepositPaid.Text, Decimal) > 0 Then
 
-                sql = StringResolver.GetString(-780217021) & ComboBox1.Items(UnitNumber.SelectedIndex) & StringResolver.GetString(-780214052) & TenantId & StringResolver.GetString(-780227896) & LastName1 & StringResolver.GetString(-780209602) & FirstName1 & StringResolver.GetString(-780209602) & Format(Now, StringResolver.GetString(-780212497)) & StringResolver.GetString(-780224431) & WhtActivity & StringResolver.GetString(-780224325) & LastName1 & StringResolver.GetString(-780213084) & FirstName1 & StringResolver.GetString(-780224435) & Wht & StringResolver.GetString(-780209962) & CType(DepositPaid.Text, Decimal) & StringResolver.GetString(-780227922)
-                OleDbHelper.ExecuteNonQuery(sql)
+                sql = StringResolver.GetString(-780217021) & ComboBox1.Items(UnitNumber.SelectedIndex) & StringResolver.GetString(-780214052) & TenantId & StringResolver.GetString(-780227896) & SqlLastName & StringResolver.GetString(-780209602) & SqlFirstName & StringResolver.GetString(-780209602) & Format(Now, StringResolver.GetString(-780212497)) & StringResolver.GetString(-780224431) & WhtActivity & StringResolver.GetString(-780224325) & SqlLastName & StringResolver.GetString(-780213084) & SqlFirstName & StringResolver.GetString(-780224435) & Wht & StringResolver.GetString(-780209962) & CType(DepositPaid.Text, Decimal) & StringResolver.GetString(-780227922)
+                If OleDbHelper.ExecuteNonQuery(sql) = -1 Then Return False
             End If
 
             If CType(LateCharge.Text, Decimal) > 0 Then
 
-                sql = StringResolver.GetString(-780217021) & ComboBox1.Items(UnitNumber.SelectedIndex) & StringResolver.GetString(-780214052) & TenantId & StringResolver.GetString(-780227896) & LastName1 & StringResolver.GetString(-780209602) & FirstName1 & StringResolver.GetString(-780209602) & Format(Now, StringResolver.GetString(-780212497)) & StringResolver.GetString(-780224404) & WhtActivity & StringResolver.GetString(-780224325) & LastName1 & StringResolver.GetString(-780213084) & FirstName1 & StringResolver.GetString(-780224435) & Wht & StringResolver.GetString(-780209962) & CType(LateCharge.Text, Decimal) & StringResolver.GetString(-780227922)
-                OleDbHelper.ExecuteNonQuery(sql)
+                sql = StringResolver.GetString(-780217021) & ComboBox1.Items(UnitNumber.SelectedIndex) & StringResolver.GetString(-780214052) & TenantId & StringResolver.GetString(-780227896) & SqlLastName & StringResolver.GetString(-780209602) & SqlFirstName & StringResolver.GetString(-780209602) & Format(Now, StringResolver.GetString(-780212497)) & StringResolver.GetString(-780224404) & WhtActivity & StringResolver.GetString(-780224325) & SqlLastName & StringResolver.GetString(-780213084) & SqlFirstName & StringResolver.GetString(-780224435) & Wht & StringResolver.GetString(-780209962) & CType(LateCharge.Text, Decimal) & StringResolver.GetString(-780227922)
+                If OleDbHelper.ExecuteNonQuery(sql) = -1 Then Return False
             End If
             If CType(OtherPaid.Text, Decimal) > 0 Then
 
-                sql = StringResolver.GetString(-780217021) & ComboBox1.Items(UnitNumber.SelectedIndex) & StringResolver.GetString(-780214052) & TenantId & StringResolver.GetString(-780227896) & LastName1 & StringResolver.GetString(-780209602) & FirstName1 & StringResolver.GetString(-780209602) & Format(Now, StringResolver.GetString(-780212497)) & StringResolver.GetString(-780224391) & WhtActivity & StringResolver.GetString(-780224325) & LastName1 & StringResolver.GetString(-780213084) & FirstName1 & StringResolver.GetString(-780224435) & Wht & StringResolver.GetString(-780209962) & CType(OtherPaid.Text, Decimal) & StringResolver.GetString(-780227922)
-                OleDbHelper.ExecuteNonQuery(sql)
+                sql = StringResolver.GetString(-780217021) & ComboBox1.Items(UnitNumber.SelectedIndex) & StringResolver.GetString(-780214052) & TenantId & StringResolver.GetString(-780227896) & SqlLastName & StringResolver.GetString(-780209602) & SqlFirstName & StringResolver.GetString(-780209602) & Format(Now, StringResolver.GetString(-780212497)) & StringResolver.GetString(-780224391) & WhtActivity & StringResolver.GetString(-780224325) & SqlLastName & StringResolver.GetString(-780213084) & SqlFirstName & StringResolver.GetString(-780224435) & Wht & StringResolver.GetString(-780209962) & CType(OtherPaid.Text, Decimal) & StringResolver.GetString(-780227922)
+                If OleDbHelper.ExecuteNonQuery(sql) = -1 Then Return False
             End If
 
             Return True
