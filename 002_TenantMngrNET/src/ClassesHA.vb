@@ -326,8 +326,9 @@ Module ErrorLogger
                 e.MachineName = sMachine
                 System.Diagnostics.EventLog.CreateEventSource(e)
             End If
-            Dim ev As New System.Diagnostics.EventLog(sLogName, sMachine, sSource)
-            ev.WriteEntry(sMsg, EventLogEntryType.Error)
+            Using ev As New System.Diagnostics.EventLog(sLogName, sMachine, sSource)
+                ev.WriteEntry(sMsg, EventLogEntryType.Error)
+            End Using
 
             'creating a log file
             Call createLogFile(ex.StackTrace & StringResolver.GetString(-780144189) & ex.Message)
