@@ -474,7 +474,7 @@ Partial Class EditOccup
         Me.EmpZip.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EmpZip.ForeColor = System.Drawing.SystemColors.WindowText
         Me.EmpZip.Location = New System.Drawing.Point(155, 301)
-        Me.EmpZip.MaskFormat = "#####-####"
+        Me.EmpZip.MaskFormat = "00000-0000"
         Me.EmpZip.MaskType = DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes.ZipCode
         Me.EmpZip.MaxLength = 12
         Me.EmpZip.Name = "EmpZip"
@@ -520,8 +520,8 @@ Partial Class EditOccup
         Me.GetBalloonTip1().SetBalloonCaption(Me.GetCellPhone(), "Social Security #")
         Me.GetBalloonTip1().SetBalloonText(Me.GetCellPhone(), "The occupant's Social Security number")
         Me.GetCellPhone().Location = New System.Drawing.Point(155, 126)
-        Me.GetCellPhone().MaskFormat = "(###) ###-####"
-        Me.GetCellPhone().MaskType = DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes.Phone
+        Me.GetCellPhone().MaskFormat = "###-##-####"
+        Me.GetCellPhone().MaskType = DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes.SSN
         Me.GetCellPhone().MaxLength = 12
         Me.GetCellPhone().Name = "SSN"
         Me.GetCellPhone().Size = New System.Drawing.Size(124, 20)
@@ -611,7 +611,7 @@ Partial Class EditOccup
         Me.AltZip.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AltZip.ForeColor = System.Drawing.SystemColors.WindowText
         Me.AltZip.Location = New System.Drawing.Point(154, 129)
-        Me.AltZip.MaskFormat = "#####-####"
+        Me.AltZip.MaskFormat = "00000-0000"
         Me.AltZip.MaskType = DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes.ZipCode
         Me.AltZip.MaxLength = 12
         Me.AltZip.Name = "AltZip"
@@ -787,7 +787,7 @@ Partial Class EditOccup
         Me.GetBalloonTip1().SetBalloonText(Me.GetButton2(), "Add an occupant who is committing to live in the apartment currently being leased" & _
                 ".")
         Me.GetButton2().ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.GetButton2().Location = New System.Drawing.Point(380, 496)
+        Me.GetButton2().Location = New System.Drawing.Point(271, 496)
         Me.GetButton2().Name = "RemoveOccup"
         Me.GetButton2().Size = New System.Drawing.Size(120, 28)
         Me.GetButton2().TabIndex = 816

@@ -107,6 +107,19 @@ Public Class TenantTests
            End Sub)
     End Sub
 
+    <Fact>
+    Public Sub SsnAndZipBoxesFormatTheirDigitsOnLeave()
+        Ui(Sub()
+               Dim f As EditOccup = OpenOccupant(Nothing)
+               f.GetCellPhone().Text = "123456789"
+               Raise(f.GetCellPhone(), "OnLeave", EventArgs.Empty)
+               Assert.Equal("123-45-6789", f.GetCellPhone().Text)
+               f.AltZip.Text = "021341234"
+               Raise(f.AltZip, "OnLeave", EventArgs.Empty)
+               Assert.Equal("02134-1234", f.AltZip.Text)
+           End Sub)
+    End Sub
+
     Private Const Property1 As String = "INSERT INTO EstatePropr (OfficialName, DordeTiaID) VALUES ('Elm Court', 1)"
     Private Const Unit11 As String = "INSERT INTO AppUnit (DordeTiaID, MeterID, UnitID, Unit) VALUES (1, 11, 1, '101')"
     Private Const Rent11 As String = "INSERT INTO EstateUnits (DordeTiaID, UnitRent, SecDeposit) VALUES (11, 900, 450)"
