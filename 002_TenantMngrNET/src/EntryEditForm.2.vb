@@ -284,7 +284,7 @@ Partial Friend NotInheritable Class EntryEditForm
                 End While
                 AppState.PrimaryReader.Close()
             End If
-            OleDbHelper.ExecuteReader(StringResolver.GetString(-780140800) & ComboBox1.Items(UnitBox.SelectedIndex).ToString())
+            If UnitBox.SelectedIndex <> -1 Then OleDbHelper.ExecuteReader(StringResolver.GetString(-780140800) & ComboBox1.Items(UnitBox.SelectedIndex).ToString())
             If Not AppState.PrimaryReader.IsClosed Then
                 While (AppState.PrimaryReader.Read())
                     strReturn += StringResolver.GetString(-780140748) & ReportBuilder.NormalizeText(AppState.PrimaryReader(StringResolver.GetString(-780226842)).ToString()) & StringResolver.GetString(-780213084) & ReportBuilder.NormalizeText(AppState.PrimaryReader(StringResolver.GetString(-780221497)).ToString()) & StringResolver.GetString(-780141374)
