@@ -81,6 +81,7 @@ Public Class Floorplan
             FloorplanName.Text = String.Empty
             Bedrooms.Text = String.Empty
             Bathrooms.Text = String.Empty
+            SquareFoot.Text = String.Empty
             Rent.Text = String.Empty
             Deposit.Text = String.Empty
             Comments.Text = String.Empty
@@ -139,6 +140,7 @@ Public Class Floorplan
                     FloorplanName.Text = String.Empty
                     Bedrooms.Text = String.Empty
                     Bathrooms.Text = String.Empty
+                    SquareFoot.Text = String.Empty
                     Rent.Text = String.Empty
                     Deposit.Text = String.Empty
                     Comments.Text = String.Empty
