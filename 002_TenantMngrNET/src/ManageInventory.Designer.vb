@@ -200,7 +200,7 @@ Partial Class ManageInventory
         Me.FourthLabel.Name = "Label4"
         Me.FourthLabel.Size = New System.Drawing.Size(60, 14)
         Me.FourthLabel.TabIndex = 3
-        Me.FourthLabel.Text = "Quantity"
+        Me.FourthLabel.Text = "Description"
         '
         'ThirdLabel
         '
