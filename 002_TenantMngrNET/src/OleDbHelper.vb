@@ -212,7 +212,7 @@ Module OleDbHelper
         Try
             Dim regKey As RegistryKey
             Dim valor As String = String.Empty
-            regKey = Registry.LocalMachine.OpenSubKey(clave, True)
+            regKey = Registry.LocalMachine.OpenSubKey(clave, False)
             If regKey IsNot Nothing Then
                 valor = regKey.GetValue(nombreValor, String.Empty).ToString()
                 regKey.Close()
@@ -229,6 +229,7 @@ Module OleDbHelper
             Dim regKey As RegistryKey = Registry.LocalMachine.OpenSubKey(clave, True)
             If regKey IsNot Nothing Then
                 regKey.SetValue(nombreValor, valor)
+                regKey.Close()
             End If
         Catch ex As Exception
             ErrorLogger.LogException(ex, False)
