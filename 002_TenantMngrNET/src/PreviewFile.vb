@@ -109,7 +109,7 @@ Partial Public Class PreviewFile
                     PreviewBox.FindAndReplace(StringResolver.GetString(-780232397), Format(AppState.PrimaryReader(StringResolver.GetString(-780217534)), StringResolver.GetString(-780230965)), True, False, False)
 
                     PreviewBox.FindAndReplace(StringResolver.GetString(-780230949), AppState.PrimaryReader(StringResolver.GetString(-780230935)).ToString(), True, False, False)
-                    PreviewBox.FindAndReplace(StringResolver.GetString(-780230919), Format(AppState.PrimaryReader(StringResolver.GetString(-780225021)).ToString(), StringResolver.GetString(-780223850)), True, False, False)
+                    PreviewBox.FindAndReplace(StringResolver.GetString(-780230919), Format(AppState.PrimaryReader(StringResolver.GetString(-780225021)), StringResolver.GetString(-780223850)), True, False, False)
                     PreviewBox.FindAndReplace(StringResolver.GetString(-780231024), Format(AppState.PrimaryReader(StringResolver.GetString(-780222736)), StringResolver.GetString(-780223850)), True, False, False)
                     PreviewBox.FindAndReplace(StringResolver.GetString(-780231003), Format(AppState.PrimaryReader(StringResolver.GetString(-780230987)), StringResolver.GetString(-780223850)), True, False, False)
 
