@@ -418,6 +418,7 @@ Friend NotInheritable Class PurchaseOrderForm
             poVal = ditem * (CDec(SalesTaxText.Text) / 100)
             _AddText_16.Text = Format(ditem + CDec(ShippingText.Text) + CDec(OtherText.Text) + poVal, "#,##0.00")
         Catch ex As Exception
+            initializingForm = False
             ErrorLogger.LogException(ex, True)
         End Try
 
@@ -592,9 +593,9 @@ Friend NotInheritable Class PurchaseOrderForm
                 mailText = mailText + "<TD align='center'><font size='2'>" + ListView1.Items(i).SubItems(3).Text + "</font></TD>"
                 mailText = mailText + "<TD width='20%' align='right'><font size='2'>" + ListView1.Items(i).SubItems(4).Text + "</font></TD>"
                 mailText = mailText + "</TR>"
-                ' Multiplies sub items 2 and 3 of each row, e.g. 12.50 × 3 = 37.50. A non-numeric
-                ' sub item 3 throws and ends the report at the catch.
-                vendorPrice = vendorPrice + CDec(ListView1.Items(i).SubItems(2).Text) * CDec(ListView1.Items(i).SubItems(3).Text)
+                ' Adds the amount in sub item 4 of each row, e.g. 37.50. A non-numeric
+                ' sub item 4 throws and ends the report at the catch.
+                vendorPrice = vendorPrice + CDec(ListView1.Items(i).SubItems(4).Text)
             Next
             mailText = mailText + "</TABLE>"
             vendorItemList = String.Empty

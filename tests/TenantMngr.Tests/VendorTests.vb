@@ -188,10 +188,12 @@ Public Class VendorTests
     Public Sub CopyAndExitShowsTheOrderAsHtml()
         Ui(Sub()
                Dim f = OpenOrder()
+               ' A line as the form adds it from AccountSetup: its unit is the word Each.
+               f.ListView1.Items.Add(New ListViewItem(New String() {"Kit", "tool kit", "40.00", "Each", "40.00"}))
                f.Button3.PerformClick()
                Dim viewer = Application.OpenForms.Cast(Of Form)().Single(Function(w) w.Text = "VendorAddForm")
                viewer.Close()
-               For Each part In {"<TD><font size='2'>Nut</font></TD>", "Item Total: 200.00", "Sale tax: 16.50", "Order total: 231.50", "Order No: PO-7", "Ship To: Oak", "Bill To: Oak Mgmt", "Vendor: Acme"}
+               For Each part In {"<TD><font size='2'>Nut</font></TD>", "Item Total: 240.00", "Sale tax: 19.80", "Order total: 231.50", "Order No: PO-7", "Ship To: Oak", "Bill To: Oak Mgmt", "Vendor: Acme"}
                    Assert.Contains(part, AppState.ReportFolder)
                Next
                Assert.True(f._AddCheck_0.Checked)
