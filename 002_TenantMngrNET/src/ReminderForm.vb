@@ -198,7 +198,7 @@ Public Class ReminderForm
                         Exit Sub
                     End If
                     ApplyCharges.DefInstance.Show()
-                Case "RecordCommission"
+                Case "RecordCommission", "PayCommission"
                     ToWPM.Show()
             End Select
         Catch ex As Exception

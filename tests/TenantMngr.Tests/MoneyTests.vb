@@ -317,6 +317,9 @@ Public Class MoneyTests
                Dim link = Child(Of ReminderForm)().XpReminderBox.Controls("RemLink0")
                Assert.Equal("Monthly commission payment pending for April 2024: Click here to make payment", link.Text)
                Assert.Equal("PayCommission", link.Tag)
+               Raise(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(CType(link, LinkLabel).Links(0)))
+               Dim shown = Application.OpenForms.OfType(Of ToWPM)().Single()
+               shown.Close()
            End Sub)
     End Sub
 
