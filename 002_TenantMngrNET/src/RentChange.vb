@@ -108,7 +108,7 @@ Public Class RentChange
 
                 ' CDec throws on empty or non-numeric text. The error is logged, no statement
                 ' runs, and the form stays open.
-                sql = StringResolver.GetString(-780256327) & CStr(CDec(Me.RentAmt.Text))
+                sql = StringResolver.GetString(-780256327) & CDec(Me.RentAmt.Text).ToString(System.Globalization.CultureInfo.InvariantCulture)
                 If (Me.TypeCombo.SelectedIndex = 1) Then
                     ' Single quotes are doubled because the floorplan name is placed inside a
                     ' quoted SQL literal.
@@ -116,7 +116,7 @@ Public Class RentChange
                 End If
                 OleDbHelper.ExecuteNonQuery(sql)
 
-                polq = StringResolver.GetString(-780256391) & CStr(CDec(Me.RentAmt.Text))
+                polq = StringResolver.GetString(-780256391) & CDec(Me.RentAmt.Text).ToString(System.Globalization.CultureInfo.InvariantCulture)
                 If (Me.TypeCombo.SelectedIndex = 1) Then
                     polq = polq & StringResolver.GetString(-780256413) & Me.FloorplanCombo.Text.Replace("'", "''")
                 End If
@@ -126,13 +126,13 @@ Public Class RentChange
 
 
                 ' The percent box holds whole percents, so 5 is sent as 0.05.
-                sql = StringResolver.GetString(-780256465) & CStr(CDec(Me.Percent.Text) / 100)
+                sql = StringResolver.GetString(-780256465) & (CDec(Me.Percent.Text) / 100).ToString(System.Globalization.CultureInfo.InvariantCulture)
                 If (Me.TypeCombo.SelectedIndex = 1) Then
                     sql = sql & StringResolver.GetString(-780256413) & Me.FloorplanCombo.Text.Replace("'", "''")
                 End If
                 OleDbHelper.ExecuteNonQuery(sql)
 
-                polq = StringResolver.GetString(-780257072) & CStr(CDec(Me.Percent.Text) / 100)
+                polq = StringResolver.GetString(-780257072) & (CDec(Me.Percent.Text) / 100).ToString(System.Globalization.CultureInfo.InvariantCulture)
                 If (Me.TypeCombo.SelectedIndex = 1) Then
                     polq = polq & StringResolver.GetString(-780256413) & Me.FloorplanCombo.Text.Replace("'", "''")
                 End If
