@@ -224,7 +224,7 @@ Partial Class Setup_Wizard
         Me.ZipCodeBox.Location = New System.Drawing.Point(167, 151)
         Me.ZipCodeBox.MaskFormat = StringResolver.GetString(-780207866)
         Me.ZipCodeBox.MaskType = CType(8, DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes)
-        Me.ZipCodeBox.MaxLength = 4
+        Me.ZipCodeBox.MaxLength = 5
         Me.ZipCodeBox.Name = StringResolver.GetString(-780207862)
         Me.ZipCodeBox.Size = New System.Drawing.Size(123, 20)
         Me.ZipCodeBox.TabIndex = 413
