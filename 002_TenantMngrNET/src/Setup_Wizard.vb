@@ -115,6 +115,9 @@ Partial Public Class Setup_Wizard
             End If
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)
+            If AppState.PrimaryReader IsNot Nothing AndAlso AppState.PrimaryReader.IsClosed = False Then
+                AppState.PrimaryReader.Close()
+            End If
         End Try
     End Sub
 #End Region
@@ -202,9 +205,9 @@ Partial Public Class Setup_Wizard
             sql = StringResolver.GetString(-780209250)
             sql = sql & StringResolver.GetString(-780209617) & _
                     SqlText(CompanyNameBox.Text) & StringResolver.GetString(-780209602) & SqlText(CompanyAddress1Box.Text) & StringResolver.GetString(-780209602) & SqlText(CompanyAddress2Box.Text) & _
-                    StringResolver.GetString(-780209602) & SqlText(CompanyCityBox.Text) & StringResolver.GetString(-780209602) & StateCombo.Text & StringResolver.GetString(-780209602) & CType(ZipCodeBox, TextBox).Text & _
-                    StringResolver.GetString(-780209602) & CType(CompanyPhoneBox, TextBox).Text & StringResolver.GetString(-780209602) & CType(CompanyFaxBox, TextBox).Text & _
-                    StringResolver.GetString(-780209602) & SqlText(CompanyEmailBox.Text) & StringResolver.GetString(-780209962) & CType(LateAmountBox, TextBox).Text & _
+                    StringResolver.GetString(-780209602) & SqlText(CompanyCityBox.Text) & StringResolver.GetString(-780209602) & SqlText(StateCombo.Text) & StringResolver.GetString(-780209602) & SqlText(CType(ZipCodeBox, TextBox).Text) & _
+                    StringResolver.GetString(-780209602) & SqlText(CType(CompanyPhoneBox, TextBox).Text) & StringResolver.GetString(-780209602) & SqlText(CType(CompanyFaxBox, TextBox).Text) & _
+                    StringResolver.GetString(-780209602) & SqlText(CompanyEmailBox.Text) & StringResolver.GetString(-780209962) & SqlText(CType(LateAmountBox, TextBox).Text) & _
                     StringResolver.GetString(-780214052) & CType(LateDayPicker.Value, String) & StringResolver.GetString(-780214052) & strLogin & _
                     StringResolver.GetString(-780209956) & LastRollPicker.Text & StringResolver.GetString(-780209950) & LastFeePicker.Text & StringResolver.GetString(-780209943)
 
