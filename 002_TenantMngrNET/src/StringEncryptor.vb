@@ -62,7 +62,7 @@ Public NotInheritable Class StringEncryptor
                 Return String.Empty
             End If
         Catch
-            Return String.Empty
+            Throw
         End Try
     End Function
 
@@ -124,7 +124,7 @@ Public NotInheritable Class StringEncryptor
 
             End If
         Catch
-            Return String.Empty
+            Throw
 
         End Try
     End Function

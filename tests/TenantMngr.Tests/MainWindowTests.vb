@@ -15,7 +15,7 @@ Public Class MainWindowTests
         Dim secret As String = StringEncryptor.EncryptTripleDes("tenant 42")
         Assert.NotEqual("tenant 42", secret)
         Assert.Equal("tenant 42", StringEncryptor.DecryptTripleDes(secret))
-        Assert.Equal(String.Empty, StringEncryptor.DecryptTripleDes("not encrypted"))
+        Assert.ThrowsAny(Of Exception)(Function() StringEncryptor.DecryptTripleDes("not encrypted"))
     End Sub
 
     <Fact>
