@@ -29,6 +29,7 @@ Partial Public Class Unit
             LoadUnit(CInt(Me.Tag))
 
         Catch ex As Exception
+            ErrorLogger.LogException(ex, True)
         End Try
     End Sub
     Private Sub HandleRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView2.DoubleClick
@@ -91,8 +92,14 @@ Partial Public Class Unit
 
         Try
             'Exit if required unit data is missing
-            If Trim(Me.UnitNumber.Text) = "" Or Trim(Me.Address.Text) = "" Or Trim(Me.GetUnitStateCombo().Text) = "" Or Me.GetPropertyCombo().SelectedIndex = -1 Then _
+            If Trim(Me.UnitNumber.Text) = "" Or Trim(Me.Address.Text) = "" Or Trim(Me.GetUnitStateCombo().Text) = "" Or Me.GetPropertyCombo().SelectedIndex = -1 Or Trim(Me.GetGracePeriodDays().Text) = "" Or Trim(Me.GetLateFee().Text) = "" Then _
             MsgBox(StringResolver.GetString(-780207206), MsgBoxStyle.Exclamation) : Return False
+            For _RowIndex = 0 To Me.GetGridView().Rows.Count - 1
+                If Not (Me.GetGridView().Rows(_RowIndex).Cells(0).Value Is Nothing) And Not (Me.GetGridView().Rows(_RowIndex).Cells(1).Value Is Nothing) And Not (Me.GetGridView().Rows(_RowIndex).Cells(2).Value Is Nothing) Then
+                    If Me.GetGridView().Rows(_RowIndex).Cells(3).Value Is Nothing Or Me.GetGridView().Rows(_RowIndex).Cells(4).Value Is Nothing Then _
+                    MsgBox(StringResolver.GetString(-780207206), MsgBoxStyle.Exclamation) : Return False
+                End If
+            Next
 
             If CInt(DefInstance.Tag) = 0 Then
                 'Exit if unit address & unit number exist on database
@@ -117,7 +124,7 @@ Partial Public Class Unit
                     AppState.PrimaryReader.Close()
                 End If
                 Std_Command = StringResolver.GetString(-780268095) & _rowCount & StringResolver.GetString(-780268142)
-                OleDbHelper.ExecuteNonQuery(Std_Command)
+                If OleDbHelper.ExecuteNonQuery(Std_Command) = -1 Then Return False
 
             End If
 
@@ -160,12 +167,12 @@ Partial Public Class Unit
             If OleDbHelper.ExecuteNonQuery(Std_Command) = -1 Then Return False
 
             Std_Command = StringResolver.GetString(-780271094) & _rowCount
-            OleDbHelper.ExecuteNonQuery(Std_Command)
+            If OleDbHelper.ExecuteNonQuery(Std_Command) = -1 Then Return False
 
             For _RowIndex = 0 To Me.GetGridView().Rows.Count - 1
                 If Not (Me.GetGridView().Rows(_RowIndex).Cells(0).Value Is Nothing) And Not (Me.GetGridView().Rows(_RowIndex).Cells(1).Value Is Nothing) And Not (Me.GetGridView().Rows(_RowIndex).Cells(2).Value Is Nothing) Then
 
-                    If CBool(Me.GetGridView().Rows(_RowIndex).Cells(5).Value.ToString()) = True Then
+                    If Me.GetGridView().Rows(_RowIndex).Cells(5).Value IsNot Nothing AndAlso CBool(Me.GetGridView().Rows(_RowIndex).Cells(5).Value.ToString()) = True Then
                         _IsChecked = 1
                     Else
                         _IsChecked = 0
@@ -179,11 +186,11 @@ Partial Public Class Unit
                     Std_Command = Std_Command & Me.GetGridView().Rows(_RowIndex).Cells(2).Value.ToString.Replace(StringResolver.GetString(-780210415), StringResolver.GetString(-780210848)) & StringResolver.GetString(-780227874)
                     Std_Command = Std_Command & Format(CDate(Me.GetGridView().Rows(_RowIndex).Cells(3).Value.ToString()), StringResolver.GetString(-780212497)) & StringResolver.GetString(-780236456)
                     Std_Command = Std_Command & _IsChecked & StringResolver.GetString(-780270782)
-                    OleDbHelper.ExecuteNonQuery(Std_Command)
+                    If OleDbHelper.ExecuteNonQuery(Std_Command) = -1 Then Return False
                 End If
             Next
             Std_Command = StringResolver.GetString(-780263041) & _rowCount
-            OleDbHelper.ExecuteNonQuery(Std_Command)
+            If OleDbHelper.ExecuteNonQuery(Std_Command) = -1 Then Return False
 
             For _RowIndex = 0 To Me.GetListView2().Items.Count - 1
                 If Me.GetListView2().Items(_RowIndex).Checked = True Then
@@ -213,7 +220,7 @@ Partial Public Class Unit
                     Std_Command = Std_Command & lv.SubItems(5).Text.Replace(StringResolver.GetString(-780210415), StringResolver.GetString(-780210848)) & StringResolver.GetString(-780209602)
                     Std_Command = Std_Command & lv.SubItems(6).Text.Replace(StringResolver.GetString(-780210415), StringResolver.GetString(-780210848)) & StringResolver.GetString(-780209602)
                     Std_Command = Std_Command & lv.SubItems(7).Text.Replace(StringResolver.GetString(-780210415), StringResolver.GetString(-780210848)) & StringResolver.GetString(-780237242)
-                    OleDbHelper.ExecuteNonQuery(Std_Command)
+                    If OleDbHelper.ExecuteNonQuery(Std_Command) = -1 Then Return False
                     lv = Nothing
                 End If
             Next
