@@ -189,14 +189,14 @@ Friend Class VendorForm
             sql = sql & StringResolver.GetString(-780264278) & WorkPhoneBox.Text.Replace(StringResolver.GetString(-780210415), StringResolver.GetString(-780210848)) & StringResolver.GetString(-780210415)
             sql = sql & StringResolver.GetString(-780264380) & Description.Text.Replace(StringResolver.GetString(-780210415), StringResolver.GetString(-780210848)) & StringResolver.GetString(-780210415)
             sql = sql & StringResolver.GetString(-780264365) & FenBox.Text.Replace(StringResolver.GetString(-780210415), StringResolver.GetString(-780210848)) & StringResolver.GetString(-780210415)
-            sql = sql & StringResolver.GetString(-780264351) & AccountCategory.SelectedItem.ToString.Replace(StringResolver.GetString(-780210415), StringResolver.GetString(-780210848)) & StringResolver.GetString(-780210415)
-            If CInt(Val(PercentOffBox.Text)) > 0 Then
+            sql = sql & StringResolver.GetString(-780264351) & Convert.ToString(AccountCategory.SelectedItem).Replace(StringResolver.GetString(-780210415), StringResolver.GetString(-780210848)) & StringResolver.GetString(-780210415)
+            If Val(PercentOffBox.Text) >= 0 Then
                 sql = sql & StringResolver.GetString(-780264443) & Val(PercentOffBox.Text).ToString(System.Globalization.CultureInfo.InvariantCulture)
             End If
-            If CInt(Val(DiscPayBox.Text)) > 0 Then
+            If Val(DiscPayBox.Text) >= 0 Then
                 sql = sql & StringResolver.GetString(-780264431) & Val(DiscPayBox.Text).ToString(System.Globalization.CultureInfo.InvariantCulture)
             End If
-            If CInt(Val(DiscDateBox.Text)) > 0 Then
+            If Val(DiscDateBox.Text) >= 0 Then
                 sql = sql & StringResolver.GetString(-780264416) & Val(DiscDateBox.Text).ToString(System.Globalization.CultureInfo.InvariantCulture)
             End If
             sql = sql & StringResolver.GetString(-780264388) & CStr(vendorId)
