@@ -259,7 +259,7 @@ Public NotInheritable Class CalendarColumn
         End Get
         Set(ByVal value As DataGridViewCell)
             ' Ensure that the cell used for the template is a CalendarCell. 
-            If value IsNot Nothing AndAlso Not value.[GetType]().IsAssignableFrom(GetType(CalendarCell)) Then
+            If value IsNot Nothing AndAlso Not GetType(CalendarCell).IsAssignableFrom(value.[GetType]()) Then
                 Throw New InvalidCastException(StringResolver.GetString(-780142982))
             End If
             MyBase.CellTemplate = value
@@ -303,9 +303,18 @@ Public NotInheritable Class DatabaseInstaller
 
             connection = Nothing
 
+            Return True
+
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)
+        Finally
+            If connection IsNot Nothing Then
+                connection.Dispose()
+                connection = Nothing
+            End If
         End Try
+
+        Return False
 
     End Function
 
@@ -321,6 +330,7 @@ Public NotInheritable Class DatabaseInstaller
 
 
             ErrorLogger.LogException(ex, True)
+            Throw
 
         End Try
 
