@@ -38,7 +38,7 @@ Public Class Export
                 ' The name is the typed location plus "MM.dd.yy as of -1.csv", e.g. "C:\Data\"
                 ' gives "C:/Data/" followed by that name. Without a trailing separator, the date
                 ' text joins onto the last folder name.
-                Dim sw As System.IO.StreamWriter = System.IO.File.CreateText(FileLocation.Text.Replace("\", "/") & String.Empty & FileNameAppend)
+                Using sw As System.IO.StreamWriter = System.IO.File.CreateText(FileLocation.Text.Replace("\", "/") & String.Empty & FileNameAppend)
                 sw.WriteLine("Type,Num,Date,Name,Memo," _
                     & "Clr,Split,Amount,Balance," _
                     & "Account,Account Balance")
@@ -50,11 +50,12 @@ Public Class Export
                     & "t1.accountid=t2.accountid inner join person t3 on " _
                     & "t3.person_uid=t1.person_uid left join work_hud t4 on t4.unt_uid=t1.unt_uid " _
                     & "where t1.date between '" _
-                    & StartingDate.Text & "' AND '" _
-                    & EndingDate.Text & "' " _
+                    & StartingDate.Text.Replace("'", "''") & "' AND '" _
+                    & EndingDate.Text.Replace("'", "''") & "' " _
                     & "order by t1.date desc, t1.displayorder, t1.createdon desc ")
                 ' If the reader is closed, the file holds only the header, yet success is still
                 ' reported.
+                Try
                 If AppState.PrimaryReader.IsClosed = False Then
                     While AppState.PrimaryReader.Read
                         LineText = "TRANS,," & Format(AppState.PrimaryReader("date"), "MM/dd/yyyy") & ",Journal Entry: " _
@@ -84,7 +85,13 @@ Public Class Export
                     End While
                     AppState.PrimaryReader.Close()
                 End If
+                Finally
+                    If Not AppState.PrimaryReader.IsClosed Then
+                        AppState.PrimaryReader.Close()
+                    End If
+                End Try
                 sw.Close()
+                End Using
                 MsgBox("Export completed successfully." & vbCrLf & "File Location/Name: " & FileLocation.Text & " ")
                 Return True
             End If
