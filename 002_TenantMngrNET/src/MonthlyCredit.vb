@@ -68,6 +68,7 @@ Public Class MonthlyCredit
         Try
             ' If several rows come back, the last one sets the rent. If none come back, the
             ' previous rent text stays.
+            If UnitNumber.SelectedIndex = -1 Then Exit Sub
             OleDbHelper.ExecuteReader(StringResolver.GetString(-780238376) & ComboBox1.Items(UnitNumber.SelectedIndex).ToString)
             If AppState.PrimaryReader.IsClosed = False Then
                 Do While AppState.PrimaryReader.Read()

@@ -307,7 +307,7 @@ Public Class MoveTenantIn
             ' The grid lists this unit's Person rows with StatusID 7, the same rows Save_Click
             ' marks.
             DataGridView1.Rows.Clear()
-
+            If UnitBox.SelectedIndex = -1 Then Exit Sub
             OleDbHelper.ExecuteReader("SELECT * FROM Person WHERE StatusID = 7 AND BillingID = " & ComboBox1.Items(UnitBox.SelectedIndex).ToString)
             If AppState.PrimaryReader.IsClosed = False Then
                 Do While AppState.PrimaryReader.Read
