@@ -1,4 +1,4 @@
-' Tests of the DordeTia.Components library (issue 3): MaskEdit, ProgressPane, DordeTiaWizard, RichTextBoxEx.
+' Tests of the DordeTia.Components library: MaskEdit, ProgressPane, DordeTiaWizard, RichTextBoxEx.
 Public Class LibraryTests
 
     ' Reaches MaskEdit's protected OnEnter/OnLeave, as focus moving in and out would.
