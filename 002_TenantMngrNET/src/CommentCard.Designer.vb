@@ -142,7 +142,7 @@ Partial Class CommentCard
         Me.BalloonTip1.SetBalloonText(Me.phonenumber, StringResolver.GetString(-780233338))
         Me.phonenumber.Location = New System.Drawing.Point(160, 64)
         Me.phonenumber.MaskFormat = StringResolver.GetString(-780207784)
-        Me.phonenumber.MaskType = CType(6, DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes)
+        Me.phonenumber.MaskType = DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes.Phone
         Me.phonenumber.MaxLength = 15
         Me.phonenumber.Name = StringResolver.GetString(-780233291)
         Me.phonenumber.Size = New System.Drawing.Size(135, 20)

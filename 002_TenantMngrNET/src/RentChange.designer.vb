@@ -68,7 +68,7 @@ Partial Class RentChange
         Me.RentAmt.ForeColor = System.Drawing.SystemColors.WindowText
         Me.RentAmt.Location = New System.Drawing.Point(225, 96)
         Me.RentAmt.MaskFormat = StringResolver.GetString(-780207652)
-        Me.RentAmt.MaskType = CType(0, DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes)
+        Me.RentAmt.MaskType = DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes.Currency
         Me.RentAmt.MaxLength = 5
         Me.RentAmt.Name = StringResolver.GetString(-780261454)
         Me.RentAmt.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -173,7 +173,7 @@ Partial Class RentChange
         Me.Percent.ForeColor = System.Drawing.SystemColors.WindowText
         Me.Percent.Location = New System.Drawing.Point(225, 132)
         Me.Percent.MaskFormat = StringResolver.GetString(-780256629)
-        Me.Percent.MaskType = CType(5, DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes)
+        Me.Percent.MaskType = DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes.Percent
         Me.Percent.MaxLength = 5
         Me.Percent.Name = StringResolver.GetString(-780256609)
         Me.Percent.RightToLeft = System.Windows.Forms.RightToLeft.No

@@ -158,7 +158,7 @@ Partial Class Setup_Wizard
         '
         Me.LateAmountBox.Location = New System.Drawing.Point(163, 9)
         Me.LateAmountBox.MaskFormat = StringResolver.GetString(-780207652)
-        Me.LateAmountBox.MaskType = CType(0, DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes)
+        Me.LateAmountBox.MaskType = DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes.Currency
         Me.LateAmountBox.MaxLength = 10
         Me.LateAmountBox.Name = StringResolver.GetString(-780207639)
         Me.LateAmountBox.Size = New System.Drawing.Size(80, 21)
@@ -211,7 +211,7 @@ Partial Class Setup_Wizard
         Me.CompanyPhoneBox.Font = New System.Drawing.Font(StringResolver.GetString(-780211692), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CompanyPhoneBox.Location = New System.Drawing.Point(167, 190)
         Me.CompanyPhoneBox.MaskFormat = StringResolver.GetString(-780207784)
-        Me.CompanyPhoneBox.MaskType = CType(6, DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes)
+        Me.CompanyPhoneBox.MaskType = DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes.Phone
         Me.CompanyPhoneBox.MaxLength = 15
         Me.CompanyPhoneBox.Name = StringResolver.GetString(-780207756)
         Me.CompanyPhoneBox.Size = New System.Drawing.Size(157, 20)
@@ -223,7 +223,7 @@ Partial Class Setup_Wizard
         Me.ZipCodeBox.Font = New System.Drawing.Font(StringResolver.GetString(-780211692), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ZipCodeBox.Location = New System.Drawing.Point(167, 151)
         Me.ZipCodeBox.MaskFormat = StringResolver.GetString(-780207866)
-        Me.ZipCodeBox.MaskType = CType(8, DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes)
+        Me.ZipCodeBox.MaskType = DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes.ZipCode
         Me.ZipCodeBox.MaxLength = 5
         Me.ZipCodeBox.Name = StringResolver.GetString(-780207862)
         Me.ZipCodeBox.Size = New System.Drawing.Size(123, 20)
@@ -277,7 +277,7 @@ Partial Class Setup_Wizard
         Me.CompanyFaxBox.Font = New System.Drawing.Font(StringResolver.GetString(-780211692), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CompanyFaxBox.Location = New System.Drawing.Point(167, 219)
         Me.CompanyFaxBox.MaskFormat = StringResolver.GetString(-780207784)
-        Me.CompanyFaxBox.MaskType = CType(6, DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes)
+        Me.CompanyFaxBox.MaskType = DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes.Phone
         Me.CompanyFaxBox.MaxLength = 15
         Me.CompanyFaxBox.Name = StringResolver.GetString(-780206378)
         Me.CompanyFaxBox.Size = New System.Drawing.Size(157, 20)

@@ -484,7 +484,7 @@ Partial Class VendorForm
         Me.FenBox.Font = New System.Drawing.Font(StringResolver.GetString(-780211692), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FenBox.Location = New System.Drawing.Point(130, 226)
         Me.FenBox.MaskFormat = StringResolver.GetString(-780263761)
-        Me.FenBox.MaskType = CType(2, DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes)
+        Me.FenBox.MaskType = DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes.EIN
         Me.FenBox.MaxLength = 9
         Me.FenBox.Name = StringResolver.GetString(-780263748)
         Me.FenBox.Size = New System.Drawing.Size(124, 20)
@@ -495,7 +495,7 @@ Partial Class VendorForm
         '
         Me.WorkPhoneBox.Location = New System.Drawing.Point(130, 200)
         Me.WorkPhoneBox.MaskFormat = StringResolver.GetString(-780207784)
-        Me.WorkPhoneBox.MaskType = CType(6, DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes)
+        Me.WorkPhoneBox.MaskType = DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes.Phone
         Me.WorkPhoneBox.MaxLength = 11
         Me.WorkPhoneBox.Name = StringResolver.GetString(-780206983)
         Me.WorkPhoneBox.Size = New System.Drawing.Size(153, 20)
@@ -511,7 +511,7 @@ Partial Class VendorForm
         Me.VendorZipBox.ForeColor = System.Drawing.SystemColors.WindowText
         Me.VendorZipBox.Location = New System.Drawing.Point(130, 174)
         Me.VendorZipBox.MaskFormat = StringResolver.GetString(-780207866)
-        Me.VendorZipBox.MaskType = CType(8, DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes)
+        Me.VendorZipBox.MaskType = DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes.ZipCode
         Me.VendorZipBox.MaxLength = 12
         Me.VendorZipBox.Name = StringResolver.GetString(-780263870)
         Me.VendorZipBox.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -561,7 +561,7 @@ Partial Class VendorForm
         '
         Me.DiscPayBox.Location = New System.Drawing.Point(166, 62)
         Me.DiscPayBox.MaskFormat = StringResolver.GetString(-780247137)
-        Me.DiscPayBox.MaskType = CType(4, DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes)
+        Me.DiscPayBox.MaskType = DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes.Number
         Me.DiscPayBox.MaxLength = 15
         Me.DiscPayBox.Name = StringResolver.GetString(-780263834)
         Me.DiscPayBox.Size = New System.Drawing.Size(100, 20)
@@ -572,7 +572,7 @@ Partial Class VendorForm
         '
         Me.DiscDateBox.Location = New System.Drawing.Point(166, 36)
         Me.DiscDateBox.MaskFormat = StringResolver.GetString(-780247137)
-        Me.DiscDateBox.MaskType = CType(4, DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes)
+        Me.DiscDateBox.MaskType = DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes.Number
         Me.DiscDateBox.MaxLength = 15
         Me.DiscDateBox.Name = StringResolver.GetString(-780263832)
         Me.DiscDateBox.Size = New System.Drawing.Size(100, 20)
@@ -583,7 +583,7 @@ Partial Class VendorForm
         '
         Me.PercentOffBox.Location = New System.Drawing.Point(166, 10)
         Me.PercentOffBox.MaskFormat = StringResolver.GetString(-780256629)
-        Me.PercentOffBox.MaskType = CType(5, DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes)
+        Me.PercentOffBox.MaskType = DordeTia.Components.FunctionalityClass.MaskEdit.MaskedTypes.Percent
         Me.PercentOffBox.MaxLength = 4
         Me.PercentOffBox.Name = StringResolver.GetString(-780263813)
         Me.PercentOffBox.Size = New System.Drawing.Size(100, 20)

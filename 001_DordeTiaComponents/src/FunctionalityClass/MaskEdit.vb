@@ -13,8 +13,8 @@ Namespace FunctionalityClass
         Private _maskType As String
 
         ''' <summary>
-        ''' The Select Case blocks below test tmpMask against these numbers, so renumbering a member
-        ''' changes which mask it gets.
+        ''' tmpMask holds a member's number as text; the Select Case blocks below compare it with
+        ''' these members by number.
         ''' </summary>
         Enum MaskedTypes
             Currency = 0
@@ -61,8 +61,7 @@ Namespace FunctionalityClass
                 Return tmpMask
             End Get
             Set(ByVal Value As MaskedTypes)
-                ' tmpMask keeps the mask type as a string; the numeric Case labels below depend on
-                ' that.
+                ' tmpMask keeps the mask type's number as a string.
                 tmpMask = Value
                 ' Format and MaxLength are only filled in at design time; at run time MaskFormat
                 ' keeps whatever value it was given.
@@ -111,35 +110,35 @@ Namespace FunctionalityClass
                 End If
 
                 Select Case tmpMask
-                    Case 0
+                    Case MaskedTypes.Currency
                         MaskFormat = "###,###,##0.00"
                         ' MaxLength counts the raw characters typed after OnEnter strips
                         ' separators, e.g. 10 phone digits that display as the 13 characters
                         ' "(555)123-4567". Text assigned in code is not limited by it.
                         Me.MaxLength = 15
-                    Case 5
+                    Case MaskedTypes.Percent
                         MaskFormat = "#0.00"
                         Me.MaxLength = 4
-                    Case 3
+                    Case MaskedTypes.MaskDt
                         MaskFormat = "MM/dd/yyyy"
                         ' Eight digits for MMddyyyy, typed without slashes.
                         Me.MaxLength = 8
-                    Case 2
+                    Case MaskedTypes.EIN
                         MaskFormat = "00-0000000"
                         Me.MaxLength = 9
-                    Case 6
+                    Case MaskedTypes.Phone
                         MaskFormat = "(000)000-0000"
                         Me.MaxLength = 10
-                    Case 7
+                    Case MaskedTypes.SSN
                         MaskFormat = "000-00-0000"
                         Me.MaxLength = 9
-                    Case 1, 4
+                    Case MaskedTypes.Digit, MaskedTypes.Number
                         MaskFormat = "###,###,###,###"
                         Me.MaxLength = 15
-                    Case 8
+                    Case MaskedTypes.ZipCode
                         MaskFormat = "00000"
                         Me.MaxLength = 5
-                    Case 9
+                    Case MaskedTypes.ZipPlus4
                         MaskFormat = "00000-0000"
                         Me.MaxLength = 9
 
@@ -164,7 +163,7 @@ Namespace FunctionalityClass
                 Exit Sub
             End If
             Select Case tmpMask
-                Case 0 'currency
+                Case MaskedTypes.Currency
                     Value = Replace(Value, "$", "")
                     Value = Replace(Value, ",", "")
                     If Value = "" Then
@@ -175,7 +174,7 @@ Namespace FunctionalityClass
                     ' "$1,234.5" becomes 1234.5 and then "1,234.50", using the current culture's
                     ' separators.
                     Value = Format(dVal, MaskFormat)
-                Case 5 'percent
+                Case MaskedTypes.Percent
                     Value = Replace(Value, ",", "")
                     Value = Replace(Value, "%", "")
                     If Value = "" Then
@@ -184,11 +183,11 @@ Namespace FunctionalityClass
                         dVal = CDec(Value)
                     End If
                     Value = Format(dVal, MaskFormat)
-                Case 3 'mask date
+                Case MaskedTypes.MaskDt
                     If IsDate(Value) Then
                         Value = Format(CDate(Value), MaskFormat)
                     End If
-                Case 2 'ein
+                Case MaskedTypes.EIN
                     Value = Replace(Value, "-", "")
                     If Value = "" Then
                         dVal = 0
@@ -201,7 +200,7 @@ Namespace FunctionalityClass
                     If Len(Value) = 9 Then
                         Value = Format(dVal, MaskFormat)
                     End If
-                Case 6 'phone
+                Case MaskedTypes.Phone
                     Value = Replace(Value, "(", "")
                     Value = Replace(Value, ")", "")
                     Value = Replace(Value, "-", "")
@@ -213,7 +212,7 @@ Namespace FunctionalityClass
                     If Len(Value) = 10 Then
                         Value = Format(dVal, MaskFormat)
                     End If
-                Case 7 'ssn
+                Case MaskedTypes.SSN
                     Value = Replace(Value, "-", "")
                     If Value = "" Then
                         dVal = 0
@@ -223,7 +222,7 @@ Namespace FunctionalityClass
                     If Len(Value) = 9 Then
                         Value = Format(dVal, MaskFormat)
                     End If
-                Case 1, 4 'digit and number
+                Case MaskedTypes.Digit, MaskedTypes.Number
                     Value = Replace(Value, ",", "")
                     If Value = "" Then
                         dVal = 0
@@ -231,7 +230,7 @@ Namespace FunctionalityClass
                         dVal = CDec(Value)
                     End If
                     Value = Format(dVal, MaskFormat)
-                Case 8 'zip
+                Case MaskedTypes.ZipCode
                     Value = Replace(Value, ",", "")
                     If Value = "" Then
                         dVal = 0
@@ -239,7 +238,7 @@ Namespace FunctionalityClass
                         dVal = CDec(Value)
                     End If
                     Value = Format(dVal, MaskFormat)
-                Case 9 'zip plus4
+                Case MaskedTypes.ZipPlus4
                     Value = Replace(Value, ",", "")
                     If Value = "" Then
                         dVal = 0
@@ -274,7 +273,7 @@ Namespace FunctionalityClass
             End If
             Select Case tmpMask
 
-                Case 0, 5, 1, 4 'currency, percent, digit, number
+                Case MaskedTypes.Currency, MaskedTypes.Percent, MaskedTypes.Digit, MaskedTypes.Number
                     ' Only digits, "." and the listed control keys get through; "-", "," and "$"
                     ' are swallowed, so a negative amount cannot be typed.
                     Select Case e.KeyChar
@@ -289,7 +288,7 @@ Namespace FunctionalityClass
                             End If
 
                     End Select
-                Case 3 'mask date
+                Case MaskedTypes.MaskDt
                     Select Case e.KeyChar
                         Case "0", "1", "2", "3", "4", "5", "6", "7", "8", "9"
                         Case Chr(Keys.Back), "."
@@ -300,7 +299,7 @@ Namespace FunctionalityClass
                             End If
                     End Select
 
-                Case 2, 6, 7, 8, 9 'ein, phone, ssn, zip
+                Case MaskedTypes.EIN, MaskedTypes.Phone, MaskedTypes.SSN, MaskedTypes.ZipCode, MaskedTypes.ZipPlus4
                     Select Case e.KeyChar
                         Case "0", "1", "2", "3", "4", "5", "6", "7", "8", "9"
                         ' "." is not accepted here, since these masks have no decimal part.
@@ -323,25 +322,25 @@ Namespace FunctionalityClass
             End If
             Select Case tmpMask
 
-                Case 0 'currency
-                Case 5 'percent
-                Case 3 'mask date
+                Case MaskedTypes.Currency
+                Case MaskedTypes.Percent
+                Case MaskedTypes.MaskDt
                     ' Separators are removed on entry, so the user edits raw digits that fit
                     ' MaxLength and OnLeave can test their length.
                     Me.Text = Replace(Me.Text, "/", "")
-                Case 2 'ein
+                Case MaskedTypes.EIN
                     Me.Text = Replace(Me.Text, "-", "")
-                Case 6 'phone
+                Case MaskedTypes.Phone
                     ' The space of a "(000) 000-0000" format goes too.
                     Me.Text = Replace(Me.Text, " ", "")
                     Me.Text = Replace(Me.Text, "-", "")
                     Me.Text = Replace(Me.Text, "(", "")
                     Me.Text = Replace(Me.Text, ")", "")
                 ' ZipCode and ZipPlus4 share this branch so their dash is removed as well.
-                Case 7, 8, 9 'ssn
+                Case MaskedTypes.SSN, MaskedTypes.ZipCode, MaskedTypes.ZipPlus4
                     Me.Text = Replace(Me.Text, "-", "")
-                Case 1 'number
-                Case 4
+                Case MaskedTypes.Digit
+                Case MaskedTypes.Number
             End Select
 
         End Sub
@@ -374,16 +373,16 @@ Namespace FunctionalityClass
 
             Select Case tmpMask
 
-                Case 0 'currency
+                Case MaskedTypes.Currency
                     ' An empty currency box becomes "0.00" when focus leaves.
                     Me.Text = Format(dVal, MaskFormat)
-                Case 8
+                Case MaskedTypes.ZipCode
                     Me.Text = Format(dVal, MaskFormat)
-                Case 9
+                Case MaskedTypes.ZipPlus4
                     Me.Text = Format(dVal, MaskFormat)
-                Case 5 'percent
+                Case MaskedTypes.Percent
                     Me.Text = Format(dVal, MaskFormat)
-                Case 3 'mask date
+                Case MaskedTypes.MaskDt
                     ' Six digits are read as mm dd yy and eight as mm dd yyyy, e.g. "01022024"
                     ' becomes "01/02/2024"; IsDate and CDate then parse that string with the
                     ' current culture.
@@ -402,7 +401,7 @@ Namespace FunctionalityClass
                     Else
                         ErrProv.SetError(Me, "Please enter in a valid date.")
                     End If
-                Case 2 'ein
+                Case MaskedTypes.EIN
                     ' The length is checked on the raw text, so any leftover separator makes it
                     ' fail. On success dVal is formatted back with leading zeros.
                     If Len(Me.Text) = 9 Then
@@ -413,7 +412,7 @@ Namespace FunctionalityClass
                     Else
                         ErrProv.SetError(Me, "Enter in a valid EIN number in the format " + MaskFormat + ".")
                     End If
-                Case 6 'phone
+                Case MaskedTypes.Phone
                     If Len(Me.Text) = 10 Then
                         Me.Text = Format(dVal, MaskFormat)
                     ElseIf Len(Me.Text) = 0 Then
@@ -421,7 +420,7 @@ Namespace FunctionalityClass
                     Else
                         ErrProv.SetError(Me, "Enter in a valid phone number in the format " + MaskFormat + ".")
                     End If
-                Case 7 'ssn
+                Case MaskedTypes.SSN
                     If Len(Me.Text) = 9 Then
 
                         Me.Text = Format(dVal, MaskFormat)
@@ -430,7 +429,7 @@ Namespace FunctionalityClass
                     Else
                         ErrProv.SetError(Me, "Enter in a valid SSN number in the format " + MaskFormat + ".")
                     End If
-                Case 1, 4 'digit and number
+                Case MaskedTypes.Digit, MaskedTypes.Number
                     Me.Text = Format(dVal, MaskFormat)
 
             End Select
