@@ -139,26 +139,26 @@ Partial Public Class EditOccup
                     PendingSecondaryId = CInt(AppState.Reader(StringResolver.GetString(-780217752)))
                     Me.LastName.Text = AppState.Reader(StringResolver.GetString(-780213076)).ToString
                     Me.FirstName.Text = AppState.Reader(StringResolver.GetString(-780213100)).ToString
-                    CType(Me.GetSsn(), TextBox).Text = AppState.Reader(StringResolver.GetString(-780246992)).ToString
-                    CType(Me.GetHomePhone(), TextBox).Text = AppState.Reader(StringResolver.GetString(-780246647)).ToString
-                    CType(Me.GetCellPhone(), TextBox).Text = AppState.Reader(StringResolver.GetString(-780245115)).ToString
-                    CType(Me.GetEmpWorkPhone(), TextBox).Text = AppState.Reader(StringResolver.GetString(-780206983)).ToString
+                    Me.GetSsn().Text = AppState.Reader(StringResolver.GetString(-780246992)).ToString
+                    Me.GetHomePhone().Text = AppState.Reader(StringResolver.GetString(-780246647)).ToString
+                    Me.GetCellPhone().Text = AppState.Reader(StringResolver.GetString(-780245115)).ToString
+                    Me.GetEmpWorkPhone().Text = AppState.Reader(StringResolver.GetString(-780206983)).ToString
                     Me.EmpCompany.Text = AppState.Reader(StringResolver.GetString(-780242372)).ToString
                     Me.EmpAddr1.Text = AppState.Reader(StringResolver.GetString(-780245469)).ToString
                     Me.EmpCity.Text = AppState.Reader(StringResolver.GetString(-780245320)).ToString
                     Me.GetEmpState().Text = AppState.Reader(StringResolver.GetString(-780246861)).ToString
-                    CType(Me.EmpZip, TextBox).Text = AppState.Reader(StringResolver.GetString(-780245288)).ToString
+                    Me.EmpZip.Text = AppState.Reader(StringResolver.GetString(-780245288)).ToString
                     Me.AltAddr1.Text = AppState.Reader(StringResolver.GetString(-780240161)).ToString
                     Me.AltAddr2.Text = AppState.Reader(StringResolver.GetString(-780245973)).ToString
                     Me.AltCity.Text = AppState.Reader(StringResolver.GetString(-780245641)).ToString
                     Me.GetComboBox1().Text = AppState.Reader(StringResolver.GetString(-780245950)).ToString
-                    CType(Me.AltZip, TextBox).Text = AppState.Reader(StringResolver.GetString(-780245614)).ToString
-                    CType(Me.Auto1, TextBox).Text = AppState.Reader(StringResolver.GetString(-780243633)).ToString
-                    CType(Me.License1, TextBox).Text = AppState.Reader(StringResolver.GetString(-780241969)).ToString
-                    CType(Me.Auto2, TextBox).Text = AppState.Reader(StringResolver.GetString(-780243679)).ToString
-                    CType(Me.License2, TextBox).Text = AppState.Reader(StringResolver.GetString(-780241966)).ToString
-                    CType(Me.DriverLic, TextBox).Text = AppState.Reader(StringResolver.GetString(-780241959)).ToString
-                    CType(Me.Notes, TextBox).Text = AppState.Reader(StringResolver.GetString(-780246505)).ToString
+                    Me.AltZip.Text = AppState.Reader(StringResolver.GetString(-780245614)).ToString
+                    Me.Auto1.Text = AppState.Reader(StringResolver.GetString(-780243633)).ToString
+                    Me.License1.Text = AppState.Reader(StringResolver.GetString(-780241969)).ToString
+                    Me.Auto2.Text = AppState.Reader(StringResolver.GetString(-780243679)).ToString
+                    Me.License2.Text = AppState.Reader(StringResolver.GetString(-780241966)).ToString
+                    Me.DriverLic.Text = AppState.Reader(StringResolver.GetString(-780241959)).ToString
+                    Me.Notes.Text = AppState.Reader(StringResolver.GetString(-780246505)).ToString
                 Loop
                 AppState.Reader.Close()
             End If

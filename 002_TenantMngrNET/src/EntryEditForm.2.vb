@@ -133,11 +133,11 @@ Partial Friend NotInheritable Class EntryEditForm
     Private Sub ClearFields()
         Try
             InventoryNameBox.SelectedIndex = -1
-            CType(ActualPriceEdit, TextBox).Text = String.Empty
-            CType(ActualQuantityEdit, TextBox).Text = String.Empty
-            CType(UnitPriceEdit, TextBox).Text = String.Empty
-            CType(EstimatedPriceEdit, TextBox).Text = String.Empty
-            CType(EstimatedQuantityEdit, TextBox).Text = String.Empty
+            ActualPriceEdit.Text = String.Empty
+            ActualQuantityEdit.Text = String.Empty
+            UnitPriceEdit.Text = String.Empty
+            EstimatedPriceEdit.Text = String.Empty
+            EstimatedQuantityEdit.Text = String.Empty
             ItemDescBox.Text = String.Empty
             InventoryNameBox.Enabled = False
             CType(ActualPriceEdit, Control).Enabled = False
@@ -205,7 +205,7 @@ Partial Friend NotInheritable Class EntryEditForm
                     PrintedCheck.Checked = CType(AppState.PrimaryReader(StringResolver.GetString(-780146340)).ToString(), Boolean)
                     BillableCheck.Checked = CType(AppState.PrimaryReader(StringResolver.GetString(-780142456)).ToString(), Boolean)
                     ' The amount uses the same number format as the report total in ExportRecords.
-                    CType(WoAmountEdit, TextBox).Text = Format(CType(AppState.PrimaryReader(StringResolver.GetString(-780216844)).ToString(), Decimal), StringResolver.GetString(-780207652))
+                    WoAmountEdit.Text = Format(CType(AppState.PrimaryReader(StringResolver.GetString(-780216844)).ToString(), Decimal), StringResolver.GetString(-780207652))
                     DescIssue.Text = AppState.PrimaryReader(StringResolver.GetString(-780227964)).ToString()
                     CompletedNotes.Text = AppState.PrimaryReader(StringResolver.GetString(-780146285)).ToString()
                     DtLastPerformed.Value = CType(AppState.PrimaryReader(StringResolver.GetString(-780140995)), Date)

@@ -74,12 +74,12 @@ Partial Public Class Setup_Wizard
                         CompanyAddress2Box.Text = AppState.PrimaryReader(StringResolver.GetString(-780207009)).ToString
                         CompanyCityBox.Text = AppState.PrimaryReader(StringResolver.GetString(-780206994)).ToString
                         StateCombo.Text = AppState.PrimaryReader(StringResolver.GetString(-780206987)).ToString
-                        CType(ZipCodeBox, TextBox).Text = AppState.PrimaryReader(StringResolver.GetString(-780207862)).ToString
-                        CType(CompanyPhoneBox, TextBox).Text = AppState.PrimaryReader(StringResolver.GetString(-780206983)).ToString
-                        CType(CompanyFaxBox, TextBox).Text = AppState.PrimaryReader(StringResolver.GetString(-780207095)).ToString
+                        ZipCodeBox.Text = AppState.PrimaryReader(StringResolver.GetString(-780207862)).ToString
+                        CompanyPhoneBox.Text = AppState.PrimaryReader(StringResolver.GetString(-780206983)).ToString
+                        CompanyFaxBox.Text = AppState.PrimaryReader(StringResolver.GetString(-780207095)).ToString
                         CompanyEmailBox.Text = AppState.PrimaryReader(StringResolver.GetString(-780207080)).ToString
 
-                        CType(LateAmountBox, TextBox).Text = Format(AppState.PrimaryReader(StringResolver.GetString(-780207060)), StringResolver.GetString(-780207652))
+                        LateAmountBox.Text = Format(AppState.PrimaryReader(StringResolver.GetString(-780207060)), StringResolver.GetString(-780207652))
                         ' NumericUpDown throws on a value outside 1 to 31. The Catch logs it, and
                         ' the fields after this line stay unset.
                         LateDayPicker.Value = CDec(AppState.PrimaryReader(StringResolver.GetString(-780207043)).ToString)
@@ -143,7 +143,7 @@ Partial Public Class Setup_Wizard
         Try
 
             'Perform Validation on Set-up Parameters.
-            If CType(CompanyNameBox, TextBox).Text = String.Empty Then
+            If CompanyNameBox.Text = String.Empty Then
                 MsgBox(StringResolver.GetString(-780206784))
                 Return False
             End If
@@ -155,12 +155,12 @@ Partial Public Class Setup_Wizard
             ' statement runs at all.
             If UseLogonCheck.Checked = True Then
                 'SMTP Email Authentication was selected.
-                If CType(UserNameBox, TextBox).Text = String.Empty Then
+                If UserNameBox.Text = String.Empty Then
                     MsgBox(StringResolver.GetString(-780206826))
                     Return False
                 End If
 
-                If CType(PasswordBox, TextBox).Text = String.Empty Then
+                If PasswordBox.Text = String.Empty Then
                     MsgBox(StringResolver.GetString(-780209449))
                     Return False
                 End If
@@ -205,9 +205,9 @@ Partial Public Class Setup_Wizard
             sql = StringResolver.GetString(-780209250)
             sql = sql & StringResolver.GetString(-780209617) & _
                     SqlText(CompanyNameBox.Text) & StringResolver.GetString(-780209602) & SqlText(CompanyAddress1Box.Text) & StringResolver.GetString(-780209602) & SqlText(CompanyAddress2Box.Text) & _
-                    StringResolver.GetString(-780209602) & SqlText(CompanyCityBox.Text) & StringResolver.GetString(-780209602) & SqlText(StateCombo.Text) & StringResolver.GetString(-780209602) & SqlText(CType(ZipCodeBox, TextBox).Text) & _
-                    StringResolver.GetString(-780209602) & SqlText(CType(CompanyPhoneBox, TextBox).Text) & StringResolver.GetString(-780209602) & SqlText(CType(CompanyFaxBox, TextBox).Text) & _
-                    StringResolver.GetString(-780209602) & SqlText(CompanyEmailBox.Text) & StringResolver.GetString(-780209962) & SqlText(CType(LateAmountBox, TextBox).Text) & _
+                    StringResolver.GetString(-780209602) & SqlText(CompanyCityBox.Text) & StringResolver.GetString(-780209602) & SqlText(StateCombo.Text) & StringResolver.GetString(-780209602) & SqlText(ZipCodeBox.Text) & _
+                    StringResolver.GetString(-780209602) & SqlText(CompanyPhoneBox.Text) & StringResolver.GetString(-780209602) & SqlText(CompanyFaxBox.Text) & _
+                    StringResolver.GetString(-780209602) & SqlText(CompanyEmailBox.Text) & StringResolver.GetString(-780209962) & SqlText(LateAmountBox.Text) & _
                     StringResolver.GetString(-780214052) & CType(LateDayPicker.Value, String) & StringResolver.GetString(-780214052) & strLogin & _
                     StringResolver.GetString(-780209956) & LastRollPicker.Text & StringResolver.GetString(-780209950) & LastFeePicker.Text & StringResolver.GetString(-780209943)
 
