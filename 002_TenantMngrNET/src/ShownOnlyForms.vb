@@ -1,8 +1,8 @@
 ' Forms that the first commit opens and defines nowhere, with no form under another name that fits.
 ' Their callers only show them, so nothing says what they hold: each is an empty window.
-' Callers: Startup.4.vb OpenPrimaryForm (ChoicesForm), OpenSecondaryForm (SetupProceduresForm),
-' OpenReportForm (BankAccountsForm), OpenSummaryForm (SummaryForm); Startup.5.vb ShowSettingsDialog
-' (SettingsForm), ShowFormByTag (AddRent, AddRentPenalty, AddSecurityDeposit); Startup.3.vb
+' Callers: Startup.Commands.vb OpenPrimaryForm (ChoicesForm), OpenSecondaryForm (SetupProceduresForm),
+' OpenReportForm (BankAccountsForm), OpenSummaryForm (SummaryForm); Startup.Tools.vb ShowSettingsDialog
+' (SettingsForm), ShowFormByTag (AddRent, AddRentPenalty, AddSecurityDeposit); Startup.Lifecycle.vb
 ' OnExpiryLinkClick (IncomeRefresh). No control of the first commit reaches any of these handlers
 ' but OnExpiryLinkClick, whose link Tags are hidden strings.
 
@@ -17,7 +17,7 @@ Public Class AddSecurityDeposit : Inherits Form : End Class
 Public Class IncomeRefresh : Inherits Form : End Class
 
 ''' <summary>
-''' Called by Startup.3.vb HandleMenuItemClick for three menu items that no form of the first
+''' Called by Startup.Lifecycle.vb HandleMenuItemClick for three menu items that no form of the first
 ''' commit builds: nothing says what the schedule holds, so its record actions do nothing.
 ''' </summary>
 Public Class ChargeSchedule
