@@ -12,7 +12,7 @@ Public Class ManageInventory
         Try
             Me.Left = 0
             Me.Top = 0
-            LoadTenantRows()
+            LoadInventoryRows()
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)
         End Try
@@ -20,12 +20,12 @@ Public Class ManageInventory
     End Sub
 
 
-    Friend Sub LoadTenantRows()
+    Friend Sub LoadInventoryRows()
         Try
             Dim SupplierStr As String = String.Empty
             Dim aRow As DataGridViewRow
 
-            Dim TenantCell As DataGridViewLinkCell
+            Dim ProductCell As DataGridViewLinkCell
             Dim cell As DataGridViewTextBoxCell
 
             Me.InventoryGrid.Rows.Clear()
@@ -34,10 +34,10 @@ Public Class ManageInventory
                 While AppState.PrimaryReader.Read
                     aRow = New DataGridViewRow
 
-                    TenantCell = New DataGridViewLinkCell
-                    TenantCell.Value = AppState.PrimaryReader("ProductName").ToString
-                    aRow.Cells.Add(TenantCell)
-                    TenantCell = Nothing
+                    ProductCell = New DataGridViewLinkCell
+                    ProductCell.Value = AppState.PrimaryReader("ProductName").ToString
+                    aRow.Cells.Add(ProductCell)
+                    ProductCell = Nothing
 
                     cell = New DataGridViewTextBoxCell
                     cell.Value = AppState.PrimaryReader("Category").ToString
@@ -130,9 +130,9 @@ Public Class ManageInventory
             Dim msg As String = "Are you sure you want to delete " & InventoryGrid.CurrentRow.Cells(0).Value.ToString & " from Inventory"
 
             If MsgBox(msg, MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                Dim X As String = "Delete * from tblInventory where ProductName='" & InventoryGrid.CurrentRow.Cells(0).Value.ToString.Replace("'", "''") & "'"
-                OleDbHelper.ExecuteNonQuery(X)
-                LoadTenantRows()
+                Dim sql As String = "Delete * from tblInventory where ProductName='" & InventoryGrid.CurrentRow.Cells(0).Value.ToString.Replace("'", "''") & "'"
+                OleDbHelper.ExecuteNonQuery(sql)
+                LoadInventoryRows()
             End If
         Catch ex As Exception
             ErrorLogger.LogException(ex, True)

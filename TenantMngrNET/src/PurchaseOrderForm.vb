@@ -91,14 +91,14 @@ Friend NotInheritable Class PurchaseOrderForm
             ' fixed to "Each", and the balance is that amount alone.
             If AppState.Version = 1 Then ' we want add the selected item from adding form
                 VendorNameList.SelectedIndex = AccountSetup.GetInstance().VendorNameList.SelectedIndex
-                Dim Avendor As New ListViewItem
-                Avendor.Text = AccountSetup.GetInstance().VendorIdText.Text
-                Avendor.SubItems.Add(AccountSetup.GetInstance().VendorNameText.Text)
-                Avendor.SubItems.Add(Format(CDec(AccountSetup.GetInstance().AmountText.Text), "0.00"))
-                Avendor.SubItems.Add("Each")
-                Avendor.SubItems.Add(Format(CDec(AccountSetup.GetInstance().AmountText.Text), "0.00"))
-                Me.ListView1.Items.Add(Avendor)
-                Avendor = Nothing
+                Dim itemLine As New ListViewItem
+                itemLine.Text = AccountSetup.GetInstance().VendorIdText.Text
+                itemLine.SubItems.Add(AccountSetup.GetInstance().VendorNameText.Text)
+                itemLine.SubItems.Add(Format(CDec(AccountSetup.GetInstance().AmountText.Text), "0.00"))
+                itemLine.SubItems.Add("Each")
+                itemLine.SubItems.Add(Format(CDec(AccountSetup.GetInstance().AmountText.Text), "0.00"))
+                Me.ListView1.Items.Add(itemLine)
+                itemLine = Nothing
                 _AddText_16.Text = Format(CDec(AccountSetup.GetInstance().AmountText.Text), "0.00")
 
             End If
@@ -399,16 +399,16 @@ Friend NotInheritable Class PurchaseOrderForm
 
             If AppState.PrimaryReader.IsClosed() = False Then
                 Do While AppState.PrimaryReader.Read()
-                    Dim Avendor As New ListViewItem
-                    Avendor.Text = AppState.PrimaryReader("itemId").ToString
-                    Avendor.SubItems.Add(AppState.PrimaryReader("Description").ToString)
-                    Avendor.SubItems.Add(Format(CDec(AppState.PrimaryReader("price").ToString), "0.00"))
-                    Avendor.SubItems.Add(AppState.PrimaryReader("unit").ToString)
-                    Avendor.SubItems.Add(Format(CDec(AppState.PrimaryReader("amount").ToString), "0.00"))
-                    Me.ListView1.Items.Add(Avendor)
+                    Dim itemLine As New ListViewItem
+                    itemLine.Text = AppState.PrimaryReader("itemId").ToString
+                    itemLine.SubItems.Add(AppState.PrimaryReader("Description").ToString)
+                    itemLine.SubItems.Add(Format(CDec(AppState.PrimaryReader("price").ToString), "0.00"))
+                    itemLine.SubItems.Add(AppState.PrimaryReader("unit").ToString)
+                    itemLine.SubItems.Add(Format(CDec(AppState.PrimaryReader("amount").ToString), "0.00"))
+                    Me.ListView1.Items.Add(itemLine)
                     ' Sums the stored amount column rather than the displayed text.
                     ditem += CDec(AppState.PrimaryReader("amount").ToString)
-                    Avendor = Nothing
+                    itemLine = Nothing
                 Loop
                 AppState.PrimaryReader.Close()
             End If
@@ -577,12 +577,12 @@ Friend NotInheritable Class PurchaseOrderForm
 
     Private Sub copyAndExit()
         Dim addressText As String
-        Dim vendorPrice As Decimal
+        Dim itemTotal As Decimal
         Dim mailText, vendorItemList As String
         Try
             mailText = String.Empty
             vendorItemList = String.Empty
-            vendorPrice = 0
+            itemTotal = 0
             mailText = mailText + "<TABLE width='50%' border='1'><caption align='left'>Vendor Item List</caption>"
 
             For i As Integer = 0 To ListView1.Items.Count - 1
@@ -595,13 +595,13 @@ Friend NotInheritable Class PurchaseOrderForm
                 mailText = mailText + "</TR>"
                 ' Adds the amount in sub item 4 of each row, e.g. 37.50. A non-numeric
                 ' sub item 4 throws and ends the report at the catch.
-                vendorPrice = vendorPrice + CDec(ListView1.Items(i).SubItems(4).Text)
+                itemTotal = itemTotal + CDec(ListView1.Items(i).SubItems(4).Text)
             Next
             mailText = mailText + "</TABLE>"
             vendorItemList = String.Empty
-            vendorItemList = vendorItemList + "Item Total: " + Format(vendorPrice, "0.00") + "<br>"
-            ' The tax percentage is applied to vendorPrice: 37.50 at 8.00 gives 3.00.
-            vendorItemList = vendorItemList + "Sale tax: " + Format(vendorPrice * (CDec(SalesTaxText.Text) / 100), "0.00") + "<br/>"
+            vendorItemList = vendorItemList + "Item Total: " + Format(itemTotal, "0.00") + "<br>"
+            ' The tax percentage is applied to itemTotal: 37.50 at 8.00 gives 3.00.
+            vendorItemList = vendorItemList + "Sale tax: " + Format(itemTotal * (CDec(SalesTaxText.Text) / 100), "0.00") + "<br/>"
             vendorItemList = vendorItemList + "Shipping charges: " + ShippingText.Text + "<BR>"
             vendorItemList = vendorItemList + "Other charges: " + OtherText.Text + "<BR/>"
             vendorItemList = vendorItemList + "Order total: " + _AddText_16.Text + "<br />"
