@@ -1,5 +1,5 @@
 ''' <summary>
-''' The cell of CalendarColumn (ag.vb): a grid cell that holds a date and shows it in the short
+''' The cell of CalendarColumn (LicenseChecker.vb): a grid cell that holds a date and shows it in the short
 ''' date format.
 ''' </summary>
 Public Class CalendarCell

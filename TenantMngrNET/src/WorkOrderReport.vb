@@ -2,7 +2,7 @@
 ''' Layout comes from the embedded WorkOrder.rpx resource. The section and control fields below are
 ''' looked up by name or position in it, so the layout must keep those sections and control order.
 ''' </summary>
-Public NotInheritable Class GroupedListReport2
+Public NotInheritable Class WorkOrderReport
     Inherits DataDynamics.ActiveReports.ActiveReport
 
     Private WithEvents PageHeader As DataDynamics.ActiveReports.PageHeader
