@@ -341,7 +341,7 @@ Partial Public Class EditOccup
                 Return False
             End If
 
-            sql = "Update Tenants Set DataComplete = 0 Where RowNum = " & RecordId
+            sql = "Update Tenants Set DataComplete = 0 Where RowNum = " & TenRowNum
             If OleDbHelper.ExecuteNonQuery(sql) = -1 Then
                 Return False
             End If

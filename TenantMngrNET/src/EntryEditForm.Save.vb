@@ -21,7 +21,7 @@ Partial Friend NotInheritable Class EntryEditForm
     ''' <summary>
     ''' Saves in separate statements: duplicate check and insert for a new order, update of all
     ''' fields, delete of the item lines, then one insert per list row. Any failure returns False
-    ''' with the earlier statements already run.
+    ''' with the earlier statements already run; a failed line insert does so once the later lines ran.
     ''' </summary>
     Private Function SaveRecord() As Boolean
         Try
@@ -29,6 +29,7 @@ Partial Friend NotInheritable Class EntryEditForm
             Dim lngPropertyId As Integer
             Dim s As String
             Dim iCount As Integer
+            Dim lineFailed As Boolean = False
 
             'Check for invalid entry
             If Trim(GetWorkOrderNum().Text) = "" Then
@@ -124,8 +125,8 @@ Partial Friend NotInheritable Class EntryEditForm
             End If
 
             ' Removes every item line of this order before reinserting them from the list, so the
-            ' list is the whole set. If an insert fails part-way, the rows after it are missing
-            ' from the database.
+            ' list is the whole set. A line that fails to insert doesn't stop the lines after it;
+            ' the save then returns False.
             s = StringResolver.GetString(-780143781) & lngPropertyId.ToString
 
             If OleDbHelper.ExecuteNonQuery(s) = -1 Then
@@ -144,11 +145,11 @@ Partial Friend NotInheritable Class EntryEditForm
                     StringResolver.GetString(-780217760)
 
                 If OleDbHelper.ExecuteNonQuery(s) = -1 Then
-                    Return False
+                    lineFailed = True
                 End If
             Next
 
-            Return True
+            Return Not lineFailed
         Catch Ex As Exception
             ErrorLogger.LogException(Ex, True)
             Return False

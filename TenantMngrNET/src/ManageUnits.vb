@@ -156,8 +156,8 @@ Public Class ManageUnits
             If MsgBox(boxText, MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 ' This joined delete runs while the Units rows still exist, because its join goes
                 ' through Units. It reaches only units that have visits, history and pictures.
-                Dim queryString As String = "DELETE Properties.*" & _
-", Units.*, Visits.*, HistoryMonitoring.*, DamagePictures.*" & _
+                Dim queryString As String = "DELETE Units.*" & _
+", Visits.*, HistoryMonitoring.*, DamagePictures.*" & _
 " FROM ((Properties INNER JOIN Units ON Properties.PropertyNumber = Units.PropertyNumber) INNER JOIN Visits ON (Units.unitcodenumber = Visits.unitcodenumber) AND (Units.PropertyNumber = Visits.PropertyNumber)) INNER JOIN HistoryMonitoring ON Visits.VisitID = HistoryMonitoring.VisitID INNER JOIN DamagePictures ON HistoryMonitoring.HistoryID = DamagePictures.HistoryID" & _
 " WHERE Units.unitcodenumber = " & CType(UnitGrid.CurrentRow.Tag, Integer)
                 OleDbHelper.ExecuteNonQuery(queryString)

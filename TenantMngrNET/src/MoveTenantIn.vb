@@ -164,7 +164,7 @@ Public Class MoveTenantIn
             tmpSQL = tmpSQL & "LeaseBegins = '" & Format(CDate(LeaseBegins.Text), "yyyy-MM-dd") & "', "
             tmpSQL = tmpSQL & "LeaseEnds = '" & Format(CDate(LeaseEnds.Text), "yyyy-MM-dd") & "', "
             tmpSQL = tmpSQL & "InitiatedDate = '" & Format(Now(), "yyyy-MM-dd") & "', "
-            tmpSQL = tmpSQL & "LeasePeriod = " & LeaseTerm.Text & " "
+            tmpSQL = tmpSQL & "LeasePeriod = " & IIf(LeaseTerm.SelectedIndex = -1, "0", LeaseTerm.Text) & " "
             tmpSQL = tmpSQL & "WHERE DordeTiaID = " & PropID
             OleDbHelper.ExecuteNonQuery(tmpSQL)
             tmpSQL = "UPDATE Person SET "

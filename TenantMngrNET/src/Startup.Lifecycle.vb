@@ -356,6 +356,7 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
                     '* verify
                     MsgBox(StringResolver.GetString(-780214481))
                     Me.Close()
+                    End
                 End If
             Else
                 AppState.Title = StringResolver.GetString(-780209598)
@@ -395,7 +396,8 @@ Partial Public Class Startup : Inherits Office2007RibbonForm
                 strInitDir = Application.StartupPath & StringResolver.GetString(-780215195)
             End If
             SaveDialog.InitialDirectory = strInitDir
-            'Showing the SaveDialog to the user.
+            'Showing the SaveDialog to the user; the name of an earlier backup must not stand for a cancel.
+            SaveDialog.FileName = String.Empty
             SaveDialog.ShowDialog()
 
             'Checking is Cancel botton has been selected by user.

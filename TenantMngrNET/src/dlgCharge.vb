@@ -65,7 +65,8 @@ Public Class dlgCharge
             With Me
                 ApplyCharges.DefInstance.ListView1.Items(Me._rowIndex).SubItems(3).Text = LateCharge.Text
                 ApplyCharges.DefInstance.ListView1.Items(Me._rowIndex).SubItems(4).Text = MiscCharge.Text
-                ApplyCharges.DefInstance.ListView1.Items(Me._rowIndex).SubItems(5).Text = NoticeText.SelectedItem.ToString
+                ' With no notice chosen, the row keeps its own.
+                If NoticeText.SelectedItem IsNot Nothing Then ApplyCharges.DefInstance.ListView1.Items(Me._rowIndex).SubItems(5).Text = NoticeText.SelectedItem.ToString
                 ApplyCharges.DefInstance.ListView1.Items(Me._rowIndex).SubItems(6).Text = EffDate.Text
                 .Close()
             End With

@@ -102,6 +102,17 @@ Public Class MoneyTests
                                       End Sub)
                Raise(f.ListView1, "OnDoubleClick", EventArgs.Empty)
                Assert.Equal({"12.50", "3.00", "Second Notice"}, {f.ListView1.Items(1).SubItems(3).Text, f.ListView1.Items(1).SubItems(4).Text, f.ListView1.Items(1).SubItems(5).Text})
+               ' A row whose notice is not in the list: OK without choosing one keeps it and writes the rest.
+               f.ListView1.Items(0).Selected = True
+               Dim notice As String = f.ListView1.Items(0).SubItems(5).Text, dateText As String = Nothing
+               OnDialog(Of dlgCharge)(Sub(d)
+                                          d.EffDate.Value = New Date(2025, 3, 1)
+                                          dateText = d.EffDate.Text
+                                          d.OKButton.PerformClick()
+                                          d.Close()
+                                      End Sub)
+               Raise(f.ListView1, "OnDoubleClick", EventArgs.Empty)
+               Assert.Equal({notice, dateText}, {f.ListView1.Items(0).SubItems(5).Text, f.ListView1.Items(0).SubItems(6).Text})
            End Sub)
     End Sub
 

@@ -48,7 +48,8 @@ Public Class TenantTests
     <Fact>
     Public Sub SaveExistingOccupant()
         Ui(Sub()
-               Dim f As EditOccup = OpenOccupant(8, "INSERT INTO Occupants (RowNum, TenRowNum, OccupFirstName, OccupLastName) VALUES (8, 3, 'Old', 'Name')")
+               Dim f As EditOccup = OpenOccupant(8, "INSERT INTO Occupants (RowNum, TenRowNum, OccupFirstName, OccupLastName) VALUES (8, 3, 'Old', 'Name')",
+                                                 "INSERT INTO Tenants (RowNum, DataComplete) VALUES (3, 1), (8, 1)")
                f.FirstName.Text = "Ben"
                f.LastName.Text = "Cole"
                f.GetSsn().Text = "Cole household"
@@ -56,6 +57,7 @@ Public Class TenantTests
                f.GetSaveButton().PerformClick()
                Assert.Equal("Ben Cole 4.0", Sql("SELECT OccupFirstName || ' ' || OccupLastName || ' ' || OccupReferal FROM Occupants WHERE RowNum = 8"))
                Assert.Equal("1", Sql("SELECT COUNT(*) FROM OccupProfile WHERE OccupRowNum = 8"))
+               Assert.Equal("1", Sql("SELECT DataComplete FROM Tenants WHERE RowNum = 8"))
            End Sub)
     End Sub
 
@@ -158,6 +160,21 @@ Public Class TenantTests
                m.Save_Button.PerformClick()
                Assert.Equal("2025-01-31 2025-02-28 1", Sql("SELECT LeaseBegins || ' ' || LeaseEnds || ' ' || LeasePeriod FROM RentalLease WHERE DordeTiaID = 11"))
                Assert.Equal("Rent 900,Rent Paid 300", Sql("SELECT group_concat(DueType || ' ' || Amount) FROM (SELECT * FROM NewDue WHERE PersonID = 5 ORDER BY DueType)"))
+               EditOccup.DefInstance.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MoveInWithoutATermStillWritesTheLeaseDates()
+        Ui(Sub()
+               StartMain(Property1, Unit11, "INSERT INTO EstateUnits (DordeTiaID, UnitRent, SecDeposit) VALUES (11, 900, 0)", "INSERT INTO RentalLease (DordeTiaID) VALUES (11)")
+               Dim m As New MoveTenantIn With {.Tag = 5}
+               m.Show()
+               m.PropertyBox.SelectedIndex = 0
+               m.UnitBox.SelectedIndex = 0
+               m.LeaseBegins.Value = New Date(2025, 1, 31)
+               m.Save_Button.PerformClick()
+               Assert.Equal("2025-01-31 0", Sql("SELECT LeaseBegins || ' ' || LeasePeriod FROM RentalLease WHERE DordeTiaID = 11"))
                EditOccup.DefInstance.Close()
            End Sub)
     End Sub
