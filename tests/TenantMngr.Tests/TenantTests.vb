@@ -160,21 +160,14 @@ Public Class TenantTests
                m.Save_Button.PerformClick()
                Assert.Equal("2025-01-31 2025-02-28 1", Sql("SELECT LeaseBegins || ' ' || LeaseEnds || ' ' || LeasePeriod FROM RentalLease WHERE DordeTiaID = 11"))
                Assert.Equal("Rent 900,Rent Paid 300", Sql("SELECT group_concat(DueType || ' ' || Amount) FROM (SELECT * FROM NewDue WHERE PersonID = 5 ORDER BY DueType)"))
-               EditOccup.DefInstance.Close()
-           End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub MoveInWithoutATermStillWritesTheLeaseDates()
-        Ui(Sub()
-               StartMain(Property1, Unit11, "INSERT INTO EstateUnits (DordeTiaID, UnitRent, SecDeposit) VALUES (11, 900, 0)", "INSERT INTO RentalLease (DordeTiaID) VALUES (11)")
-               Dim m As New MoveTenantIn With {.Tag = 5}
+               ' Without a term, the lease dates are still written, with a term of 0.
+               m = New MoveTenantIn With {.Tag = 5}
                m.Show()
                m.PropertyBox.SelectedIndex = 0
                m.UnitBox.SelectedIndex = 0
-               m.LeaseBegins.Value = New Date(2025, 1, 31)
+               m.LeaseBegins.Value = New Date(2025, 3, 1)
                m.Save_Button.PerformClick()
-               Assert.Equal("2025-01-31 0", Sql("SELECT LeaseBegins || ' ' || LeasePeriod FROM RentalLease WHERE DordeTiaID = 11"))
+               Assert.Equal("2025-03-01 0", Sql("SELECT LeaseBegins || ' ' || LeasePeriod FROM RentalLease WHERE DordeTiaID = 11"))
                EditOccup.DefInstance.Close()
            End Sub)
     End Sub
