@@ -180,7 +180,7 @@ Public Class ApplyCharges
             Dim index As Integer
             For index = 0 To ListView1.Items.Count - 1
                 If ListView1.Items.Item(index).Checked Then
-                    Select Case ListView1.Items.Item(index).SubItems(5).Text
+                    Select Case ListView1.Items.Item(index).Text
                         Case "Rent"
                             Call My.Forms.DataEnvironment1.LoadReport(Application.StartupPath & "\Reports\RentReport.rpt", ListView1.Items.Item(index).Tag.ToString, ComboBox2.Items(ComboBox1.SelectedIndex).ToString)
                         Case "Escrow"

@@ -201,7 +201,7 @@ Partial Public Class EditOccup
             ' still 0.
             sql = "Update Occupants Set OccupDataComplete = 0 Where RowNum = " & OccupRowNum
             OleDbHelper.ExecuteNonQuery(sql)
-            sql = "Update Tenants Set DataComplete = 0 Where RowNum = " & OccupRowNum
+            sql = "Update Tenants Set DataComplete = 0 Where RowNum = (Select TenRowNum From Occupants Where RowNum = " & OccupRowNum & ")"
             OleDbHelper.ExecuteNonQuery(sql)
             sql = "Error updating adult, occup row#: " & OccupRowNum
             ErrorLogger.LogException(New Exception(sql), True)
@@ -301,7 +301,7 @@ Partial Public Class EditOccup
                 Return False
             End If
 
-            sql = "Update Occupants Set OccupDataComplete = 0 Where RowNum = " & RecordId
+            sql = "Update Occupants Set OccupDataComplete = 1 Where RowNum = " & RecordId
             OleDbHelper.ExecuteNonQuery(sql)
             sql = "Update Tenants Set DataComplete = 1 Where RowNum = (Select TenRowNum From Occupants Where RowNum = " & RecordId & ")"
             OleDbHelper.ExecuteNonQuery(sql)

@@ -6,7 +6,7 @@ Public Class MoneyTests
 
     Private Shared ReadOnly Charges As String() = {
         "INSERT INTO qryIndividuals (TenantID, Name, LastName) VALUES (8, 'Ann Roe', 'Roe'), (7, 'Jane Doe', 'Doe')",
-        "INSERT INTO Fees (FeeID, FeeName, Name, CurrentBalance, Step) VALUES (3, 'Rent', '7', 120, 0), (1, 'Pet', '8', 0, 0), (5, 'Escrow', 'Escrow', 0, 0)",
+        "INSERT INTO Fees (FeeID, FeeName, Name, CurrentBalance, Step) VALUES (3, 'Rent', '7', 120, 0), (1, 'Pet', '8', 0, 0), (5, 'Escrow', '9', 0, 0)",
         "INSERT INTO Charges (ChargeID, FeeID, Amount, Enddate) VALUES (1, 3, 1250, '2024-03-01'), (2, 1, 15, '2024-02-01'), (4, 5, 40, '2024-01-01')"}
     Private Const Credits As String = "INSERT INTO Propertytbl (Pname, CompanyCode) VALUES ('Oak Court', 'OAK'), ('Elm Row', 'ELM');" &
         "INSERT INTO Unittbl (ID, PropertyName, UnitNum, Unit) VALUES (1, 'OAK', '3', 'B'), (2, 'OAK', '3', 'A'), (3, 'ELM', '1', 'A');" &

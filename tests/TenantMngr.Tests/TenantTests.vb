@@ -46,6 +46,21 @@ Public Class TenantTests
     End Sub
 
     <Fact>
+    Public Sub SaveNewOccupantWithABadLineMarksOnlyThatOccupant()
+        Ui(Sub()
+               Dim f As EditOccup = OpenOccupant(Nothing, "INSERT INTO Tenants (RowNum, DataComplete) VALUES (1, 1)")
+               f.FirstName.Text = "Ann"
+               f.LastName.Text = "Lee"
+               f.GetSsn().Text = "Lee household"
+               f.GetListView2().Items.Add(New ListViewItem(New String() {"Tom", "", "Son"}))
+               f.GetSaveButton().PerformClick()
+               Assert.False(f.IsDisposed)
+               Assert.Equal("1|0", Sql("SELECT RowNum || '|' || OccupDataComplete FROM Occupants"))
+               Assert.Equal("1", Sql("SELECT DataComplete FROM Tenants WHERE RowNum = 1"))
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SaveExistingOccupant()
         Ui(Sub()
                Dim f As EditOccup = OpenOccupant(8, "INSERT INTO Occupants (RowNum, TenRowNum, OccupFirstName, OccupLastName) VALUES (8, 3, 'Old', 'Name')",
@@ -58,6 +73,7 @@ Public Class TenantTests
                Assert.Equal("Ben Cole 4.0", Sql("SELECT OccupFirstName || ' ' || OccupLastName || ' ' || OccupReferal FROM Occupants WHERE RowNum = 8"))
                Assert.Equal("1", Sql("SELECT COUNT(*) FROM OccupProfile WHERE OccupRowNum = 8"))
                Assert.Equal("1", Sql("SELECT DataComplete FROM Tenants WHERE RowNum = 8"))
+               Assert.Equal("1", Sql("SELECT OccupDataComplete FROM Occupants WHERE RowNum = 8"))
            End Sub)
     End Sub
 
